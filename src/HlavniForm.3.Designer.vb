@@ -1,0 +1,60 @@
+Partial Class HlavniForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents KurzorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KurzorToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ZobrazitKurzorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VybratJinéCigaretyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NačístVýchozíNastaveníToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VymazatVšechnyPoložkyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblPopis As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents progressLbl2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txbPuvodneVykoureno As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents cigaretLbl As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents progressLbl22 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents prgressLblciga As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxMaximum As System.Windows.Forms.CheckBox
+    Friend WithEvents TrackBarMaximum As System.Windows.Forms.TrackBar
+    Friend WithEvents Stat2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents stat1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pocetCigaretVkrabce As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripLabel5 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents kusuDown As System.Windows.Forms.ToolStripButton
+    Friend WithEvents kusuUp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VytisknoutStatistikuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZobrazitNáhledToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel6 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton11 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DoplnitAutomatickyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KalkulačkyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KalkulačkaWindowsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RychlýPřehledToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents RychlýPřehledToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KalkulačkaWindowsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SléváníLiquiduToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PřevodEpyroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SléváníLiquiduToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PřevodEpyroToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CoJeNovéhoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DatabázeLiquidůToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents KontrolaNoveVerzeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MícháníToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+
+End Class
