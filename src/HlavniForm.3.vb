@@ -617,6 +617,8 @@ Partial Public Class HlavniForm
     ''' exist, the price is checked during Paint instead.
     ''' </summary>
     Private Sub cenaStartek_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cenaStartek.TextChanged
+        ' Mono raises TextChanged once before the new text reaches the box, while it is still empty.
+        If cenaStartek.Text = "" Then Exit Sub
         If Listview1.Items.Count = 0 Then
             If Not (IsNumeric(cenaStartek.Text)) Then
                 MsgBox(cenaStartek.Text & " není číslo!", MsgBoxStyle.Critical)

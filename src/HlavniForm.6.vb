@@ -81,7 +81,7 @@ Partial Public Class HlavniForm
         ' shown as a message.
         PrintDocument1.DefaultPageSettings.Landscape = True 'sets landscape or portrait  ( landscape = true,  portrait = false )
         PrintDialog1.Document = PrintDocument1 'connects printdocument to printdialog
-        If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
             Try
                 PrintDocument1.Print()
             Catch ex As Exception

@@ -19,4 +19,21 @@ Public Class listviewEx
         ' Return the result.
         Return str
     End Function
+
+    ' Opens Word and puts the column names and all items into a new document as a table
+    Public Sub exportToWord()
+        Dim word As Object = CreateObject("Word.Application")
+        Dim document As Object = word.Documents.Add()
+        Dim table As Object = document.Tables.Add(document.Range(), MyBase.Items.Count + 1, MyBase.Columns.Count)
+        For c As Integer = 0 To MyBase.Columns.Count - 1
+            table.Cell(1, c + 1).Range.Text = MyBase.Columns(c).Text
+        Next
+        ' Item r fills table row r + 2, each subitem in its own column
+        For r As Integer = 0 To MyBase.Items.Count - 1
+            For c As Integer = 0 To Math.Min(MyBase.Items(r).SubItems.Count, MyBase.Columns.Count) - 1
+                table.Cell(r + 2, c + 1).Range.Text = MyBase.Items(r).SubItems(c).Text
+            Next
+        Next
+        word.Visible = True
+    End Sub
 End Class

@@ -1,0 +1,3 @@
+Public Class cojenoveho
+
+End Class

@@ -1,0 +1,3 @@
+Public Class licence
+
+End Class

@@ -1,0 +1,3 @@
+Public Class prehledLiquidu
+
+End Class

@@ -1,0 +1,3 @@
+Public Class vytvarimNovy
+
+End Class

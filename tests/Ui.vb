@@ -1,0 +1,114 @@
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one UI thread, as the program does, and answers the modal windows
+''' (dialogs and message boxes) that they open, in the order the test queued the answers.
+''' </summary>
+Public NotInheritable Class Ui
+    Private Shared marshal As Control
+    Private Shared ReadOnly answers As New Queue(Of Func(Of Form, DialogResult))
+    Private Shared ReadOnly handled As New HashSet(Of Form)
+    ''' <summary>Each modal window that opened: a message box by its message, a form by its title.</summary>
+    Public Shared ReadOnly Seen As New List(Of String)
+
+    Shared Sub New()
+        Dim ready As New ManualResetEvent(False)
+        Dim thread As New Thread(
+            Sub()
+                marshal = New Control()
+                marshal.CreateControl()
+                Dim handle As IntPtr = marshal.Handle
+                Dim timer As New System.Windows.Forms.Timer With {.Interval = 40}
+                AddHandler timer.Tick, AddressOf Answer
+                timer.Start()
+                ready.Set()
+                Application.Run()
+            End Sub)
+        thread.SetApartmentState(ApartmentState.STA)
+        thread.IsBackground = True
+        thread.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the body on the UI thread; each modal window it opens gets the next queued answer, or Cancel.</summary>
+    Public Shared Sub Run(ByVal body As Action, ParamArray ByVal replies As Func(Of Form, DialogResult)())
+        SyncLock answers
+            answers.Clear()
+            Seen.Clear()
+            For Each given In replies
+                answers.Enqueue(given)
+            Next
+        End SyncLock
+        Dim failure As Exception = Nothing
+        marshal.Invoke(New Action(
+            Sub()
+                Try
+                    body()
+                    Application.DoEvents()
+                Catch ex As Exception
+                    failure = ex
+                End Try
+            End Sub))
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>An answer that only closes the window with the given result.</summary>
+    Public Shared Function Reply(ByVal result As DialogResult) As Func(Of Form, DialogResult)
+        Return Function(form) result
+    End Function
+
+    ''' <summary>An answer that fills the dialog and then clicks its OK button, as a user does.</summary>
+    Public Shared Function Fill(Of T As Form)(ByVal filling As Action(Of T)) As Func(Of Form, DialogResult)
+        Return Function(form)
+                   filling(DirectCast(form, T))
+                   DirectCast(form.AcceptButton, Button).PerformClick()
+                   Return DialogResult.None
+               End Function
+    End Function
+
+    Private Shared Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not form.Modal OrElse handled.Contains(form) OrElse Not form.Visible Then Continue For
+            handled.Add(form)
+            Seen.Add(MessageOf(form))
+            Dim result As DialogResult = DialogResult.Cancel
+            SyncLock answers
+                If answers.Count > 0 Then result = answers.Dequeue()(form)
+            End SyncLock
+            If result <> DialogResult.None Then form.DialogResult = result
+            Return
+        Next
+    End Sub
+
+    Private Shared Function MessageOf(ByVal form As Form) As String
+        Dim field As FieldInfo = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(field Is Nothing, form.Text, CStr(field.GetValue(form)))
+    End Function
+
+    ''' <summary>
+    ''' Starts the main window as the program does (its default instance) in a new empty working
+    ''' folder, with database.dat holding the given lines when there are any.
+    ''' </summary>
+    Public Shared Function StartMain(ParamArray ByVal database As String()) As WindowsApplication1.HlavniForm
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "ekoureni-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Directory.SetCurrentDirectory(folder)
+        If database.Length > 0 Then File.WriteAllLines(Path.Combine(folder, "database.dat"), database)
+        Dim main As WindowsApplication1.HlavniForm = WindowsApplication1.My.MyProject.Forms.HlavniForm
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    ''' <summary>Closes the main window as the user does and lets the next test start a new one.</summary>
+    Public Shared Sub CloseMain()
+        Dim main As WindowsApplication1.HlavniForm = WindowsApplication1.My.MyProject.Forms.HlavniForm
+        main.Close()
+        Dim mutex = CType(GetType(WindowsApplication1.HlavniForm).GetField("appMutex", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main), Mutex)
+        mutex.Dispose()
+        WindowsApplication1.My.MyProject.Forms.HlavniForm = Nothing
+    End Sub
+End Class
