@@ -15,12 +15,13 @@ Public NotInheritable Class Ui
     Public Shared ReadOnly Seen As New List(Of String)
 
     Shared Sub New()
+        ' The thread must not touch this class's shared fields before this constructor ends.
         Dim ready As New ManualResetEvent(False)
+        Dim host As Control = Nothing
         Dim thread As New Thread(
             Sub()
-                marshal = New Control()
-                marshal.CreateControl()
-                Dim handle As IntPtr = marshal.Handle
+                host = New Control()
+                Dim handle As IntPtr = host.Handle
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 40}
                 AddHandler timer.Tick, AddressOf Answer
                 timer.Start()
@@ -31,6 +32,7 @@ Public NotInheritable Class Ui
         thread.IsBackground = True
         thread.Start()
         ready.WaitOne()
+        marshal = host
     End Sub
 
     ''' <summary>Runs the body on the UI thread; each modal window it opens gets the next queued answer, or Cancel.</summary>
@@ -50,6 +52,8 @@ Public NotInheritable Class Ui
                     Application.DoEvents()
                 Catch ex As Exception
                     failure = ex
+                Finally
+                    If WindowsApplication1.My.MyProject.Forms.m_HlavniForm IsNot Nothing Then CloseMain()
                 End Try
             End Sub))
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
@@ -90,13 +94,13 @@ Public NotInheritable Class Ui
 
     ''' <summary>
     ''' Starts the main window as the program does (its default instance) in a new empty working
-    ''' folder, with database.dat holding the given lines when there are any.
+    ''' folder, with database.dat holding the given lines, if given.
     ''' </summary>
-    Public Shared Function StartMain(ParamArray ByVal database As String()) As WindowsApplication1.HlavniForm
+    Public Shared Function StartMain(Optional ByVal database As String() = Nothing) As WindowsApplication1.HlavniForm
         Dim folder As String = Path.Combine(Path.GetTempPath(), "ekoureni-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Directory.SetCurrentDirectory(folder)
-        If database.Length > 0 Then File.WriteAllLines(Path.Combine(folder, "database.dat"), database)
+        If database IsNot Nothing Then File.WriteAllText(Path.Combine(folder, "database.dat"), String.Join(vbCrLf, database))
         Dim main As WindowsApplication1.HlavniForm = WindowsApplication1.My.MyProject.Forms.HlavniForm
         main.Show()
         Application.DoEvents()
