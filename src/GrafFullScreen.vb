@@ -37,9 +37,9 @@ Public Class GrafFullScreen
         For i = 0 To (HlavniForm.Listview1.Items.Count - 1)
 
             ekoureni = HlavniForm.Listview1.Items(i).SubItems(2).Text
-            ' Assumes twenty cigarettes per pack: price 100 and a column 1 value of 5 give 25,
-            ' stored as Integer.
-            startkyProkourene = CInt(HlavniForm.Listview1.Items(i).SubItems(1).Text) * (CInt(HlavniForm.cenaStartek.Text) / 20)
+            ' Price per cigarette from the pack size: price 100, 20 per pack and a column 1 value
+            ' of 5 give 25, stored as Integer.
+            startkyProkourene = CInt(HlavniForm.Listview1.Items(i).SubItems(1).Text) * (CInt(HlavniForm.cenaStartek.Text) / HlavniForm.intKusuVkrabicce)
             startky = CInt(HlavniForm.Listview1.Items(i).SubItems(3).Text) * CInt(HlavniForm.cenaStartek.Text)
             ' Adds the day's spending and subtracts the former daily cost: pack 100, 20 per pack,
             ' former 10 subtracts 50 each day.

@@ -258,13 +258,13 @@ Public Class Statistika
         If zaEcigaCelkem < vykourenoOriginálCela - EcigaPokryla Then vyp.AppendLine("Z toho vyplývá, že celkový zisk je " + Math.Round((vykourenoOriginálCela - EcigaPokryla - zaEcigaCelkem)).ToString + " Kč ( " + Math.Round((vykourenoOriginálCela - vykourenoSkutecne - zaEcigaCelkem)).ToString + " Kč).")
 
 
-        ' puvodneVykourenoDenneCigaret * (cenaCigaret / puvodneVykourenoDenneCigaret) reduces to
-        ' cenaCigaret, one pack price per day. The result is the money from the last purchase that
-        ' is not yet covered by that daily amount.
-        Dim dnuDoNakupu As Integer = Math.Round((posledniUtrata + prokourenoOdposlednihoNakupuE) - (pocetDniOdPosledniUtraty * (puvodneVykourenoDenneCigaret * (cenaCigaret / puvodneVykourenoDenneCigaret))))
+        ' cenaCigaret / intKusuVkrabce * puvodneVykourenoDenneCigaret is the former habit's daily
+        ' cost. The result is the money from the last purchase that is not yet covered by that
+        ' daily amount.
+        Dim dnuDoNakupu As Integer = Math.Round((posledniUtrata + prokourenoOdposlednihoNakupuE) - (pocetDniOdPosledniUtraty * (cenaCigaret / intKusuVkrabce * puvodneVykourenoDenneCigaret)))
         If dnuDoNakupu <= 0 Then vyp.AppendLine("Poslední nákup E-potřeb už se ti zaplatil;)")
         If dnuDoNakupu > 0 Then
-            Dim dobaDoNakupu As Integer = Math.Round(Math.Abs(dnuDoNakupu / (puvodneVykourenoDenneCigaret * (cenaCigaret / puvodneVykourenoDenneCigaret))))
+            Dim dobaDoNakupu As Integer = Math.Round(Math.Abs(dnuDoNakupu / (cenaCigaret / intKusuVkrabce * puvodneVykourenoDenneCigaret)))
             ' A positive remainder smaller than half a day's price rounds to 0, so the message
             ' shows at least one day.
             If dobaDoNakupu = 0 Then dobaDoNakupu = 1
@@ -276,11 +276,11 @@ Public Class Statistika
 
         Dim prumer As Integer = Math.Round(celoucena / (PocetDniOdDo + 1))
         ' The expected cost here uses PocetDniOdDo days, not PocetDniOdDo + 1.
-        Dim bilance As Integer = Math.Round(celoucena - (PocetDniOdDo * (puvodneVykourenoDenneCigaret * (cenaCigaret / puvodneVykourenoDenneCigaret))))
+        Dim bilance As Integer = Math.Round(celoucena - (PocetDniOdDo * (cenaCigaret / intKusuVkrabce * puvodneVykourenoDenneCigaret)))
 
         If bilance <= 0 Then vyp.AppendLine(" ")
         If bilance > 0 Then
-            Dim dolapu As Integer = Math.Round(Math.Abs(bilance / (puvodneVykourenoDenneCigaret * (cenaCigaret / puvodneVykourenoDenneCigaret))))
+            Dim dolapu As Integer = Math.Round(Math.Abs(bilance / (cenaCigaret / intKusuVkrabce * puvodneVykourenoDenneCigaret)))
             If dolapu = 0 Then dolapu = 1
             vyp.AppendLine("Když nebudeš utrácet, tak na svém budeš za  " + dolapu.ToString + " dní.")
         End If

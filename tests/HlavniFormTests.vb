@@ -293,4 +293,24 @@ Public Class HlavniFormTests
         Assert.Equal("Obnova databáze proběhla úspěšně.", Ui.Seen.Last())
     End Sub
 
+    <Fact>
+    Public Sub ExportToWordWritesTheTableOrRefusesAnEmptyOne()
+        Dim folder As String = Nothing
+        Ui.Run(Sub()
+                   Dim main = Ui.StartMain(Database(65, 20, 20, Record(1, 10, 50, 0, "a"), Record(2, 5, 0, 1)))
+                   folder = Directory.GetCurrentDirectory()
+                   main.ExportTabulkyDoWorduToolStripMenuItem.PerformClick()
+                   main.VymazatVšechnyPoložkyToolStripMenuItem.PerformClick()
+                   File.Delete(Path.Combine(folder, "Dokument1.txt"))
+                   main.ExportTabulkyDoWorduToolStripMenuItem.PerformClick()
+               End Sub,
+               Function(form)
+                   Assert.Equal({"Datum", "Vykouřeno Startek", "Utraceno za E-Kouření", "Koupeno krabiček", "Komentář"}, File.ReadAllLines("Dokument1.txt")(0).Split(ControlChars.Tab))
+                   Assert.Equal({Day(1) & vbTab & "10" & vbTab & "50" & vbTab & "0" & vbTab & "a", Day(2) & vbTab & "5" & vbTab & "0" & vbTab & "1" & vbTab}, File.ReadAllLines("Dokument1.txt").Skip(1).ToArray())
+                   Return DialogResult.Yes
+               End Function)
+        Assert.Equal("V tabulce nejsou žádné záznamy!", Ui.Seen(1))
+        Assert.False(File.Exists(Path.Combine(folder, "Dokument1.txt")))
+    End Sub
+
 End Class

@@ -11,6 +11,7 @@ Public NotInheritable Class Ui
     Private Shared marshal As Control
     Private Shared ReadOnly answers As New Queue(Of Func(Of Form, DialogResult))
     Private Shared ReadOnly handled As New HashSet(Of Form)
+    Private Shared answerFailure As Exception
     ''' <summary>Each modal window that opened: a message box by its message, a form by its title.</summary>
     Public Shared ReadOnly Seen As New List(Of String)
 
@@ -45,6 +46,7 @@ Public NotInheritable Class Ui
             Next
         End SyncLock
         Dim failure As Exception = Nothing
+        answerFailure = Nothing
         marshal.Invoke(New Action(
             Sub()
                 Try
@@ -56,6 +58,7 @@ Public NotInheritable Class Ui
                     If WindowsApplication1.My.MyProject.Forms.m_HlavniForm IsNot Nothing Then CloseMain()
                 End Try
             End Sub))
+        If failure Is Nothing Then failure = answerFailure
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -79,9 +82,15 @@ Public NotInheritable Class Ui
             handled.Add(form)
             Seen.Add(MessageOf(form))
             Dim result As DialogResult = DialogResult.Cancel
-            SyncLock answers
-                If answers.Count > 0 Then result = answers.Dequeue()(form)
-            End SyncLock
+            Try
+                SyncLock answers
+                    If answers.Count > 0 Then result = answers.Dequeue()(form)
+                End SyncLock
+            Catch ex As Exception
+                ' A wrong answer must not leave the window open: it fails the test instead.
+                answerFailure = ex
+                result = DialogResult.Cancel
+            End Try
             If result <> DialogResult.None Then form.DialogResult = result
             Return
         Next
