@@ -6,10 +6,10 @@ Public Class CalcBaze
     ''' range throws, so the nicotine must fit 0..100 and the amount 0..1000.
     ''' </summary>
     Private Sub CalcBaze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        b1nic.Value = michani.nudNikotin.Value
+        b1nic.Value = CType(Owner, michani).nudNikotin.Value
         b2nic.Value = 0
         b3nic.Value = 0
-        b1mn.Value = michani.nudPozadovaneMnozstvi.Value
+        b1mn.Value = CType(Owner, michani).nudPozadovaneMnozstvi.Value
         spocitej()
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class michani
     Private Sub KombinaceBázíToolStripMenuItem_Click(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles KombinaceBázíToolStripMenuItem.Click
         Dim kalk As New CalcBaze  'formulář pro nastvení požadovaného obsahu nikotinu
-        If kalk.ShowDialog = Windows.Forms.DialogResult.OK Then 'po odeslání hodnoty OK
+        If kalk.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then 'po odeslání hodnoty OK
             ' CInt rounds to even, so "2.5" becomes 2 and "3.5" becomes 4. Text that is not
             ' numeric throws here.
             nudNikotin.Value = CInt(kalk.vyslNic.Text)

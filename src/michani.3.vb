@@ -530,11 +530,11 @@ Partial Public Class michani
         A5VGSila = Convert.ToDouble(A5VG.Value)
 
         Dim A1VodaSila, A2VodaSila, A3VodaSila, A4VodaSila, A5VodaSila As Double
-        A1VodaSila = 100 - Math.Abs(A1PGSila - A1VGSila)
-        A2VodaSila = 100 - Math.Abs(A2PGSila - A2VGSila)
-        A3VodaSila = 100 - Math.Abs(A3PGSila - A3VGSila)
-        A4VodaSila = 100 - Math.Abs(A4PGSila - A4VGSila)
-        A5VodaSila = 100 - Math.Abs(A5PGSila - A5VGSila)
+        A1VodaSila = 100 - A1PGSila - A1VGSila
+        A2VodaSila = 100 - A2PGSila - A2VGSila
+        A3VodaSila = 100 - A3PGSila - A3VGSila
+        A4VodaSila = 100 - A4PGSila - A4VGSila
+        A5VodaSila = 100 - A5PGSila - A5VGSila
 
         Dim pozadovanyNikotin, pozadovaneMnozstvi, A1Procent, A2Procent, A3Procent, A4Procent, A5Procent As Double
         pozadovanyNikotin = Convert.ToDouble(nudPozadovanyObsahNikotinu.Value)
@@ -765,7 +765,7 @@ Partial Public Class michani
         ' nothing here, and the status keeps its previous text.
         If (zbylaPG >= 0 And zbylaVG >= 0 And zbylaVodaAL >= 0) Then
             lblstatus.ForeColor = Color.Black
-            lblstatus.Text = "Množství: " & (PGProcentFin + VodaProcent + VGProcentFin) / pozadovaneMnozstvi & "ml | " & "Složení: " & "PG = " & PGProcentFin.ToString & "% VG = " & VGProcentFin.ToString & "% Voda/alkohol = " _
+            lblstatus.Text = "Množství: " & (PGProcentFin + VodaProcent + VGProcentFin) / 100 * pozadovaneMnozstvi & "ml | " & "Složení: " & "PG = " & PGProcentFin.ToString & "% VG = " & VGProcentFin.ToString & "% Voda/alkohol = " _
             & VodaProcent & "% | " & "Obsah nikotinu = " & ObsahNikotinu & "mg/ml"
             nacistRecept.Enabled = True
             save.Enabled = True

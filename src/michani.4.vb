@@ -510,6 +510,12 @@ Partial Public Class michani
             A4VG.Value = myTable.Rows(0).Item("A4VG")
             A5VG.Value = myTable.Rows(0).Item("A5VG")
 
+            ' The result table shows the loaded flavour names, as after a download.
+            lblAroma1.Text = txbAroma1.Text
+            lblAroma2.Text = txbAroma2.Text
+            lblAroma3.Text = txbAroma3.Text
+            lblAroma4.Text = txbAroma4.Text
+            lblAroma5.Text = txbAroma5.Text
 
             prepinac = False
 

@@ -287,6 +287,10 @@ Partial Public Class michani
         ' The captured area is a fixed 349 × 391 from the box's top-left corner, whatever size the
         ' bitmap was given.
         gbVysledek.DrawToBitmap(pom, New Rectangle(0, 0, 349, 391))
+        ' Mono's DrawToBitmap paints the box alone, so the table inside it is painted over it.
+        Using g As Graphics = Graphics.FromImage(pom)
+            kresliPotomky(gbVysledek, g)
+        End Using
         'no, takže poté se to znovu změní
         gbVysledek.BackColor = SystemColors.Control
         r1.BackColor = Color.DarkSlateGray
@@ -326,6 +330,23 @@ Partial Public Class michani
         ' The bitmap is released whether or not the user saved it.
         pom.Dispose()
 
+    End Sub
+
+    ''' <summary>
+    ''' Paints the controls inside rodic at their places, the ones on top last.
+    ''' </summary>
+    Private Sub kresliPotomky(ByVal rodic As Control, ByVal g As Graphics)
+        For i As Integer = rodic.Controls.Count - 1 To 0 Step -1
+            Dim c As Control = rodic.Controls(i)
+            Dim stav As Drawing2D.GraphicsState = g.Save()
+            g.TranslateTransform(c.Left, c.Top)
+            g.IntersectClip(New Rectangle(Point.Empty, c.Size))
+            Dim pea As New PaintEventArgs(g, New Rectangle(Point.Empty, c.Size))
+            InvokePaintBackground(c, pea)
+            InvokePaint(c, pea)
+            kresliPotomky(c, g)
+            g.Restore(stav)
+        Next
     End Sub
 
     Private Sub ToolStripButton2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripButton2.Click

@@ -56,6 +56,9 @@ Public NotInheritable Class Ui
                     failure = ex
                 Finally
                     If WindowsApplication1.My.MyProject.Forms.m_HlavniForm IsNot Nothing Then CloseMain()
+                    For Each left As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        left.Close()
+                    Next
                 End Try
             End Sub))
         If failure Is Nothing Then failure = answerFailure
@@ -67,11 +70,14 @@ Public NotInheritable Class Ui
         Return Function(form) result
     End Function
 
-    ''' <summary>An answer that fills the dialog and then clicks its OK button, as a user does.</summary>
+    ''' <summary>
+    ''' An answer that fills the dialog and then clicks its OK button, as a user does. The click
+    ''' comes after this answer returns, so a window it opens in turn gets the next answer.
+    ''' </summary>
     Public Shared Function Fill(Of T As Form)(ByVal filling As Action(Of T)) As Func(Of Form, DialogResult)
         Return Function(form)
                    filling(DirectCast(form, T))
-                   DirectCast(form.AcceptButton, Button).PerformClick()
+                   form.BeginInvoke(New Action(AddressOf DirectCast(form.AcceptButton, Button).PerformClick))
                    Return DialogResult.None
                End Function
     End Function
