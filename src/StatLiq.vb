@@ -289,6 +289,7 @@ Public Class StatLiq
         Me.Button1.Enabled = False
         Me.Button3.Enabled = False
         Me.NumericUpDown3.Value = 0
+        Me.NumericUpDown3.Maximum = Me.NumericUpDown2.Value
         Me.NumericUpDown1.Enabled = True
         Me.NumericUpDown2.Enabled = True
         Me.NumericUpDown3.Enabled = True

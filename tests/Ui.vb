@@ -71,15 +71,30 @@ Public NotInheritable Class Ui
     End Function
 
     ''' <summary>
-    ''' An answer that fills the dialog and then clicks its OK button, as a user does. The click
-    ''' comes after this answer returns, so a window it opens in turn gets the next answer.
+    ''' An answer that works in the window as a user does, once it is open: the windows that
+    ''' this opens in turn get the next answers. A failure closes the window and fails the test.
     ''' </summary>
-    Public Shared Function Fill(Of T As Form)(ByVal filling As Action(Of T)) As Func(Of Form, DialogResult)
+    Public Shared Function Within(Of T As Form)(ByVal script As Action(Of T)) As Func(Of Form, DialogResult)
         Return Function(form)
-                   filling(DirectCast(form, T))
-                   form.BeginInvoke(New Action(AddressOf DirectCast(form.AcceptButton, Button).PerformClick))
+                   form.BeginInvoke(New Action(
+                       Sub()
+                           Try
+                               script(DirectCast(form, T))
+                           Catch ex As Exception
+                               answerFailure = ex
+                               form.Close()
+                           End Try
+                       End Sub))
                    Return DialogResult.None
                End Function
+    End Function
+
+    ''' <summary>An answer that fills the dialog and then clicks its OK button.</summary>
+    Public Shared Function Fill(Of T As Form)(ByVal filling As Action(Of T)) As Func(Of Form, DialogResult)
+        Return Within(Of T)(Sub(form)
+                                filling(form)
+                                DirectCast(form.AcceptButton, Button).PerformClick()
+                            End Sub)
     End Function
 
     Private Shared Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
