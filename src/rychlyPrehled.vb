@@ -248,8 +248,8 @@ Public Class rychlyPrehled
 
     Private Sub uloz()
 
-        If System.IO.File.Exists("dataqv.dat") Then
-            System.IO.File.SetAttributes("dataqv.dat", CType(0, IO.FileAttributes))
+        If System.IO.File.Exists("dataqw.dat") Then
+            System.IO.File.SetAttributes("dataqw.dat", CType(0, IO.FileAttributes))
         End If
 
         ' Uložení z formuláře do souboru

@@ -98,8 +98,9 @@ Public NotInheritable Class Ui
     End Function
 
     Private Shared Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not form.Modal OrElse handled.Contains(form) OrElse Not form.Visible Then Continue For
+        ' Only the newest modal window takes input; the older ones wait for it.
+        Dim form As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If form IsNot Nothing AndAlso Not handled.Contains(form) Then
             handled.Add(form)
             Seen.Add(MessageOf(form))
             Dim result As DialogResult = DialogResult.Cancel
@@ -113,8 +114,7 @@ Public NotInheritable Class Ui
                 result = DialogResult.Cancel
             End Try
             If result <> DialogResult.None Then form.DialogResult = result
-            Return
-        Next
+        End If
     End Sub
 
     Private Shared Function MessageOf(ByVal form As Form) As String
