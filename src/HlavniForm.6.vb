@@ -161,7 +161,8 @@ Partial Public Class HlavniForm
             PrintPreviewDialog1.Document = PrintDocument1 'connects printdocument to printdialog
             ' Controls(1) is the preview dialog's own toolbar and Controls(0) the preview area.
             ' Items are reached by position in that toolbar, so each cast must match the item type
-            ' at that index, or InvalidCastException lands in the Catch below.
+            ' at that index. Mono's dialog has another toolbar, which is left as it is.
+            If TypeOf PrintPreviewDialog1.Controls(1) Is ToolStrip Then
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(0), ToolStripButton).Visible = False
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(1), ToolStripSplitButton).Image = My.Resources.find
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(3), ToolStripButton).Visible = False
@@ -177,6 +178,7 @@ Partial Public Class HlavniForm
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(9), ToolStripButton).DisplayStyle = ToolStripItemDisplayStyle.ImageAndText   'zobrazení obraz + text
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(9), ToolStripButton).ImageAlign = ContentAlignment.MiddleLeft   'zarovnání 
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(9), ToolStripButton).TextAlign = ContentAlignment.MiddleRight 'zarovnání textu
+            End If
             PrintPreviewDialog1.Controls(1).BackColor = System.Drawing.Color.FromArgb(255, 244, 244, 244)
             PrintPreviewDialog1.Controls(0).BackColor = System.Drawing.Color.FromArgb(255, 250, 250, 250)
             PrintPreviewDialog1.Height = 593

@@ -188,8 +188,8 @@ Partial Public Class michani
             'hodnota vlastnosti Document komponenty ovládající náhled se nastaví na hodnotu komponenty ovládající vlastní tisk
             PrintPreviewDialog1.Document = Me.PrintDocument1
             ' Controls(1) is the preview dialog's toolbar, and the Items indexes follow its
-            ' built-in button order. If a cast fails, the Catch skips the whole preview, because
-            ' ShowDialog comes last.
+            ' built-in button order. Mono's dialog has another toolbar, which is left as it is.
+            If TypeOf PrintPreviewDialog1.Controls(1) Is ToolStrip Then
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(0), ToolStripButton).Visible = False 'skrýt základní tiskové tlačítko
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(1), ToolStripSplitButton).Image = My.Resources.find 'změna na vlastní ikonku
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(3), ToolStripButton).Visible = False
@@ -205,6 +205,7 @@ Partial Public Class michani
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(9), ToolStripButton).DisplayStyle = ToolStripItemDisplayStyle.ImageAndText 'pro zobrazení textu a ikonky
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(9), ToolStripButton).ImageAlign = ContentAlignment.MiddleLeft 'zarovnání ikonky
             CType(CType(PrintPreviewDialog1.Controls(1), ToolStrip).Items(9), ToolStripButton).TextAlign = ContentAlignment.MiddleRight 'zarovnání textu
+            End If
 
             ' The preview size is set again on every opening.
             PrintPreviewDialog1.Height = 593
