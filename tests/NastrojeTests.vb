@@ -113,6 +113,6 @@ Public Class NastrojeTests
             Environment.SetEnvironmentVariable("PATH", path)
         End Try
         Assert.Equal({"Co je nového", "O programu", "Licence"}, Ui.Seen)
-        Assert.Equal("Statistika E-Kouření" & Environment.NewLine & "Verze 1.0.0", about)
+        Assert.Equal("Statistika E-Kouření" & Environment.NewLine & "Verze 1.0.0.0", about)
     End Sub
 End Class
