@@ -106,6 +106,10 @@ Public Class LiquidyTests
                        s.OFF1.PerformClick()
                        s.NahraditTabulkuToolStripMenuItem1.PerformClick()
                        Assert.Equal({"Dekang - Mentol (6 mg/ml)|10|10|0|100"}, Rows(s))
+                       s.ToolStripButton5.PerformClick()
+                       Assert.Equal("Dekang - Mentol (6 mg/ml)" & vbTab & "10" & vbTab & "10" & vbTab & "0" & vbTab & "100", File.ReadAllLines("Dokument1.txt")(1))
+                       s.ToolStripButton4.PerformClick()
+                       Assert.Empty(Rows(s))
                        s.Close()
                    End Sub),
                Ui.Fill(Of dialogStatLiq)(Sub(d)
@@ -125,8 +129,7 @@ Public Class LiquidyTests
                                                      p.ListView1.Items(0).Checked = True
                                                      p.btnPrida.PerformClick()
                                                  End Sub), Ui.Reply(DialogResult.OK),
-               Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes))
-        Dim saved = File.ReadAllLines("StatLiq.dat")
-        Assert.Equal({"Fire", "Dekang - Mentol (6 mg/ml)", "10", "10", "0", "100"}, saved)
+               Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes))
+        Assert.Equal({"Fire"}, File.ReadAllLines("StatLiq.dat"))
     End Sub
 End Class

@@ -78,6 +78,7 @@ Public Class MichaniTests
                    m.txbAroma1.Text = "Jahoda aroma"
                    m.nudAroma1Procent.Value = 5
                    m.nudPozadovaneMnozstvi.Value = 30
+                   Assert.StartsWith("Množství: 30ml |", m.lblstatus.Text)
                    m.save.PerformClick()
                    Dim loaded = OpenMichani(main)
                    loaded.nacistRecept.PerformClick()
@@ -118,16 +119,20 @@ Public Class MichaniTests
     Public Sub BaseCombinationIsTakenOverOnOk()
         Ui.Run(Sub()
                    Dim m = OpenMichani(Ui.StartMain(HlavniFormTests.Database(65, 20, 20)))
+                   m.nudNikotin.Value = 20
                    m.KombinaceBázíToolStripMenuItem.PerformClick()
-                   Assert.Equal(18D, m.nudNikotin.Value)
+                   Assert.Equal(10D, m.nudNikotin.Value)
                    Assert.Equal(20D, m.nudPozadovaneMnozstvi.Value)
                End Sub,
                Function(dialog)
                    Dim kalk = DirectCast(dialog, CalcBaze)
-                   Assert.Equal(36D, kalk.b1nic.Value)
+                   Assert.Equal(20D, kalk.b1nic.Value)
                    kalk.CheckBox1.Checked = True
                    kalk.b2mn.Value = 10
+                   Assert.Equal("10|20", kalk.vyslNic.Text & "|" & kalk.vyslMn.Text)
+                   kalk.b1nic.Value = 36
                    Assert.Equal("18|20", kalk.vyslNic.Text & "|" & kalk.vyslMn.Text)
+                   kalk.b1nic.Value = 20
                    Return DialogResult.OK
                End Function)
     End Sub
