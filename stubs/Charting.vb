@@ -79,10 +79,15 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Friend Parent As Object
 
         Friend Sub Changed()
-            If TypeOf Parent Is ChartElement Then
-                DirectCast(Parent, ChartElement).Changed()
-            ElseIf TypeOf Parent Is Control Then
-                DirectCast(Parent, Control).Invalidate()
+            Notify(Parent)
+        End Sub
+
+        ''' <summary>Hands a change to the owner: another part passes it on, the chart repaints.</summary>
+        Friend Shared Sub Notify(ByVal owner As Object)
+            If TypeOf owner Is ChartElement Then
+                DirectCast(owner, ChartElement).Changed()
+            ElseIf TypeOf owner Is Control Then
+                DirectCast(owner, Control).Invalidate()
             End If
         End Sub
     End Class
@@ -99,26 +104,19 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
             item.Parent = mOwner
             MyBase.InsertItem(index, item)
-            Refresh()
+            ChartElement.Notify(mOwner)
         End Sub
 
         Protected Overrides Sub RemoveItem(ByVal index As Integer)
             MyBase.RemoveItem(index)
-            Refresh()
+            ChartElement.Notify(mOwner)
         End Sub
 
         Protected Overrides Sub ClearItems()
             MyBase.ClearItems()
-            Refresh()
+            ChartElement.Notify(mOwner)
         End Sub
 
-        Private Sub Refresh()
-            If TypeOf mOwner Is ChartElement Then
-                DirectCast(mOwner, ChartElement).Changed()
-            ElseIf TypeOf mOwner Is Control Then
-                DirectCast(mOwner, Control).Invalidate()
-            End If
-        End Sub
     End Class
 
     Public Class Grid

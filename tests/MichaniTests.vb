@@ -25,7 +25,7 @@ Public Class MichaniTests
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(Descendants(c)))
     End Function
 
-    Private Shared Function Row(ByVal m As michani, ParamArray ByVal labels As Label()) As String
+    Private Shared Function Row(ParamArray ByVal labels As Label()) As String
         Return String.Join("|", labels.Select(Function(l) l.Text))
     End Function
 
@@ -33,8 +33,8 @@ Public Class MichaniTests
     Public Sub DefaultsGiveTheBaseAndFillersOfTheTarget()
         Ui.Run(Sub()
                    Dim m = OpenMichani(Ui.StartMain(HlavniFormTests.Database(65, 20, 20)))
-                   Assert.Equal("4,4|89|44,4", Row(m, m.lblMnozstviBaze, m.lblKapekBaze, m.lblProcentBaze))
-                   Assert.Equal("2,8|2,8|0", Row(m, m.lblMnozstviPG, m.lblMnozstviVG, m.lblMnozstviVodaAlk))
+                   Assert.Equal("4,4|89|44,4", Row(m.lblMnozstviBaze, m.lblKapekBaze, m.lblProcentBaze))
+                   Assert.Equal("2,8|2,8|0", Row(m.lblMnozstviPG, m.lblMnozstviVG, m.lblMnozstviVodaAlk))
                    Assert.StartsWith("Množství: 10ml | Složení: PG = 50% VG = 50% Voda/alkohol = 0% | Obsah nikotinu = 16mg/ml", m.lblstatus.Text)
                End Sub)
     End Sub
@@ -63,7 +63,7 @@ Public Class MichaniTests
                    m.A1VG.Value = 50
                    m.nudAroma1Procent.Value = 10
                    Assert.Equal("0", m.lblMnozstviVodaAlk.Text)
-                   Assert.Equal("2,3|2,3", Row(m, m.lblMnozstviPG, m.lblMnozstviVG))
+                   Assert.Equal("2,3|2,3", Row(m.lblMnozstviPG, m.lblMnozstviVG))
                    Assert.NotEqual(Color.Salmon, m.r5.BackColor)
                End Sub)
     End Sub
