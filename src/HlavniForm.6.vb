@@ -81,6 +81,9 @@ Partial Public Class HlavniForm
         ' shown as a message.
         PrintDocument1.DefaultPageSettings.Landscape = True 'sets landscape or portrait  ( landscape = true,  portrait = false )
         PrintDialog1.Document = PrintDocument1 'connects printdocument to printdialog
+        ' Mono's print dialog wraps the document's print controller, and its preview leaves its own
+        ' there, so the controller the document had is put back after each.
+        Dim ovladac = PrintDocument1.PrintController
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             Try
                 PrintDocument1.Print()
@@ -88,6 +91,7 @@ Partial Public Class HlavniForm
                 MsgBox(ex.Message, MsgBoxStyle.Information, "Tisk")
             End Try
         End If
+        PrintDocument1.PrintController = ovladac
 
     End Sub
 
@@ -136,6 +140,9 @@ Partial Public Class HlavniForm
         Dim ColoBrush As Brush = Brushes.Black ' Vytiskne text na požadované místo
         Dim myFont As System.Drawing.Font = New Font("Times New Roman", 11)
         ' The text starts at y 580, just below the 550-high chart image drawn at 0, 0.
+        ' Mono's printer Graphics places text in points, .NET's in hundredths of an inch; the
+        ' image above it Mono already sizes as .NET does.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintDocument1.PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
         e.Graphics.DrawString(textik, myFont, ColoBrush, 70, 580)
 
     End Sub
@@ -183,7 +190,9 @@ Partial Public Class HlavniForm
             PrintPreviewDialog1.Controls(0).BackColor = System.Drawing.Color.FromArgb(255, 250, 250, 250)
             PrintPreviewDialog1.Height = 593
             PrintPreviewDialog1.Width = 988
+            Dim ovladac = PrintDocument1.PrintController
             PrintPreviewDialog1.ShowDialog()
+            PrintDocument1.PrintController = ovladac
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

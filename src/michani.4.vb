@@ -640,6 +640,9 @@ Partial Public Class michani
         ' settings.
         PrintDocument1.DefaultPageSettings.Landscape = True
         PrintDialog1.Document = PrintDocument1 ' tiskne, dle nastavení není třeba
+        ' Mono's print dialog wraps the document's print controller, and its preview leaves its own
+        ' there, so the controller the document had is put back after each.
+        Dim ovladac = PrintDocument1.PrintController
         If PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             Try
                 ' Printing errors are shown in a message box instead of escaping the click
@@ -649,6 +652,7 @@ Partial Public Class michani
                 MsgBox(ex.Message, MsgBoxStyle.Information, "Tisk")
             End Try
         End If
+        PrintDocument1.PrintController = ovladac
     End Sub
 
 

@@ -13,6 +13,12 @@ Partial Public Class michani
         Dim druh1b As New System.Drawing.Font("Times New Roman", 18, System.Drawing.FontStyle.Bold)
         Dim druh3b As New System.Drawing.Font("Times New Roman", 12, System.Drawing.FontStyle.Bold)
         Dim brush As System.Drawing.Brush = System.Drawing.Brushes.Black
+        ' Mono's printer Graphics places text in points and lines in hundredths of an inch, .NET's
+        ' both in hundredths: in points scaled by 0.72 both land where .NET puts them.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not PrintDocument1.PrintController.IsPreview Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.ScaleTransform(0.72F, 0.72F)
+        End If
         'barvy pro jednotlivá aromata
         Dim brushA1 As System.Drawing.Brush
         Dim brushA2 As System.Drawing.Brush
@@ -210,7 +216,9 @@ Partial Public Class michani
             ' The preview size is set again on every opening.
             PrintPreviewDialog1.Height = 593
             PrintPreviewDialog1.Width = 988
+            Dim ovladac = PrintDocument1.PrintController
             PrintPreviewDialog1.ShowDialog() 'vlastní náhled
+            PrintDocument1.PrintController = ovladac
         Catch ex As Exception
             ' Any failure while setting up the dialog is only shown as a message, and no preview
             ' opens.
