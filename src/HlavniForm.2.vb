@@ -221,6 +221,8 @@ Partial Public Class HlavniForm
             prepinacX2 = True
             uloz()
         Finally
+            ' The chart reads the former daily count from its toolbar box.
+            txbPuvodneVykoureno.Text = CStr(puvodneVykoureno)
             If Listview1.Items.Count > 1 Then
                 ToolStripButton11.Enabled = True
                 DoplnitAutomatickyToolStripMenuItem.Enabled = True

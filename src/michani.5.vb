@@ -342,11 +342,12 @@ Partial Public Class michani
     End Sub
 
     ''' <summary>
-    ''' Paints the controls inside rodic at their places, the ones on top last.
+    ''' Paints the visible controls inside rodic at their places, the ones on top last.
     ''' </summary>
     Private Sub kresliPotomky(ByVal rodic As Control, ByVal g As Graphics)
         For i As Integer = rodic.Controls.Count - 1 To 0 Step -1
             Dim c As Control = rodic.Controls(i)
+            If Not c.Visible Then Continue For
             Dim stav As Drawing2D.GraphicsState = g.Save()
             g.TranslateTransform(c.Left, c.Top)
             g.IntersectClip(New Rectangle(Point.Empty, c.Size))

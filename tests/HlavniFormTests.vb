@@ -153,14 +153,15 @@ Public Class HlavniFormTests
     End Sub
 
     <Fact>
-    Public Sub ChartFollowsTheRecordsTrackBarAndCursor()
+    Public Sub ChartFollowsTheRecordsTheSavedFormerCountTrackBarAndCursor()
         Ui.Run(Sub()
-                   Dim main = Ui.StartMain(Database(100, 20, 20, Record(1, 10, 50, 1), Record(2, 30, 700)))
+                   ' A former daily count of 10 at 100 Kč a pack of 20 is 50 Kč a day.
+                   Dim main = Ui.StartMain(Database(100, 20, 10, Record(1, 10, 50, 1), Record(2, 30, 700)))
                    Dim values = Function(s As Integer) main.Chart1.Series(s).Points.Select(Function(p) p.YValues(0)).ToArray()
                    Assert.Equal({50.0, 700.0}, values(0))
                    Assert.Equal({100.0, 0.0}, values(1))
                    Assert.Equal({50.0, 150.0}, values(2))
-                   Assert.Equal({50.0, 650.0}, values(3))
+                   Assert.Equal({100.0, 750.0}, values(3))
                    Assert.Equal(1000.0, main.Chart1.ChartAreas(0).AxisY.Maximum)
                    main.CheckBoxMaximum.Checked = False
                    main.TrackBarMaximum.Value = 300
@@ -168,7 +169,7 @@ Public Class HlavniFormTests
                    Assert.Equal(300.0, main.Chart1.ChartAreas(0).AxisY.Maximum)
                    SelectRow(main, 1)
                    Assert.Equal(2.0, main.Chart1.ChartAreas(0).CursorX.Position)
-                   Assert.Equal(650.0, main.Chart1.ChartAreas(0).CursorY.Position)
+                   Assert.Equal(750.0, main.Chart1.ChartAreas(0).CursorY.Position)
                    main.ToolStripButton6.PerformClick()
                    Assert.Equal(ChartDashStyle.NotSet, main.Chart1.ChartAreas(0).CursorX.LineDashStyle)
                    main.ZobrazitKurzorToolStripMenuItem.PerformClick()

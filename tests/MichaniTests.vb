@@ -112,6 +112,12 @@ Public Class MichaniTests
                 Next
             Next
             Assert.InRange(drawn, 500, 30000)
+            ' With no flavours their hidden rows stay empty: in the first column below the water
+            ' row a pixel row is either a whole grid line or white.
+            For y As Integer = 215 To 385
+                Dim row = Enumerable.Range(12, 79).Count(Function(x) picture.GetPixel(x, y).ToArgb() <> Color.White.ToArgb())
+                Assert.True(row = 0 OrElse row = 79, "row " & y & ": " & row)
+            Next
         End Using
     End Sub
 
