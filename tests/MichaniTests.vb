@@ -115,8 +115,11 @@ Public Class MichaniTests
             ' With no flavours their hidden rows stay empty: in the first column below the water
             ' row a pixel row is either a whole grid line or white.
             For y As Integer = 215 To 385
-                Dim row = Enumerable.Range(12, 79).Count(Function(x) picture.GetPixel(x, y).ToArgb() <> Color.White.ToArgb())
-                Assert.True(row = 0 OrElse row = 79, "row " & y & ": " & row)
+                Dim drawnInRow As Integer = 0
+                For x As Integer = 12 To 90
+                    If picture.GetPixel(x, y).ToArgb() <> Color.White.ToArgb() Then drawnInRow += 1
+                Next
+                Assert.True(drawnInRow = 0 OrElse drawnInRow = 79, "row " & y & ": " & drawnInRow)
             Next
         End Using
     End Sub
