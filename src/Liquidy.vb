@@ -435,8 +435,8 @@ Public Class Liquidy
 
         'potvrzeni smazani liquidu
         If MsgBox("Opravdu smazat liquid " & tabulka.Rows(vybranaRadka).Item("Vyrobce").ToString & " " & tabulka.Rows(vybranaRadka).Item("Nazev").ToString & " " & tabulka.Rows(vybranaRadka).Item("Obsah nikotinu").ToString & "mg/ml ?", MsgBoxStyle.YesNo, Nothing) = MsgBoxResult.Yes Then
-            ' Delete only marks the row. The file changes when the form closes.
-            tabulka.Rows(vybranaRadka).Delete()
+            ' The row leaves the table at once. The file changes when the form closes.
+            tabulka.Rows.RemoveAt(vybranaRadka)
 
             ButtonSmazatLiquid.Enabled = False
 

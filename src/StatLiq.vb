@@ -77,7 +77,7 @@ Public Class StatLiq
             ' Also recolours the rows and redraws the chart.
             updatniStatus()
         Catch Ex As Exception
-            ulozto()
+            MsgBox(Ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -186,6 +186,7 @@ Public Class StatLiq
             item.SubItems.Add(sr.ReadLine)
             Me.Listview1.Items.Add(item)
         End While
+        sr.Close()
         updatniStatus()
     End Sub
 
@@ -973,12 +974,20 @@ Public Class StatLiq
     End Sub
 
     ''' <summary>
-    ''' This event also fires when a row is deselected. With nothing selected the handler returns,
-    ''' and the panel keeps the values of the last row.
+    ''' This event also fires when a row is deselected. With nothing selected the buttons that act
+    ''' on the selected row are disabled, the handler returns, and the panel keeps the values of
+    ''' the last row.
     ''' </summary>
     Private Sub ListView1_ItemSelectionChanged(sender As System.Object, e As System.Windows.Forms.ListViewItemSelectionChangedEventArgs) Handles Listview1.ItemSelectionChanged
         Try
-            If Not Me.Listview1.SelectedItems.Count > 0 Then Exit Sub
+            If Not Me.Listview1.SelectedItems.Count > 0 Then
+                Me.Button1.Enabled = False
+                Me.Button2.Enabled = False
+                Me.Button3.Enabled = False
+                Me.OFF1.Enabled = False
+                Me.ToolStripButton3.Enabled = False
+                Exit Sub
+            End If
 
             Me.GroupBox1.Enabled = True
             Me.GroupBox1.Text = Me.Listview1.SelectedItems(0).Text

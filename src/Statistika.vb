@@ -160,12 +160,14 @@ Public Class Statistika
         Listview2.Columns(7).Text = "Bilance (Kč)"
 
 
-        ' At least one record is required; Items(0) on an empty list throws. PocetDniOdDo is the
+        ' With no records yet the dates and the span keep their defaults. PocetDniOdDo is the
         ' span between the first and last dates, so it can differ from the row count when days are
         ' missing.
-        datumPrvni = CDate(Listview2.Items(0).SubItems(0).Text)
-        datumPosledni = CDate(Listview2.Items(Listview2.Items.Count - 1).SubItems(0).Text)
-        PocetDniOdDo = DateDiff(DateInterval.Day, datumPrvni, datumPosledni)
+        If Listview2.Items.Count > 0 Then
+            datumPrvni = CDate(Listview2.Items(0).SubItems(0).Text)
+            datumPosledni = CDate(Listview2.Items(Listview2.Items.Count - 1).SubItems(0).Text)
+            PocetDniOdDo = DateDiff(DateInterval.Day, datumPrvni, datumPosledni)
+        End If
 
 
         ' Sums are taken from the displayed sub-items, so columns 1 to 3 must stay numeric text.

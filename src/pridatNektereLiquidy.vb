@@ -40,6 +40,7 @@ Public Class pridatNektereLiquidy
     Private Sub btnPrida_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrida.Click
         If ListView1.Items.Count = 0 Then
             Me.Close()
+            Exit Sub
         End If
 
         Dim pocet As Integer = 0

@@ -75,4 +75,15 @@ Public Class GrafyStatistikaTests
         Assert.Equal(5, exported.Length)
         Assert.Equal({Day(4), "5", "200", "0", "x", "200", "25", "-150"}, exported(4).Split(ControlChars.Tab))
     End Sub
+
+    <Fact>
+    Public Sub StatisticsOpenBeforeTheFirstRecord()
+        Ui.Run(Sub()
+                   Ui.StartMain(Database(65, 20, 20))
+                   Using window As New Statistika
+                       window.Show()
+                       Assert.Contains("Za E-kouření denně průměrně utraceno 0 Kč, celkem 0 Kč.", window.TextBox1.Text)
+                   End Using
+               End Sub)
+    End Sub
 End Class

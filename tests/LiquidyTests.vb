@@ -76,6 +76,7 @@ Public Class LiquidyTests
                    Dim main = Ui.StartMain(HlavniFormTests.Database(65, 20, 20))
                    File.WriteAllText("Liquids.dat", "<NewDataSet><Table1><Vyrobce>Dekang</Vyrobce><Nazev>Mentol</Nazev><Obsah_x0020_nikotinu>6</Obsah_x0020_nikotinu></Table1></NewDataSet>")
                    main.StatistikaLiquiduToolStripMenuItem.PerformClick()
+                   main.StatistikaLiquiduToolStripMenuItem.PerformClick()
                End Sub,
                Ui.Within(Of StatLiq)(
                    Sub(s)
@@ -87,6 +88,12 @@ Public Class LiquidyTests
                        s.Button1.PerformClick()
                        Assert.Equal({"Dekang - Tabak (18 mg/ml)|30|27,5|2,5|92"}, Rows(s))
                        Assert.Equal(27.5D, s.NumericUpDown3.Maximum)
+                       s.NumericUpDown3.Value = 1
+                       s.Listview1.Items(0).Selected = False
+                       s.Button1.PerformClick()
+                       s.OFF1.PerformClick()
+                       Assert.False(s.ToolStripButton3.Enabled)
+                       s.Listview1.Items(0).Selected = True
                        s.NumericUpDown2.Value = 15
                        s.Button3.PerformClick()
                        s.NumericUpDown1.Value = 60
@@ -129,7 +136,17 @@ Public Class LiquidyTests
                                                      p.ListView1.Items(0).Checked = True
                                                      p.btnPrida.PerformClick()
                                                  End Sub), Ui.Reply(DialogResult.OK),
-               Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes))
-        Assert.Equal({"Fire"}, File.ReadAllLines("StatLiq.dat"))
+               Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes), Ui.Reply(DialogResult.Yes),
+               Ui.Within(Of StatLiq)(Sub(s)
+                                         s.ToolStripButton1.PerformClick()
+                                         s.Close()
+                                     End Sub),
+               Ui.Fill(Of dialogStatLiq)(Sub(d)
+                                             d.txbVyrobce.Text = "Dekang"
+                                             d.txbJmeno.Text = "Jahoda"
+                                             d.numObsah.Value = 6
+                                             d.numMnozstvi.Value = 10
+                                         End Sub))
+        Assert.Equal({"Fire", "Dekang - Jahoda (6 mg/ml)", "10", "10", "0", "100"}, File.ReadAllLines("StatLiq.dat"))
     End Sub
 End Class
