@@ -260,9 +260,10 @@ Partial Public Class HlavniForm
         aktualniDB.WriteLine(colors.mrizka.ToArgb)
         aktualniDB.WriteLine(colors.kurzor.ToArgb)
 
-        ' The price is saved as typed. The next load reads it with CInt, so text CInt cannot
-        ' convert makes the whole load fall back to defaults.
-        aktualniDB.WriteLine(cenaStartek.Text)
+        ' The price is saved as the whole number typed, or as the last accepted price when the
+        ' text holds none, so the next load can read it with CInt.
+        Dim cena As Integer
+        aktualniDB.WriteLine(If(Integer.TryParse(cenaStartek.Text, Globalization.NumberStyles.Any, Nothing, cena), cena, verejnaCenaStartek))
 
 
         For Index As Integer = 0 To Listview1.Items.Count - 1

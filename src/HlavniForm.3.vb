@@ -6,9 +6,9 @@ Partial Public Class HlavniForm
 
         Dim newMDIChild1 As New NovyZaznam
         If ((newMDIChild1.ShowDialog()) = DialogResult.OK) Then
-            ' The date is checked against today's UTC date, not the local one. Records for later
-            ' days are rejected before anything is inserted.
-            If newMDIChild1.datum.Value.Date > Date.UtcNow.Date Then
+            ' The date is checked against today's local date. Records for later days are rejected
+            ' before anything is inserted.
+            If newMDIChild1.datum.Value.Date > Date.Today Then
                 MsgBox(newMDIChild1.datum.Value.ToShortDateString + " ještě nebylo. Vidíš do budoucnosti?", MsgBoxStyle.Critical)
                 Exit Sub
             End If
@@ -288,9 +288,9 @@ Partial Public Class HlavniForm
             Dim dneskacigarety As Integer
             ' The label is overwritten on every pass, so only the last record decides what it
             ' shows. Because the list is sorted and future dates are refused, the last record is
-            ' the latest day. The label shows a value only when that day is today in UTC.
+            ' the latest day. The label shows a value only when that day is today.
             For i100 = 0 To Listview1.Items.Count - 1
-                If (Listview1.Items.Item(i100).Text = CType(Date.UtcNow.ToShortDateString, String)) Then
+                If (Listview1.Items.Item(i100).Text = CType(Date.Today.ToShortDateString, String)) Then
 
                     dneskacigarety = ((puvodneVykoureno * (CInt(cenaStartek.Text) / intKusuVkrabicce)) - CInt(Listview1.Items.Item(i100).SubItems(1).Text) * (cenaStartek.Text / intKusuVkrabicce)).ToString
                 Else
@@ -371,7 +371,9 @@ Partial Public Class HlavniForm
 
     End Sub
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' The data is saved before the window layout, so the records are written even on close.
+        ' The data is saved before the window layout, so the records are written even on close. A
+        ' refused second start keeps no mutex and saves neither.
+        If appMutex Is Nothing Then Exit Sub
         uloz()
         ulozOkna()
     End Sub
@@ -382,7 +384,10 @@ Partial Public Class HlavniForm
         appMutex = New System.Threading.Mutex(False, "eSmoking-3681-4211-A865-8873AA0F0539", createdNew)
         If Not createdNew Then
             MessageBox.Show("Aplikace je již spuštěna.", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ' Without the mutex this window neither loads nor saves the running instance's files.
+            appMutex = Nothing
             Application.Exit()
+            Exit Sub
         End If
         nactiOkna()
         ' The data file is looked up in the current working directory, not the program's folder.

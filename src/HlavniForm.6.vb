@@ -228,8 +228,9 @@ Partial Public Class HlavniForm
         End If
         While chyb3Datum = False
             ' VB reads the upper bound of For only once. Rows inserted during a pass push the tail
-            ' past that bound, so the While loop runs more passes until the span check at the end
-            ' succeeds.
+            ' past that bound, so the While loop runs more passes until a pass inserts nothing or
+            ' the span check at the end succeeds.
+            chyb3Datum = True
             For i As Int16 = 0 To Listview1.Items.Count - 2 'Cyklím přes celou tabulku
                 ' A new day is inserted right after row i only when the next row lies more than
                 ' one day later. The inserted row then becomes row i + 1, so the same pass can go
@@ -249,8 +250,9 @@ Partial Public Class HlavniForm
                     vlozDatum.BackColor = Color.Red
                     Listview1.Items.Insert(CInt(i) + 1, vlozDatum)
                     doplneno = doplneno + 1
+                    chyb3Datum = False
                 End If
-                ' The loop stops once the span from the first to the last date equals the row
+                ' The loop also stops once the span from the first to the last date equals the row
                 ' count minus one. For example, 1.3. to 5.3. with 5 rows gives 4 = 5 - 1. This
                 ' assumes the rows are sorted by date ascending and hold one row per day.
                 If DateDiff(DateInterval.Day, CDate(Listview1.Items(0).SubItems(0).Text), CDate(Listview1.Items((CInt(Listview1.Items.Count - 1))).SubItems(0).Text)) = (Listview1.Items.Count - 1) Then
@@ -276,6 +278,7 @@ Partial Public Class HlavniForm
             chyb3Datum = True
         End If
         While chyb3Datum = False
+            chyb3Datum = True
             For i As Int16 = 0 To Listview1.Items.Count - 2 'Cyklím přes celou tabulku
                 ' Same gap-filling rule as the toolbar button above: insert the day after row i
                 ' when the next row is later than that.
@@ -290,9 +293,10 @@ Partial Public Class HlavniForm
                     vlozDatum.BackColor = Color.Red
                     Listview1.Items.Insert(CInt(i) + 1, vlozDatum)
                     doplneno = doplneno + 1
+                    chyb3Datum = False
                 End If
-                ' Stops once first-to-last span in days equals row count minus one, which needs
-                ' dates ascending with one row per day.
+                ' Also stops once first-to-last span in days equals row count minus one, which
+                ' needs dates ascending with one row per day.
                 If DateDiff(DateInterval.Day, CDate(Listview1.Items(0).SubItems(0).Text), CDate(Listview1.Items((CInt(Listview1.Items.Count - 1))).SubItems(0).Text)) = (Listview1.Items.Count - 1) Then
                     chyb3Datum = True
                 End If
@@ -450,10 +454,11 @@ Partial Public Class HlavniForm
     End Sub
 
     Private Sub nactiOkna()
+        Dim reader As StreamReader = Nothing
         Try
             ' The file name is relative, so it resolves against the current working directory.
             If Not IO.File.Exists("okna.ini") Then Exit Sub
-            Dim reader As StreamReader = New StreamReader("okna.ini")
+            reader = New StreamReader("okna.ini")
             Dim verze As String = reader.ReadLine()
             ' Only layouts written as "v3" or "v5" are read. Any other first line makes ulozOkna
             ' overwrite the file with the current layout.
@@ -536,7 +541,8 @@ Partial Public Class HlavniForm
 
         Catch ex As Exception
             ' Any failure while reading, such as a non-numeric line, replaces the file with the
-            ' current layout.
+            ' current layout, once the reader has let go of it.
+            If reader IsNot Nothing Then reader.Close()
             ulozOkna()
         End Try
     End Sub

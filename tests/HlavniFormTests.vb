@@ -190,6 +190,13 @@ Public Class HlavniFormTests
                End Sub)
         Assert.StartsWith("Mezi " & Day(1) & " a " & Day(4) & " ti zeje díra!", Ui.Seen(0))
         Assert.Equal({"Bylo doplněno 2 záznamů.", "Nechybí žádný záznam"}, Ui.Seen.Skip(1).ToArray())
+        Ui.Run(Sub()
+                   Dim main = Ui.StartMain(Database(65, 20, 20, Record(1, 1, 0), Record(1, 2, 0), Record(3, 3, 0), Record(3, 4, 0)))
+                   main.ToolStripButton11.PerformClick()
+                   main.DoplnitAutomatickyToolStripMenuItem.PerformClick()
+                   Ui.CloseMain()
+               End Sub)
+        Assert.Equal({"Bylo doplněno 1 záznamů.", "Nechybí žádný záznam"}, Ui.Seen.Skip(1).ToArray())
     End Sub
 
     <Fact>
@@ -255,8 +262,10 @@ Public Class HlavniFormTests
                    folder = Directory.GetCurrentDirectory()
                    main.EKouřeníToolStripMenuItem.PerformClick()
                    main.ToolStripleft.PerformClick()
+                   main.cenaStartek.Text = "7O"
                    main.Listview1.Columns(4).Width = 150
                    Ui.CloseMain()
+                   File.WriteAllLines("okna.ini", File.ReadAllLines("okna.ini").Reverse().Skip(1).Reverse().Concat({"x"}))
                    Directory.SetCurrentDirectory(folder)
                    main = WindowsApplication1.My.MyProject.Forms.HlavniForm
                    main.Show()
