@@ -20,15 +20,16 @@ Public Class CalcBaze
     ''' </summary>
     Private Sub spocitej()
         ' Base 3 without base 2 has no branch. CheckBox1's handler clears and disables CheckBox2
-        ' whenever base 2 is off, so that state cannot arise.
+        ' whenever base 2 is off, so that state cannot arise. With no volume at all the average
+        ' has nothing to divide by, and the result shown stays as it was.
         If CheckBox1.Checked = False And CheckBox2.Checked = False Then 'jiba 1 báze
             vyslNic.Text = b1nic.Value
             vyslMn.Text = b1mn.Value
-        ElseIf CheckBox1.Checked = True And CheckBox2.Checked = False Then 'pridana 2 báze
+        ElseIf CheckBox1.Checked = True And CheckBox2.Checked = False And b1mn.Value + b2mn.Value > 0 Then 'pridana 2 báze
             vyslNic.Text = Math.Round((b1mn.Value * b1nic.Value + b2mn.Value * b2nic.Value) _
                 / (b1mn.Value + b2mn.Value))
             vyslMn.Text = b1mn.Value + b2mn.Value
-        ElseIf CheckBox1.Checked = True And CheckBox2.Checked = True Then 'pridana 2 i 3 báze
+        ElseIf CheckBox1.Checked = True And CheckBox2.Checked = True And b1mn.Value + b2mn.Value + b3mn.Value > 0 Then 'pridana 2 i 3 báze
             vyslNic.Text = Math.Round((b1mn.Value * b1nic.Value + b2mn.Value * b2nic.Value + b3mn.Value * b3nic.Value) _
                 / (b1mn.Value + b2mn.Value + b3mn.Value))
             vyslMn.Text = b1mn.Value + b2mn.Value + b3mn.Value

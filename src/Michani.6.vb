@@ -164,9 +164,9 @@ Partial Public Class michani
                 ' otherwise leave the response open.
                 ftpDirSeznamToStream.Close() : ftpDirSeznamR.Close()
 
-                ' This is a plain substring test on the whole listing text. If the upload name
-                ' appears anywhere in it, the upload is cancelled before anything is sent.
-                If ftpDirSeznamV.Contains(jmenoMixu) Then
+                ' The upload name is compared with each name of the listing. If it is there, the
+                ' upload is cancelled before anything is sent.
+                If ftpDirSeznamV.Split({ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries).Contains(jmenoMixu) Then
                     MsgBox("Recept s tímto jménem jiz existuje! Zvol jiné jméno receptu.", MsgBoxStyle.Critical) : Exit Sub
                 End If
 
@@ -236,16 +236,15 @@ Partial Public Class michani
             Dim x As Integer
             For x = 0 To seznam.Length - 1
                 seznam(x) = seznam(x).Trim
-                ' Empty entries and the "." and ".." directory entries are skipped, so only recipe
-                ' files reach the list.
-                If seznam(x) <> "." And seznam(x) <> ".." And seznam(x) <> "" Then
-                    ' A server name "Jahoda--Autor.mix" splits on "-" into {"Jahoda", "",
-                    ' "Autor.mix"}. The empty middle piece comes from the double dash, so the
-                    ' author is at index 2, not 1.
-                    Dim R() As String = seznam(x).Split("-")
+                ' Empty entries, the "." and ".." directory entries and names without the "--"
+                ' between recipe and author are skipped, so only recipe files reach the list.
+                If seznam(x) <> "." And seznam(x) <> ".." And seznam(x).Contains("--") Then
+                    ' A server name "Jahoda-Mint--Autor.mix" splits on "--" into {"Jahoda-Mint",
+                    ' "Autor.mix"}; upload refuses "--" inside either name.
+                    Dim R() As String = seznam(x).Split(New String() {"--"}, StringSplitOptions.None)
                     Dim polozka As New ListViewItem
                     polozka.Text = R(0)
-                    polozka.SubItems.Add(R(2).Replace(".mix", ""))
+                    polozka.SubItems.Add(R(1).Replace(".mix", ""))
                     listReceptu.ListView1.Items.Add(polozka)
                 End If
             Next
@@ -277,6 +276,7 @@ Partial Public Class michani
                 ' The whole file is read as text and written out again through StreamWriter before
                 ' the XML reader opens it.
                 ftpstreamV = ftpReader.ReadToEnd
+                ftpReader.Close() : ftpstreamR.Close()
                 zapisovac = New StreamWriter(cestaReceptDoc)
                 zapisovac.Write(ftpstreamV)
                 zapisovac.Close()
@@ -395,7 +395,9 @@ Partial Public Class michani
 
 
         Catch ex As Exception
-
+            ' A recipe that fails halfway through filling the fields must not leave the
+            ' rebalancing switched off.
+            prepinac = False
             MsgBox("Přenos souboru receptu ze serveru se nezdařil." & Environment.NewLine & _
                     "Přenos skončil chybou: " & Environment.NewLine & ex.Message, MsgBoxStyle.Exclamation)
         End Try

@@ -419,10 +419,10 @@ Partial Public Class michani
 
             If (VGprocent > 0) Then
                 VGprocent = 100 - PGprocent - Voda
-                nudVGprocent.Value = VGprocent
+                nudVGprocent.Value = Math.Min(Math.Max(VGprocent, nudVGprocent.Minimum), nudVGprocent.Maximum)
             Else
                 Voda = 100 - PGprocent - VGprocent
-                nudVoda.Value = Voda
+                nudVoda.Value = Math.Min(Math.Max(Voda, nudVoda.Minimum), nudVoda.Maximum)
             End If
         End Try
         spocitej()
@@ -457,10 +457,10 @@ Partial Public Class michani
 
             If (PGprocent > 0) Then
                 PGprocent = 100 - VGprocent - Voda
-                nudPGprocent.Value = PGprocent
+                nudPGprocent.Value = Math.Min(Math.Max(PGprocent, nudPGprocent.Minimum), nudPGprocent.Maximum)
             Else
                 Voda = 100 - PGprocent - VGprocent
-                nudVoda.Value = Voda
+                nudVoda.Value = Math.Min(Math.Max(Voda, nudVoda.Minimum), nudVoda.Maximum)
             End If
         End Try
         spocitej()
@@ -494,10 +494,10 @@ Partial Public Class michani
 
             If (VGprocent > 0) Then
                 VGprocent = 100 - PGprocent - Voda
-                nudVGprocent.Value = VGprocent
+                nudVGprocent.Value = Math.Min(Math.Max(VGprocent, nudVGprocent.Minimum), nudVGprocent.Maximum)
             Else
                 PGprocent = 100 - VGprocent - Voda
-                nudPGprocent.Value = PGprocent
+                nudPGprocent.Value = Math.Min(Math.Max(PGprocent, nudPGprocent.Minimum), nudPGprocent.Maximum)
             End If
         End Try
         spocitej()

@@ -41,8 +41,8 @@ Partial Public Class michani
 
             'proměnné
             Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
-            ' The catch path reads the controls again and applies the same rules as the try block;
-            ' keep both in step.
+            ' The catch path reads the controls again and applies the same rules as the try block,
+            ' holding each result inside its control's range; keep both in step.
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
             Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
@@ -54,11 +54,11 @@ Partial Public Class michani
             'Pokud se VG nerovná nule
             If VG > 0 Then
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = VG
+                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
 
             Else
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = VG
+                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
 
             End If
 
@@ -109,7 +109,8 @@ Partial Public Class michani
         Catch ex As Exception
             'Proměnné
             Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
-            ' Catch path with the same rules as the try block; keep both in step.
+            ' Catch path with the same rules as the try block, each result held inside its
+            ' control's range; keep both in step.
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
             Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
@@ -121,16 +122,16 @@ Partial Public Class michani
             'Pokud se PG nerovná nule
             If PG > 0 Then
                 PG = 100 - VG - ZAROVEN
-                nudPGprocentPozadovano.Value = PG
+                nudPGprocentPozadovano.Value = Math.Min(Math.Max(PG, nudPGprocentPozadovano.Minimum), nudPGprocentPozadovano.Maximum)
 
                 'Pokud se voda nerovná nule
             ElseIf ZAROVEN > 0 Then
                 ZAROVEN = 100 - PG - VG
-                nudVodaPozadovano.Value = ZAROVEN
+                nudVodaPozadovano.Value = Math.Min(Math.Max(ZAROVEN, nudVodaPozadovano.Minimum), nudVodaPozadovano.Maximum)
 
             Else
                 PG = 100 - ZAROVEN - VG
-                nudPGprocentPozadovano.Value = PG
+                nudPGprocentPozadovano.Value = Math.Min(Math.Max(PG, nudPGprocentPozadovano.Minimum), nudPGprocentPozadovano.Maximum)
 
             End If
         End Try
@@ -177,7 +178,8 @@ Partial Public Class michani
         Catch ex As Exception
             'Proměnné
             Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
-            ' Catch path with the same rules as the try block; keep both in step.
+            ' Catch path with the same rules as the try block, each result held inside its
+            ' control's range; keep both in step.
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
             Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
@@ -189,16 +191,16 @@ Partial Public Class michani
             'Pokud se VG nerovná nule
             If VG > 0 Then
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = VG
+                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
 
                 'Pokud se PG nerovná nule
             ElseIf PG > 0 Then
                 PG = 100 - VG - ZAROVEN
-                nudPGprocentPozadovano.Value = PG
+                nudPGprocentPozadovano.Value = Math.Min(Math.Max(PG, nudPGprocentPozadovano.Minimum), nudPGprocentPozadovano.Maximum)
 
             Else
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = VG
+                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
 
             End If
 
@@ -455,67 +457,73 @@ Partial Public Class michani
             ' Raised before any control is filled so the handlers don't rebalance between fields;
             ' cleared at the end, before the single spocitej.
             prepinac = True
+            Try
 
-            Dim settings As New System.Xml.XmlReaderSettings()
-            settings.DtdProcessing = System.Xml.DtdProcessing.Ignore
-            settings.XmlResolver = Nothing
-            ' DTDs are skipped and no external resources are resolved while the recipe file is
-            ' read.
-            Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(OpenFileDialog1.FileName, settings)
-                myTable.ReadXml(reader)
-            End Using
+                Dim settings As New System.Xml.XmlReaderSettings()
+                settings.DtdProcessing = System.Xml.DtdProcessing.Ignore
+                settings.XmlResolver = Nothing
+                ' DTDs are skipped and no external resources are resolved while the recipe file is
+                ' read.
+                Using reader As System.Xml.XmlReader = System.Xml.XmlReader.Create(OpenFileDialog1.FileName, settings)
+                    myTable.ReadXml(reader)
+                End Using
 
-            ' With prepinac set, neither the 100 % balance nor the nicotine cap is applied, so the
-            ' values go in exactly as the file holds them. Only the first row is used, and the
-            ' file must contain one. Cells are strings converted to Decimal on assignment, so a
-            ' non-numeric cell or a value outside a control's range throws.
-            nudPGprocent.Value = myTable.Rows(0).Item("bazePG")
-            nudVGprocent.Value = myTable.Rows(0).Item("bazeVG")
-            nudVoda.Value = myTable.Rows(0).Item("bazeVoda")
-            nudNikotin.Value = myTable.Rows(0).Item("bazeNikotin")
-            nudKapek.Value = myTable.Rows(0).Item("kapek")
-            nudPozadovanyObsahNikotinu.Value = myTable.Rows(0).Item("pozNikotin")
-            nudPozadovaneMnozstvi.Value = myTable.Rows(0).Item("pozMnozstvi")
-            nudPGprocentPozadovano.Value = myTable.Rows(0).Item("pozPG")
-            nudVGprocentPozadovano.Value = myTable.Rows(0).Item("pozVG")
-            nudVodaPozadovano.Value = myTable.Rows(0).Item("pozVoda")
-            nudPocetAromat.Value = myTable.Rows(0).Item("aromat")
+                ' With prepinac set, neither the 100 % balance nor the nicotine cap is applied, so the
+                ' values go in exactly as the file holds them. Only the first row is used, and the
+                ' file must contain one. Cells are strings converted to Decimal on assignment, so a
+                ' non-numeric cell or a value outside a control's range throws.
+                nudPGprocent.Value = myTable.Rows(0).Item("bazePG")
+                nudVGprocent.Value = myTable.Rows(0).Item("bazeVG")
+                nudVoda.Value = myTable.Rows(0).Item("bazeVoda")
+                nudNikotin.Value = myTable.Rows(0).Item("bazeNikotin")
+                nudKapek.Value = myTable.Rows(0).Item("kapek")
+                nudPozadovanyObsahNikotinu.Value = myTable.Rows(0).Item("pozNikotin")
+                nudPozadovaneMnozstvi.Value = myTable.Rows(0).Item("pozMnozstvi")
+                nudPGprocentPozadovano.Value = myTable.Rows(0).Item("pozPG")
+                nudVGprocentPozadovano.Value = myTable.Rows(0).Item("pozVG")
+                nudVodaPozadovano.Value = myTable.Rows(0).Item("pozVoda")
+                nudPocetAromat.Value = myTable.Rows(0).Item("aromat")
 
-            txbAroma1.Text = myTable.Rows(0).Item("a1N")
-            nudAroma1Procent.Value = myTable.Rows(0).Item("a1P")
-            txbAroma2.Text = myTable.Rows(0).Item("a2N")
-            nudAroma2Procent.Value = myTable.Rows(0).Item("a2P")
-            txbAroma3.Text = myTable.Rows(0).Item("a3N")
-            nudAroma3Procent.Value = myTable.Rows(0).Item("a3P")
-            txbAroma4.Text = myTable.Rows(0).Item("a4N")
-            nudAroma4Procent.Value = myTable.Rows(0).Item("a4P")
-            txbAroma5.Text = myTable.Rows(0).Item("a5N")
-            nudAroma5Procent.Value = myTable.Rows(0).Item("a5P")
-            txbkomentar.Text = myTable.Rows(0).Item("koment")
-            txbJmeno.Text = myTable.Rows(0).Item("jmeno")
+                txbAroma1.Text = myTable.Rows(0).Item("a1N")
+                nudAroma1Procent.Value = myTable.Rows(0).Item("a1P")
+                txbAroma2.Text = myTable.Rows(0).Item("a2N")
+                nudAroma2Procent.Value = myTable.Rows(0).Item("a2P")
+                txbAroma3.Text = myTable.Rows(0).Item("a3N")
+                nudAroma3Procent.Value = myTable.Rows(0).Item("a3P")
+                txbAroma4.Text = myTable.Rows(0).Item("a4N")
+                nudAroma4Procent.Value = myTable.Rows(0).Item("a4P")
+                txbAroma5.Text = myTable.Rows(0).Item("a5N")
+                nudAroma5Procent.Value = myTable.Rows(0).Item("a5P")
+                txbkomentar.Text = myTable.Rows(0).Item("koment")
+                txbJmeno.Text = myTable.Rows(0).Item("jmeno")
 
-            ' An empty name restores the plain title; a non-empty one leaves the title as it is
-            ' here.
-            If txbJmeno.Text = "" Then gbVysledek.Text = "Výsledek:"
+                ' An empty name restores the plain title; a non-empty one leaves the title as it is
+                ' here.
+                If txbJmeno.Text = "" Then gbVysledek.Text = "Výsledek:"
 
-            A1PG.Value = myTable.Rows(0).Item("A1PG")
-            A2PG.Value = myTable.Rows(0).Item("A2PG")
-            A3PG.Value = myTable.Rows(0).Item("A3PG")
-            A4PG.Value = myTable.Rows(0).Item("A4PG")
-            A5PG.Value = myTable.Rows(0).Item("A5PG")
+                A1PG.Value = myTable.Rows(0).Item("A1PG")
+                A2PG.Value = myTable.Rows(0).Item("A2PG")
+                A3PG.Value = myTable.Rows(0).Item("A3PG")
+                A4PG.Value = myTable.Rows(0).Item("A4PG")
+                A5PG.Value = myTable.Rows(0).Item("A5PG")
 
-            A1VG.Value = myTable.Rows(0).Item("A1VG")
-            A2VG.Value = myTable.Rows(0).Item("A2VG")
-            A3VG.Value = myTable.Rows(0).Item("A3VG")
-            A4VG.Value = myTable.Rows(0).Item("A4VG")
-            A5VG.Value = myTable.Rows(0).Item("A5VG")
+                A1VG.Value = myTable.Rows(0).Item("A1VG")
+                A2VG.Value = myTable.Rows(0).Item("A2VG")
+                A3VG.Value = myTable.Rows(0).Item("A3VG")
+                A4VG.Value = myTable.Rows(0).Item("A4VG")
+                A5VG.Value = myTable.Rows(0).Item("A5VG")
 
-            ' The result table shows the loaded flavour names, as after a download.
-            lblAroma1.Text = txbAroma1.Text
-            lblAroma2.Text = txbAroma2.Text
-            lblAroma3.Text = txbAroma3.Text
-            lblAroma4.Text = txbAroma4.Text
-            lblAroma5.Text = txbAroma5.Text
+                ' The result table shows the loaded flavour names, as after a download.
+                lblAroma1.Text = txbAroma1.Text
+                lblAroma2.Text = txbAroma2.Text
+                lblAroma3.Text = txbAroma3.Text
+                lblAroma4.Text = txbAroma4.Text
+                lblAroma5.Text = txbAroma5.Text
+            Catch ex As Exception
+                ' A file without a row, with a non-numeric cell or a value out of range stops
+                ' here; the fields filled so far stay, and rebalancing comes back on below.
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            End Try
 
             prepinac = False
 

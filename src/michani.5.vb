@@ -180,6 +180,7 @@ Partial Public Class michani
         ' The comment heading goes at y = 540 and its text at 580, below the last rule at 508.
         e.Graphics.DrawString("Komentář:", druh3b, brush, l, jK + 20)
         e.Graphics.DrawString(txbkomentar.Text, druh1, brush, l, jK + 60)
+        druh1.Dispose() : druh1b.Dispose() : druh3b.Dispose()
     End Sub
 
     Private Sub zobrazNahled()
@@ -332,7 +333,7 @@ Partial Public Class michani
         SaveFileDialog1.Filter = "Bitmap | *.bmp"
         SaveFileDialog1.Title = "Uložit obrázek receptu"
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then 'když uživatel stiskne OK
-            pom.Save(SaveFileDialog1.FileName)
+            pom.Save(SaveFileDialog1.FileName, Imaging.ImageFormat.Bmp)
             MsgBox("Obrázek uložen v souboru: " & SaveFileDialog1.FileName, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Ulozeno")
         End If
 

@@ -54,6 +54,25 @@ Public Class MichaniTests
                End Sub)
     End Sub
 
+    ''' <summary>A typed share that the others cannot make room for is cut to what is left.</summary>
+    <Fact>
+    Public Sub ShareBeyondWhatTheOthersLeaveIsCutToIt()
+        Dim shares As New List(Of String)
+        Ui.Run(Sub()
+                   Dim m = OpenMichani(Ui.StartMain(HlavniFormTests.Database(65, 20, 20)))
+                   For Each trio In {New NumericUpDown() {m.nudPGprocent, m.nudVGprocent, m.nudVoda}, New NumericUpDown() {m.nudPGprocentPozadovano, m.nudVGprocentPozadovano, m.nudVodaPozadovano}}
+                       For typed As Integer = 0 To 2
+                           trio(0).Value = 50
+                           trio(2).Value = 40
+                           If typed = 2 Then trio(0).Value = 60
+                           trio(typed).Value = If(typed = 2, 50, 70)
+                           shares.Add(String.Join("|", trio.Select(Function(n) n.Value)))
+                       Next
+                   Next
+               End Sub)
+        Assert.Equal({"60|0|40", "0|60|40", "50|0|50", "60|0|40", "0|60|40", "50|0|50"}, shares)
+    End Sub
+
     <Fact>
     Public Sub FlavourCarriesOnlyTheWaterItsPgAndVgLeave()
         Ui.Run(Sub()
@@ -88,7 +107,12 @@ Public Class MichaniTests
                    Assert.Equal("Jahoda aroma", loaded.lblAroma1.Text)
                    Assert.Equal(m.lblMnozstviPG.Text, loaded.lblMnozstviPG.Text)
                    Assert.Equal(m.lblstatus.Text, loaded.lblstatus.Text)
-               End Sub, ConfirmFile, Ui.Reply(DialogResult.OK), TypeFileName("default.mix", "Recept.mix"))
+                   File.WriteAllText("Prazdny.mix", "<NewDataSet />")
+                   Dim empty = OpenMichani(main)
+                   empty.nacistRecept.PerformClick()
+                   empty.nudPGprocentPozadovano.Value = 60
+                   Assert.Equal(40D, empty.nudVGprocentPozadovano.Value)
+               End Sub, ConfirmFile, Ui.Reply(DialogResult.OK), TypeFileName("default.mix", "Recept.mix"), TypeFileName("default.mix", "Prazdny.mix"), Ui.Reply(DialogResult.OK))
         Assert.True(File.Exists("Recept.mix"))
     End Sub
 
@@ -136,7 +160,9 @@ Public Class MichaniTests
                Function(dialog)
                    Dim kalk = DirectCast(dialog, CalcBaze)
                    Assert.Equal(20D, kalk.b1nic.Value)
+                   kalk.b1mn.Value = 0
                    kalk.CheckBox1.Checked = True
+                   kalk.b1mn.Value = 10
                    kalk.b2mn.Value = 10
                    Assert.Equal("10|20", kalk.vyslNic.Text & "|" & kalk.vyslMn.Text)
                    kalk.b1nic.Value = 36
