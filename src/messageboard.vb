@@ -55,9 +55,9 @@ Public Class messageboard
         End Try
     End Sub
     Private Sub nacti()
-
+        Dim file As StreamWriter = Nothing
         Try
-            Dim file As New StreamWriter(temp)
+            file = New StreamWriter(temp)
             Dim tclient As New WebClient
             Dim tdata As Stream = tclient.OpenRead("http://www.msgb.example/msgboard.txt")
             Dim treader As New StreamReader(tdata)
@@ -81,8 +81,9 @@ Public Class messageboard
             txb3.Clear()
             While (reader.EndOfStream = False)
                 pom1 = reader.ReadLine()
-                pom2 = reader.ReadLine()
-                While (pom2.Contains("***E*N*D***") = False)
+                ' A last message without its end marker ends with the board.
+                pom2 = reader.ReadLine() & ""
+                While (pom2.Contains("***E*N*D***") = False And reader.EndOfStream = False)
                     pom2 = pom2 + Environment.NewLine + reader.ReadLine()
 
                 End While
@@ -97,6 +98,7 @@ Public Class messageboard
 
 
         Catch ex As Exception
+            If file IsNot Nothing Then file.Close()
             MsgBox("Není možné se spojit se serverem:-(" + Environment.NewLine + ex.Message.ToString, MsgBoxStyle.Critical)
             Me.Close()
         End Try

@@ -7,8 +7,9 @@ Public Class SitTests
 
     <Fact>
     Public Sub RecipeIsUploadedOnceAndDownloadedIntoANewMixingWindow()
-        Dim uploaded = Path.Combine(Served, "recipes", "Jahoda_Mint--Petr_Novak.mix")
+        Dim uploaded = Path.Combine(Served, "recipes", "Jahoda-Mint--Petr_Novak.mix")
         File.Delete(uploaded)
+        File.WriteAllText(Path.Combine(Served, "recipes", "cti.txt"), "")
         Dim nameAsked As String = Nothing
         Ui.Run(Sub()
                    Dim main = Ui.StartMain(HlavniFormTests.Database(65, 20, 20))
@@ -24,15 +25,15 @@ Public Class SitTests
                End Sub,
                Ui.Fill(Of Dialog1)(Sub(d)
                                        nameAsked = d.TextBox1.Text
-                                       d.TextBox1.Text = "Jahoda Mint"
+                                       d.TextBox1.Text = "Jahoda-Mint"
                                        d.TextBox2.Text = "Petr Novak"
                                    End Sub), Ui.Reply(DialogResult.OK),
                Ui.Fill(Of Dialog1)(Sub(d)
-                                       d.TextBox1.Text = "Jahoda Mint"
+                                       d.TextBox1.Text = "Jahoda-Mint"
                                        d.TextBox2.Text = "Petr Novak"
                                    End Sub), Ui.Reply(DialogResult.OK),
                Ui.Within(Of StazeniReceptu)(Sub(d)
-                                               Dim item = d.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "Jahoda_Mint")
+                                               Dim item = d.ListView1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "Jahoda-Mint")
                                                Assert.Equal("Petr_Novak", item.SubItems(1).Text)
                                                item.Selected = True
                                                d.OK_Button.PerformClick()
@@ -46,9 +47,12 @@ Public Class SitTests
     <Fact>
     Public Sub BoardAddsAPostAndRefusesAnEmptyName()
         Dim board As String = Nothing
+        ' The board ends with a lone line that no message text follows.
+        File.AppendAllText(Path.Combine(Served, "msgboard", "msgboard.txt"), "Anna (1.12.2026 13:00:00)" & vbLf)
         Ui.Run(Sub() Ui.StartMain(HlavniFormTests.Database(65, 20, 20)).NávrhyAPřipomínkyToolStripMenuItem.PerformClick(),
                Ui.Within(Of messageboard)(Sub(b)
                                              Assert.Contains("Vítejte na nástěnce návrhů a připomínek.", b.txb3.Text)
+                                             Assert.Contains("Anna (1.12.2026 13:00:00):", b.txb3.Text)
                                              b.TextBox2.Text = "Přidejte graf za měsíc."
                                              b.Button1.PerformClick()
                                              b.TextBox1.Text = "Tester"
