@@ -576,8 +576,8 @@ Partial Public Class HlavniForm
             cenaStartek.Text = verejnaCenaStartek
             Exit Sub
         End If
-        ' This allows up to 201 Kč. The check in cenaStartek_TextChanged allows only up to 99, and
-        ' it runs only while the list is empty.
+        ' This allows up to 201 Kč, as the check in cenaStartek_TextChanged does while the list is
+        ' empty.
         If (CInt(cenaStartek.Text) > 201) Then
             MsgBox(cenaStartek.Text & " Kč je trochu moc, ne?", MsgBoxStyle.Critical)
             cenaStartek.Text = verejnaCenaStartek
@@ -631,7 +631,7 @@ Partial Public Class HlavniForm
                 cenaStartek.Text = verejnaCenaStartek
                 Exit Sub
             End If
-            If (CInt(cenaStartek.Text) > 99) Then
+            If (CInt(cenaStartek.Text) > 201) Then
                 MsgBox(cenaStartek.Text & " Kč je trochu moc, ne?", MsgBoxStyle.Critical)
                 cenaStartek.Text = verejnaCenaStartek
                 Exit Sub

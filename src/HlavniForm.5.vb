@@ -508,5 +508,6 @@ Partial Public Class HlavniForm
 
         Dim grafMalyForm As New GrafMaly
         grafMalyForm.ShowDialog()
+        grafMalyForm.Dispose()
     End Sub
 End Class

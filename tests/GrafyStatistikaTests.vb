@@ -19,7 +19,6 @@ Public Class GrafyStatistikaTests
                        Assert.Equal(Values(main.Chart1, s), plotted(s))
                    Next
                End Sub,
-               Ui.Reply(DialogResult.OK),
                Function(form)
                    For s As Integer = 0 To 3
                        plotted.Add(Values(DirectCast(form, GrafFullScreen).Chart1, s))
@@ -37,7 +36,6 @@ Public Class GrafyStatistikaTests
                    main.spocitej()
                    main.progresLabel.PerformClick()
                End Sub,
-               Ui.Reply(DialogResult.OK),
                Function(form)
                    plotted.Add(Values(DirectCast(form, GrafMaly).Chart1, 0))
                    plotted.Add(Values(DirectCast(form, GrafMaly).Chart1, 1))
@@ -66,7 +64,7 @@ Public Class GrafyStatistikaTests
                    statistika.Listview2.Columns(7).Width = 77
                    statistika.Close()
                    Assert.Equal(77, main.statSloupec8)
-               End Sub, Ui.Reply(DialogResult.OK), Ui.Fill(Of Form)(Sub(saveDialog) Return), Ui.Reply(DialogResult.OK), Ui.Reply(DialogResult.OK))
+               End Sub, Ui.Fill(Of Form)(Sub(saveDialog) Return), Ui.Reply(DialogResult.OK), Ui.Reply(DialogResult.OK))
         Dim today = Date.Today
         Dim saved = Path.Combine(folder, "Statistika_" & today.Year & "-" & today.Month & "-" & today.Day & ".txt")
         Assert.Contains("se ti zaplatí za 4 dní", File.ReadAllText(saved))

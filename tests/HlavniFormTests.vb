@@ -61,8 +61,7 @@ Public Class HlavniFormTests
                    Assert.Equal("100", main.cenaStartek.Text)
                    Ui.CloseMain()
                End Sub)
-        ' A price above 99 is questioned while the list is still empty, before the records are read.
-        Assert.Equal({"100 Kč je trochu moc, ne?", "Mezi " & Day(2) & " a " & Day(5) & " ti zeje díra! Doplň chybějící data" & Environment.NewLine & Environment.NewLine & "Další kontrola za 2 minuty."}, Ui.Seen)
+        Assert.Equal({"Mezi " & Day(2) & " a " & Day(5) & " ti zeje díra! Doplň chybějící data" & Environment.NewLine & Environment.NewLine & "Další kontrola za 2 minuty."}, Ui.Seen)
     End Sub
 
     <Fact>
