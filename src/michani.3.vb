@@ -419,10 +419,10 @@ Partial Public Class michani
 
             If (VGprocent > 0) Then
                 VGprocent = 100 - PGprocent - Voda
-                nudVGprocent.Value = Math.Min(Math.Max(VGprocent, nudVGprocent.Minimum), nudVGprocent.Maximum)
+                nudVGprocent.Value = vRozsahu(nudVGprocent, VGprocent)
             Else
                 Voda = 100 - PGprocent - VGprocent
-                nudVoda.Value = Math.Min(Math.Max(Voda, nudVoda.Minimum), nudVoda.Maximum)
+                nudVoda.Value = vRozsahu(nudVoda, Voda)
             End If
         End Try
         spocitej()
@@ -457,10 +457,10 @@ Partial Public Class michani
 
             If (PGprocent > 0) Then
                 PGprocent = 100 - VGprocent - Voda
-                nudPGprocent.Value = Math.Min(Math.Max(PGprocent, nudPGprocent.Minimum), nudPGprocent.Maximum)
+                nudPGprocent.Value = vRozsahu(nudPGprocent, PGprocent)
             Else
                 Voda = 100 - PGprocent - VGprocent
-                nudVoda.Value = Math.Min(Math.Max(Voda, nudVoda.Minimum), nudVoda.Maximum)
+                nudVoda.Value = vRozsahu(nudVoda, Voda)
             End If
         End Try
         spocitej()
@@ -494,14 +494,22 @@ Partial Public Class michani
 
             If (VGprocent > 0) Then
                 VGprocent = 100 - PGprocent - Voda
-                nudVGprocent.Value = Math.Min(Math.Max(VGprocent, nudVGprocent.Minimum), nudVGprocent.Maximum)
+                nudVGprocent.Value = vRozsahu(nudVGprocent, VGprocent)
             Else
                 PGprocent = 100 - VGprocent - Voda
-                nudPGprocent.Value = Math.Min(Math.Max(PGprocent, nudPGprocent.Minimum), nudPGprocent.Maximum)
+                nudPGprocent.Value = vRozsahu(nudPGprocent, PGprocent)
             End If
         End Try
         spocitej()
     End Sub
+
+    ''' <summary>
+    ''' The value held inside the control's Minimum..Maximum, for the catch paths of the
+    ''' rebalancing handlers.
+    ''' </summary>
+    Private Function vRozsahu(ByVal pole As NumericUpDown, ByVal hodnota As Integer) As Decimal
+        Return Math.Min(Math.Max(hodnota, pole.Minimum), pole.Maximum)
+    End Function
 
     ''' <summary>
     ''' Recomputes every output from the current control values on each call and flags any component

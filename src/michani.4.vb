@@ -54,11 +54,11 @@ Partial Public Class michani
             'Pokud se VG nerovná nule
             If VG > 0 Then
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
+                nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
             Else
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
+                nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
             End If
 
@@ -122,16 +122,16 @@ Partial Public Class michani
             'Pokud se PG nerovná nule
             If PG > 0 Then
                 PG = 100 - VG - ZAROVEN
-                nudPGprocentPozadovano.Value = Math.Min(Math.Max(PG, nudPGprocentPozadovano.Minimum), nudPGprocentPozadovano.Maximum)
+                nudPGprocentPozadovano.Value = vRozsahu(nudPGprocentPozadovano, PG)
 
                 'Pokud se voda nerovná nule
             ElseIf ZAROVEN > 0 Then
                 ZAROVEN = 100 - PG - VG
-                nudVodaPozadovano.Value = Math.Min(Math.Max(ZAROVEN, nudVodaPozadovano.Minimum), nudVodaPozadovano.Maximum)
+                nudVodaPozadovano.Value = vRozsahu(nudVodaPozadovano, ZAROVEN)
 
             Else
                 PG = 100 - ZAROVEN - VG
-                nudPGprocentPozadovano.Value = Math.Min(Math.Max(PG, nudPGprocentPozadovano.Minimum), nudPGprocentPozadovano.Maximum)
+                nudPGprocentPozadovano.Value = vRozsahu(nudPGprocentPozadovano, PG)
 
             End If
         End Try
@@ -191,16 +191,16 @@ Partial Public Class michani
             'Pokud se VG nerovná nule
             If VG > 0 Then
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
+                nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
                 'Pokud se PG nerovná nule
             ElseIf PG > 0 Then
                 PG = 100 - VG - ZAROVEN
-                nudPGprocentPozadovano.Value = Math.Min(Math.Max(PG, nudPGprocentPozadovano.Minimum), nudPGprocentPozadovano.Maximum)
+                nudPGprocentPozadovano.Value = vRozsahu(nudPGprocentPozadovano, PG)
 
             Else
                 VG = 100 - PG - ZAROVEN
-                nudVGprocentPozadovano.Value = Math.Min(Math.Max(VG, nudVGprocentPozadovano.Minimum), nudVGprocentPozadovano.Maximum)
+                nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
             End If
 
