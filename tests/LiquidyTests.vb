@@ -66,6 +66,15 @@ Public Class LiquidyTests
         Assert.DoesNotContain("Mentol", saved)
     End Sub
 
+    Private Shared Function AddToStock(ByVal maker As String, ByVal name As String, ByVal strength As Integer, ByVal amount As Integer) As Func(Of Form, DialogResult)
+        Return Ui.Fill(Of dialogStatLiq)(Sub(d)
+                                             d.txbVyrobce.Text = maker
+                                             d.txbJmeno.Text = name
+                                             d.numObsah.Value = strength
+                                             d.numMnozstvi.Value = amount
+                                         End Sub)
+    End Function
+
     Private Shared Function Rows(ByVal s As StatLiq) As String()
         Return s.Listview1.Items.Cast(Of ListViewItem)().Select(Function(item) String.Join("|", item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text))).ToArray()
     End Function
@@ -119,12 +128,7 @@ Public Class LiquidyTests
                        Assert.Empty(Rows(s))
                        s.Close()
                    End Sub),
-               Ui.Fill(Of dialogStatLiq)(Sub(d)
-                                             d.txbVyrobce.Text = "Dekang"
-                                             d.txbJmeno.Text = "Tabak"
-                                             d.numObsah.Value = 18
-                                             d.numMnozstvi.Value = 30
-                                         End Sub),
+               AddToStock("Dekang", "Tabak", 18, 30),
                Ui.Fill(Of dialogStatLiq)(Sub(d)
                                              Assert.False(d.numMnozstvi.Visible)
                                              d.txbVyrobce.Text = "Dekang"
@@ -141,12 +145,7 @@ Public Class LiquidyTests
                                          s.ToolStripButton1.PerformClick()
                                          s.Close()
                                      End Sub),
-               Ui.Fill(Of dialogStatLiq)(Sub(d)
-                                             d.txbVyrobce.Text = "Dekang"
-                                             d.txbJmeno.Text = "Jahoda"
-                                             d.numObsah.Value = 6
-                                             d.numMnozstvi.Value = 10
-                                         End Sub))
+               AddToStock("Dekang", "Jahoda", 6, 10))
         Assert.Equal({"Fire", "Dekang - Jahoda (6 mg/ml)", "10", "10", "0", "100"}, File.ReadAllLines("StatLiq.dat"))
     End Sub
 End Class
