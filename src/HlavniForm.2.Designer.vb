@@ -7,7 +7,7 @@ Partial Class HlavniForm
     Friend WithEvents dneskaDoKasicky As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents nevykoureno As System.Windows.Forms.TextBox
-    Friend WithEvents x As System.Windows.Forms.TextBox
+    Friend WithEvents celkemVykoureno As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip

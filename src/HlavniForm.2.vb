@@ -12,10 +12,8 @@ Partial Public Class HlavniForm
     ''' apart.
     ''' </summary>
     Sub kontrolaDer()
-        Dim chybejici As System.Text.StringBuilder
-        chybejici = New Text.StringBuilder()
-        Dim existuje As Boolean
-        existuje = False
+        Dim chybejici As New Text.StringBuilder()
+        Dim existuje As Boolean = False
         ' The loop stops at the second-to-last row so that i + 1 stays valid. With fewer than two
         ' rows nothing is checked.
         For i As Integer = 0 To Listview1.Items.Count - 2
@@ -34,7 +32,6 @@ Partial Public Class HlavniForm
         If existuje = True Then
             MsgBox(chybejici.ToString & "Další kontrola za 2 minuty.", MsgBoxStyle.Critical)
         End If
-        existuje = False
     End Sub
 
 
@@ -98,19 +95,19 @@ Partial Public Class HlavniForm
         Chart1.Series.Item(1).Points.Clear()
 
         Chart1.ChartAreas.Item(0).AxisX.LabelStyle.Angle = -90
-        Dim rozbaleno, ekouritoKusu, rozbalenoKusu As Integer
+        Dim prokoureno, ekoureno, rozbaleno As Integer
         Dim sucet = 0.0
         For i As Integer = 0 To Listview1.Items.Count - 1
 
-            ekouritoKusu = CInt(Listview1.Items(i).SubItems(2).Text)
-            rozbaleno = CInt(CInt(Listview1.Items(i).SubItems(1).Text) * (CInt(cenaStartek.Text) / intKusuVkrabicce))
-            rozbalenoKusu = CInt(Listview1.Items(i).SubItems(3).Text) * CInt(cenaStartek.Text)
+            ekoureno = CInt(Listview1.Items(i).SubItems(2).Text)
+            prokoureno = CInt(CInt(Listview1.Items(i).SubItems(1).Text) * (CInt(cenaStartek.Text) / intKusuVkrabicce))
+            rozbaleno = CInt(Listview1.Items(i).SubItems(3).Text) * CInt(cenaStartek.Text)
 
             ' The daily baseline is price / box size * former count. For example, 65 / 20 * 20 =
             ' 65, so a row with 0 in column 3 and 30 in column 2 adds 30 - 65 = -35.
-            sucet = sucet + (CDbl(rozbalenoKusu) + ekouritoKusu) - (CDbl(cenaStartek.Text) / CDbl(pocetCigaretVkrabce.Text) * CDbl(txbPuvodneVykoureno.Text))
-            Chart1.Series.Item(0).Points.AddY(ekouritoKusu)
-            Chart1.Series.Item(2).Points.AddY(rozbaleno)
+            sucet = sucet + (CDbl(rozbaleno) + ekoureno) - (CDbl(cenaStartek.Text) / CDbl(pocetCigaretVkrabce.Text) * CDbl(txbPuvodneVykoureno.Text))
+            Chart1.Series.Item(0).Points.AddY(ekoureno)
+            Chart1.Series.Item(2).Points.AddY(prokoureno)
             ' Only the plotted value is clamped at zero, and sucet keeps its negative total for
             ' later rows. Each row adds exactly one point to every series, so Points.Item(i) lines
             ' up with row i.
@@ -122,7 +119,7 @@ Partial Public Class HlavniForm
                 Chart1.Series.Item(3).Points.AddY(0)
             End If
 
-            Chart1.Series.Item(1).Points.AddY(rozbalenoKusu)
+            Chart1.Series.Item(1).Points.AddY(rozbaleno)
 
             Chart1.Series.Item(1).Points.Item(i).AxisLabel = CDate(Listview1.Items(i).Text).ToShortDateString
         Next i
@@ -169,22 +166,22 @@ Partial Public Class HlavniForm
             ' Each row is five lines: the date, then columns 1 to 4.
             While aktualniDB.EndOfStream = False
                 datum = aktualniDB.ReadLine
-                startkupopis = aktualniDB.ReadLine
                 startku1krabicka = aktualniDB.ReadLine
                 ekoureno = aktualniDB.ReadLine
                 rozbaleno = aktualniDB.ReadLine
+                startkupopis = aktualniDB.ReadLine
                 item = New ListViewItem
                 ' Dates are kept as short-date text in the current culture, and kontrolaDer and
                 ' the chart labels parse them back the same way.
                 item.Text = CDate(datum).ToShortDateString
-                item.SubItems.Add(startkupopis)
                 item.SubItems.Add(startku1krabicka)
                 item.SubItems.Add(ekoureno)
                 item.SubItems.Add(rozbaleno)
+                item.SubItems.Add(startkupopis)
 
                 ' Rows marked in column 4 as automatically filled, with zero in columns 1 to 3,
                 ' are shown in red.
-                If rozbaleno = "Automaticky doplněno" And CDbl(startkupopis) = 0 And CDbl(startku1krabicka) = 0 And CDbl(ekoureno) = 0 Then
+                If startkupopis = "Automaticky doplněno" And CDbl(startku1krabicka) = 0 And CDbl(ekoureno) = 0 And CDbl(rozbaleno) = 0 Then
                     item.BackColor = Color.Red
                     item.ForeColor = Color.White
                 End If
@@ -268,8 +265,7 @@ Partial Public Class HlavniForm
 
         For Index As Integer = 0 To Listview1.Items.Count - 1
             ' Fields are written from columns 1 to 4, and nactiListview reads them back into
-            ' columns 1 to 4 by position. The variable names differ between the two methods, but
-            ' the positions do not.
+            ' columns 1 to 4 by position.
             datum = Listview1.Items(Index).Text
             startku1krabicka = Listview1.Items(Index).SubItems(1).Text 'druhy sloupec listview
             ekoureno = Listview1.Items(Index).SubItems(2).Text 'treti sloupec listview

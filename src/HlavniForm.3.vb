@@ -4,12 +4,12 @@ Partial Public Class HlavniForm
 
     Sub novyzaznam()
 
-        Dim newMDIChild1 As New NovyZaznam
-        If ((newMDIChild1.ShowDialog()) = DialogResult.OK) Then
+        Dim zaznam As New NovyZaznam
+        If ((zaznam.ShowDialog()) = DialogResult.OK) Then
             ' The date is checked against today's local date. Records for later days are rejected
             ' before anything is inserted.
-            If newMDIChild1.datum.Value.Date > Date.Today Then
-                MsgBox(newMDIChild1.datum.Value.ToShortDateString + " ještě nebylo. Vidíš do budoucnosti?", MsgBoxStyle.Critical)
+            If zaznam.datum.Value.Date > Date.Today Then
+                MsgBox(zaznam.datum.Value.ToShortDateString + " ještě nebylo. Vidíš do budoucnosti?", MsgBoxStyle.Critical)
                 Exit Sub
             End If
             ' Records stay sorted by date, oldest at index 0. The branches below handle the common
@@ -17,16 +17,16 @@ Partial Public Class HlavniForm
             If Listview1.Items.Count = 1 Then
                 ' With one record, a strictly earlier date goes in front of it. An equal date
                 ' fails this test and is left for the duplicate check below.
-                If (newMDIChild1.datum.Value.Date < CType(Listview1.Items.Item(0).Text, Date)) Then
+                If (zaznam.datum.Value.Date < CType(Listview1.Items.Item(0).Text, Date)) Then
 
 
-                    If (newMDIChild1.datum.Value.Date <> CType(Listview1.Items.Item(0).Text, Date)) Then
+                    If (zaznam.datum.Value.Date <> CType(Listview1.Items.Item(0).Text, Date)) Then
 
-                        Dim datumH As String = newMDIChild1.datum.Value.ToShortDateString
-                        Dim startekH As String = newMDIChild1.startek.Value.ToString
-                        Dim utracenoH As String = newMDIChild1.utraceno.Value.ToString
-                        Dim koupenoH As String = newMDIChild1.KoupenoKrabicek.Value.ToString
-                        Dim popisekH As String = newMDIChild1.TextBox1.Text
+                        Dim datumH As String = zaznam.datum.Value.ToShortDateString
+                        Dim startekH As String = zaznam.startek.Value.ToString
+                        Dim utracenoH As String = zaznam.utraceno.Value.ToString
+                        Dim koupenoH As String = zaznam.KoupenoKrabicek.Value.ToString
+                        Dim popisekH As String = zaznam.TextBox1.Text
                         ' Column order is date, cigarettes, money spent on e-smoking, packs
                         ' bought, note. spocitej and uprav read the subitems by these indexes.
                         Dim ListViewItem1 As New ListViewItem
@@ -47,13 +47,13 @@ Partial Public Class HlavniForm
 
             If Listview1.Items.Count = 2 Then
                 ' With two records, a date strictly between them goes into the middle.
-                If (newMDIChild1.datum.Value.Date < CType(Listview1.Items.Item(1).Text, Date)) And (newMDIChild1.datum.Value.Date > CType(Listview1.Items.Item(0).Text, Date)) Then
+                If (zaznam.datum.Value.Date < CType(Listview1.Items.Item(1).Text, Date)) And (zaznam.datum.Value.Date > CType(Listview1.Items.Item(0).Text, Date)) Then
 
-                    Dim datumH As String = newMDIChild1.datum.Value.ToShortDateString
-                    Dim startekH As String = newMDIChild1.startek.Value.ToString
-                    Dim utracenoH As String = newMDIChild1.utraceno.Value.ToString
-                    Dim koupenoH As String = newMDIChild1.KoupenoKrabicek.Value.ToString
-                    Dim popisekH As String = newMDIChild1.TextBox1.Text
+                    Dim datumH As String = zaznam.datum.Value.ToShortDateString
+                    Dim startekH As String = zaznam.startek.Value.ToString
+                    Dim utracenoH As String = zaznam.utraceno.Value.ToString
+                    Dim koupenoH As String = zaznam.KoupenoKrabicek.Value.ToString
+                    Dim popisekH As String = zaznam.TextBox1.Text
                     Dim ListViewItem1 As New ListViewItem
                     ListViewItem1.Text = datumH
                     ListViewItem1.SubItems.Add(startekH)
@@ -67,13 +67,13 @@ Partial Public Class HlavniForm
                 End If
 
                 ' A date strictly after the second record is appended at the end.
-                If (newMDIChild1.datum.Value.Date > CType(Listview1.Items.Item(1).Text, Date)) Then
+                If (zaznam.datum.Value.Date > CType(Listview1.Items.Item(1).Text, Date)) Then
 
-                    Dim datumH As String = newMDIChild1.datum.Value.ToShortDateString
-                    Dim startekH As String = newMDIChild1.startek.Value.ToString
-                    Dim utracenoH As String = newMDIChild1.utraceno.Value.ToString
-                    Dim koupenoH As String = newMDIChild1.KoupenoKrabicek.Value.ToString
-                    Dim popisekH As String = newMDIChild1.TextBox1.Text
+                    Dim datumH As String = zaznam.datum.Value.ToShortDateString
+                    Dim startekH As String = zaznam.startek.Value.ToString
+                    Dim utracenoH As String = zaznam.utraceno.Value.ToString
+                    Dim koupenoH As String = zaznam.KoupenoKrabicek.Value.ToString
+                    Dim popisekH As String = zaznam.TextBox1.Text
                     Dim ListViewItem1 As New ListViewItem
                     ListViewItem1.Text = datumH
                     ListViewItem1.SubItems.Add(startekH)
@@ -91,13 +91,13 @@ Partial Public Class HlavniForm
             If Listview1.Items.Count > 2 Then
                 ' A date strictly between the last two records is inserted just before the last
                 ' one. For example, with five records it is inserted at index 4.
-                If (newMDIChild1.datum.Value.Date < CType(Listview1.Items.Item(Listview1.Items.Count - 1).Text, Date)) And (newMDIChild1.datum.Value.Date > CType(Listview1.Items.Item(Listview1.Items.Count - 2).Text, Date)) Then
+                If (zaznam.datum.Value.Date < CType(Listview1.Items.Item(Listview1.Items.Count - 1).Text, Date)) And (zaznam.datum.Value.Date > CType(Listview1.Items.Item(Listview1.Items.Count - 2).Text, Date)) Then
 
-                    Dim datumH As String = newMDIChild1.datum.Value.ToShortDateString
-                    Dim startekH As String = newMDIChild1.startek.Value.ToString
-                    Dim utracenoH As String = newMDIChild1.utraceno.Value.ToString
-                    Dim koupenoH As String = newMDIChild1.KoupenoKrabicek.Value.ToString
-                    Dim popisekH As String = newMDIChild1.TextBox1.Text
+                    Dim datumH As String = zaznam.datum.Value.ToShortDateString
+                    Dim startekH As String = zaznam.startek.Value.ToString
+                    Dim utracenoH As String = zaznam.utraceno.Value.ToString
+                    Dim koupenoH As String = zaznam.KoupenoKrabicek.Value.ToString
+                    Dim popisekH As String = zaznam.TextBox1.Text
                     Dim ListViewItem1 As New ListViewItem
                     ListViewItem1.Text = datumH
                     ListViewItem1.SubItems.Add(startekH)
@@ -116,44 +116,44 @@ Partial Public Class HlavniForm
             ' always reaches this check. Both sides are reduced to short date strings first, so
             ' any time part does not matter.
             Dim i As Integer
-            Dim posunDat As Date
+            Dim novyDatum As Date
             For i = 0 To Listview1.Items.Count - 1
-                posunDat = newMDIChild1.datum.Value.ToShortDateString
+                novyDatum = zaznam.datum.Value.ToShortDateString
                 Dim item As Date = CType(Listview1.Items.Item(i).Text, Date).ToShortDateString
 
-                If (posunDat = item) Then
-                    MsgBox("Záznam s datem " & posunDat.ToShortDateString & " již existuje!", MsgBoxStyle.Critical)
+                If (novyDatum = item) Then
+                    MsgBox("Záznam s datem " & novyDatum.ToShortDateString & " již existuje!", MsgBoxStyle.Critical)
                     Exit Sub
 
                 End If
             Next
 
-            Dim nk As Integer
-            Dim date3 As Date
-            Dim date1 As Date
-            Dim date2 As Date
+            Dim pozice As Integer
+            Dim vkladanyDatum As Date
+            Dim datumZaznamu As Date
+            Dim datumDalsiho As Date
             ' Inserts the new record before the first record dated later than it. This keeps the
             ' list sorted when the date falls anywhere inside the existing range.
-            For nk = 0 To Listview1.Items.Count - 2
+            For pozice = 0 To Listview1.Items.Count - 2
 
-                date3 = CType(newMDIChild1.datum.Value.Date, Date)
-                date1 = CType(Listview1.Items.Item(nk).Text, Date)
-                date2 = CType(Listview1.Items.Item(nk + 1).Text, Date)
+                vkladanyDatum = zaznam.datum.Value.Date
+                datumZaznamu = CType(Listview1.Items.Item(pozice).Text, Date)
+                datumDalsiho = CType(Listview1.Items.Item(pozice + 1).Text, Date)
 
-                If date3 < date1 AndAlso date3 <> date2 Then
+                If vkladanyDatum < datumZaznamu AndAlso vkladanyDatum <> datumDalsiho Then
 
-                    Dim datumH As String = newMDIChild1.datum.Value.ToShortDateString
-                    Dim startekH As String = newMDIChild1.startek.Value.ToString
-                    Dim utracenoH As String = newMDIChild1.utraceno.Value.ToString
-                    Dim koupenoH As String = newMDIChild1.KoupenoKrabicek.Value.ToString
-                    Dim popisekH As String = newMDIChild1.TextBox1.Text
+                    Dim datumH As String = zaznam.datum.Value.ToShortDateString
+                    Dim startekH As String = zaznam.startek.Value.ToString
+                    Dim utracenoH As String = zaznam.utraceno.Value.ToString
+                    Dim koupenoH As String = zaznam.KoupenoKrabicek.Value.ToString
+                    Dim popisekH As String = zaznam.TextBox1.Text
                     Dim ListViewItem1 As New ListViewItem
                     ListViewItem1.Text = datumH
                     ListViewItem1.SubItems.Add(startekH)
                     ListViewItem1.SubItems.Add(utracenoH)
                     ListViewItem1.SubItems.Add(koupenoH)
                     ListViewItem1.SubItems.Add(popisekH)
-                    Listview1.Items.Insert(nk, ListViewItem1)
+                    Listview1.Items.Insert(pozice, ListViewItem1)
                     Listview1.Update()
                     vykresliGraf()
                     Exit Sub
@@ -162,11 +162,11 @@ Partial Public Class HlavniForm
             Next
             ' Reached when the list is empty, or when the new date is later than every existing
             ' record. The record is then appended.
-            Dim datum As String = newMDIChild1.datum.Value.ToShortDateString
-            Dim startek As String = newMDIChild1.startek.Value.ToString
-            Dim utraceno As String = newMDIChild1.utraceno.Value.ToString
-            Dim koupeno As String = newMDIChild1.KoupenoKrabicek.Value.ToString
-            Dim popisek As String = newMDIChild1.TextBox1.Text
+            Dim datum As String = zaznam.datum.Value.ToShortDateString
+            Dim startek As String = zaznam.startek.Value.ToString
+            Dim utraceno As String = zaznam.utraceno.Value.ToString
+            Dim koupeno As String = zaznam.KoupenoKrabicek.Value.ToString
+            Dim popisek As String = zaznam.TextBox1.Text
             Dim ListViewItem As New ListViewItem
             ListViewItem.Text = datum
             ListViewItem.SubItems.Add(startek)
@@ -208,7 +208,7 @@ Partial Public Class HlavniForm
             pocetDniOdDo = Math.Abs(pocetDatumu.TotalDays) + 1
 
 
-            Dim pocetCasu As Double
+            Dim utracenoZaEkoureni As Double
             Dim pocetKuri As Double
             Dim pocetUtracenoPeniz As Double
             Dim i As Integer
@@ -216,14 +216,14 @@ Partial Public Class HlavniForm
                 ' Subitem 1 holds cigarettes, subitem 2 holds money spent on e-smoking, and
                 ' subitem 3 holds packs. The packs are priced at the current value in cenaStartek.
                 pocetKuri += CType(Listview1.Items.Item(i).SubItems(1).Text, Double)
-                pocetCasu += CType(Listview1.Items.Item(i).SubItems(2).Text, Double)
+                utracenoZaEkoureni += CType(Listview1.Items.Item(i).SubItems(2).Text, Double)
                 pocetUtracenoPeniz += CType(Listview1.Items.Item(i).SubItems(3).Text, Double) * CType(cenaStartek.Text, Double)
             Next
 
             'prumer denne
             'padam vykuři na den prum
             'denne O (pocetVyk*cena/kusU_krab) / poc zap
-            Dim prumerdeneOc As Integer = (CInt(pocetCasu + ((pocetKuri * CType(cenaStartek.Text, Double)) / intKusuVkrabicce)) / Listview1.Items.Count)
+            Dim prumerdeneOc As Integer = (CInt(utracenoZaEkoureni + ((pocetKuri * CType(cenaStartek.Text, Double)) / intKusuVkrabicce)) / Listview1.Items.Count)
 
             ' This uses verejnaCenaStartek, while the average above uses the price text box.
             ' Example: 20 cigarettes at 100 Kč per pack of 20 gives 20 × 5 = 100 Kč per day.
@@ -267,10 +267,10 @@ Partial Public Class HlavniForm
             ' The old habit is charged for every day in the span, and what was actually smoked and
             ' spent is subtracted. Example: 10 days × 20 × 5 Kč = 1000, minus 40 smoked × 5 = 200,
             ' minus 100 Kč e-smoking, leaves 700 Kč.
-            Dim celkovausetre As Integer = pocetDniOdDo * puvodneVykoureno * ((CType(cenaStartek.Text, Double)) / intKusuVkrabicce) - pocetKuri * ((CType(cenaStartek.Text, Double)) / intKusuVkrabicce) - pocetCasu
+            Dim celkovausetre As Integer = pocetDniOdDo * puvodneVykoureno * ((CType(cenaStartek.Text, Double)) / intKusuVkrabicce) - pocetKuri * ((CType(cenaStartek.Text, Double)) / intKusuVkrabicce) - utracenoZaEkoureni
 
             txbRealneUtraceno.Text = pocetUtracenoPeniz.ToString & " Kč"
-            ZaEkoureni.Text = pocetCasu.ToString & " Kč"
+            ZaEkoureni.Text = utracenoZaEkoureni.ToString & " Kč"
             celkemUsetreno.Text = celkovausetre.ToString & " Kč"
 
             If celkovausetre < 0 Then
@@ -284,15 +284,14 @@ Partial Public Class HlavniForm
             End If
             celkemUsetreno.BackColor = Color.White
 
-            Dim i100 As Integer
             Dim dneskacigarety As Integer
             ' The label is overwritten on every pass, so only the last record decides what it
             ' shows. Because the list is sorted and future dates are refused, the last record is
             ' the latest day. The label shows a value only when that day is today.
-            For i100 = 0 To Listview1.Items.Count - 1
-                If (Listview1.Items.Item(i100).Text = CType(Date.Today.ToShortDateString, String)) Then
+            For i = 0 To Listview1.Items.Count - 1
+                If (Listview1.Items.Item(i).Text = Date.Today.ToShortDateString) Then
 
-                    dneskacigarety = ((puvodneVykoureno * (CInt(cenaStartek.Text) / intKusuVkrabicce)) - CInt(Listview1.Items.Item(i100).SubItems(1).Text) * (cenaStartek.Text / intKusuVkrabicce)).ToString
+                    dneskacigarety = ((puvodneVykoureno * (CInt(cenaStartek.Text) / intKusuVkrabicce)) - CInt(Listview1.Items.Item(i).SubItems(1).Text) * (cenaStartek.Text / intKusuVkrabicce))
                 Else
                     dneskacigarety = 0
                 End If
@@ -308,10 +307,9 @@ Partial Public Class HlavniForm
                 dneskaDoKasicky.BackColor = Color.White
                 dneskaDoKasicky.Text = dneskacigarety.ToString & " Kč"
             Next
-            Dim i500 As Integer
             Dim sumavykouřeno As Integer = 0
-            For i500 = 0 To Listview1.Items.Count - 1
-                sumavykouřeno += CType(Listview1.Items.Item(i500).SubItems(1).Text, Integer)
+            For i = 0 To Listview1.Items.Count - 1
+                sumavykouřeno += CType(Listview1.Items.Item(i).SubItems(1).Text, Integer)
             Next
             ' This is the old daily count times the number of records, minus what was smoked.
             ' Example: 3 records at 20 with 40 smoked gives 20.
@@ -319,7 +317,7 @@ Partial Public Class HlavniForm
 
             ' Subtracting the unsmoked count back out leaves the total smoked, which is 40 in the
             ' example above.
-            x.Text = ((puvodneVykoureno * Listview1.Items.Count) - CType(nevykoureno.Text, Double)).ToString
+            celkemVykoureno.Text = ((puvodneVykoureno * Listview1.Items.Count) - CType(nevykoureno.Text, Double)).ToString
 
             txbPuvodneVykoureno.Text = puvodneVykoureno
 
@@ -334,34 +332,34 @@ Partial Public Class HlavniForm
     ''' </summary>
     Private Sub uprav()
         If Listview1.SelectedItems.Count = 0 Then Exit Sub
-        Dim newMDIChild1 As New NovyZaznam
-        newMDIChild1.Text = "Upravit záznam"
-        newMDIChild1.datum.Value = Listview1.SelectedItems(0).SubItems(0).Text
-        newMDIChild1.startek.Value = Listview1.SelectedItems(0).SubItems(1).Text
-        newMDIChild1.utraceno.Value = Listview1.SelectedItems(0).SubItems(2).Text
-        newMDIChild1.KoupenoKrabicek.Value = Listview1.SelectedItems(0).SubItems(3).Text
+        Dim zaznam As New NovyZaznam
+        zaznam.Text = "Upravit záznam"
+        zaznam.datum.Value = Listview1.SelectedItems(0).SubItems(0).Text
+        zaznam.startek.Value = Listview1.SelectedItems(0).SubItems(1).Text
+        zaznam.utraceno.Value = Listview1.SelectedItems(0).SubItems(2).Text
+        zaznam.KoupenoKrabicek.Value = Listview1.SelectedItems(0).SubItems(3).Text
         ' When an auto-filled record is edited, its note is replaced, so it no longer reads as
         ' generated.
         If (Listview1.SelectedItems(0).SubItems(4).Text = "Automaticky doplněno") Then
-            newMDIChild1.TextBox1.Text = "Upraveno"
+            zaznam.TextBox1.Text = "Upraveno"
         Else
-            newMDIChild1.TextBox1.Text = Listview1.SelectedItems(0).SubItems(4).Text
+            zaznam.TextBox1.Text = Listview1.SelectedItems(0).SubItems(4).Text
         End If
         ' The date cannot be changed here, so editing never breaks the date order of the list.
-        newMDIChild1.datum.Enabled = False
+        zaznam.datum.Enabled = False
 
-        If ((newMDIChild1.ShowDialog()) = DialogResult.OK) Then
-            Dim datum As String = newMDIChild1.datum.Value.ToString
-            Dim startek As String = newMDIChild1.startek.Value.ToString
-            Dim utraceno As String = newMDIChild1.utraceno.Value.ToString
-            Dim koupeno As String = newMDIChild1.KoupenoKrabicek.Value.ToString
-            Dim popisek As String = newMDIChild1.TextBox1.Text
+        If ((zaznam.ShowDialog()) = DialogResult.OK) Then
+            Dim datum As String = zaznam.datum.Value.ToString
+            Dim startek As String = zaznam.startek.Value.ToString
+            Dim utraceno As String = zaznam.utraceno.Value.ToString
+            Dim koupeno As String = zaznam.KoupenoKrabicek.Value.ToString
+            Dim popisek As String = zaznam.TextBox1.Text
             Listview1.SelectedItems(0).SubItems(0).Text = CType(datum, Date).ToShortDateString
             Listview1.SelectedItems(0).SubItems(1).Text = startek
             Listview1.SelectedItems(0).SubItems(2).Text = utraceno
             Listview1.SelectedItems(0).SubItems(3).Text = koupeno
             Listview1.SelectedItems(0).SubItems(4).Text = popisek
-            newMDIChild1.datum.Enabled = True
+            zaznam.datum.Enabled = True
             ' Resets any colouring the row had, so it is shown like a normal record.
             Listview1.SelectedItems(0).ForeColor = Color.Black
             Listview1.SelectedItems(0).BackColor = Color.White
@@ -370,14 +368,14 @@ Partial Public Class HlavniForm
         End If
 
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub HlavniForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The data is saved before the window layout, so the records are written even on close. A
         ' refused second start keeps no mutex and saves neither.
         If appMutex Is Nothing Then Exit Sub
         uloz()
         ulozOkna()
     End Sub
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub HlavniForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim createdNew As Boolean
         ' The mutex is kept in a field so it lives as long as the form. Because of that, a second
         ' start finds it already created.
@@ -472,7 +470,7 @@ Partial Public Class HlavniForm
     ''' Runs on every repaint, so the labels, statistics and price checks are refreshed each time
     ''' the form is drawn.
     ''' </summary>
-    Private Sub Form1_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub HlavniForm_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim den As String = "x"
         Dim mesic As String = "x"
         ' The Czech day and month names are built by hand, so the toolbar text does not depend on
@@ -527,7 +525,7 @@ Partial Public Class HlavniForm
             Me.nevykoureno.Text = ""
             Me.ZaEkoureni.Text = ""
             Me.dneskaDoKasicky.Text = ""
-            Me.x.Text = ""
+            Me.celkemVykoureno.Text = ""
             Me.txbRealneUtraceno.Text = ""
             progresLabel.Visible = False
             ToolStripStatusLabel2.Visible = False
@@ -563,7 +561,7 @@ Partial Public Class HlavniForm
             Me.Text = "Statistika E-Kouření od " _
                     & Listview1.Items.Item(0).Text & " do " _
                     & Listview1.Items.Item(Listview1.Items.Count - 1).Text & " - Celkem " _
-                    & (DateDiff(DateInterval.Day, CType(Listview1.Items.Item(0).Text, Date), CType(Listview1.Items.Item(Listview1.Items.Count - 1).Text, Date)) + 1.ToString) & " dnů"
+                    & (DateDiff(DateInterval.Day, CType(Listview1.Items.Item(0).Text, Date), CType(Listview1.Items.Item(Listview1.Items.Count - 1).Text, Date)) + 1) & " dnů"
         Catch ex As Exception
             Me.Text = "Statistika E-Kouření"
             progresLabel.Text = ""
@@ -680,7 +678,7 @@ Partial Public Class HlavniForm
         Dim zdroj As String = Directory.GetCurrentDirectory & "\database.dat"
         ' The backup name is DateString (month-day-year) followed by the time, for example
         ' MM-dd-yyyy_09-05-03.bak. Two backups in the same second would target the same file.
-        Dim cil As String = cesta & "\" & CStr(DateString) & "_" & cas & ".bak"
+        Dim cil As String = cesta & "\" & DateString & "_" & cas & ".bak"
         FileCopy(zdroj, cil)
         MsgBox("Záloha databáze byla dokončena.", MsgBoxStyle.Information)
     End Sub

@@ -27,11 +27,11 @@ Partial Public Class HlavniForm
 
             Listview1.Items.Clear()
 
-            Dim listID As String
-            Dim listVykouRano As String
-            Dim listVykouOdp As String
-            Dim listDoplneno As String
-            Dim listNazevCigaret As String
+            Dim listDatum As String
+            Dim listEkoureni As String
+            Dim listKrabicky As String
+            Dim listPopisek As String
+            Dim listStartky As String
             ' Create an instance of StreamReader to read from a file.
             Dim sr As StreamReader = New StreamReader("database.dat")
 
@@ -65,23 +65,23 @@ Partial Public Class HlavniForm
             ' of the file is reached.
             Do While sr.EndOfStream <> True
                 ' Each record is exactly five lines: date, then columns 1 to 4 in list order.
-                listID = sr.ReadLine
-                listNazevCigaret = sr.ReadLine
-                listVykouRano = sr.ReadLine
-                listVykouOdp = sr.ReadLine
-                listDoplneno = sr.ReadLine
+                listDatum = sr.ReadLine
+                listStartky = sr.ReadLine
+                listEkoureni = sr.ReadLine
+                listKrabicky = sr.ReadLine
+                listPopisek = sr.ReadLine
                 Dim itm As ListViewItem
                 itm = New ListViewItem()
                 ' CDate parses with the current culture, and the row shows the short date form.
-                itm.Text = CDate(listID).ToShortDateString
-                itm.SubItems.Add(listNazevCigaret)
-                itm.SubItems.Add(listVykouRano)
-                itm.SubItems.Add(listVykouOdp)
-                itm.SubItems.Add(listDoplneno)
-                ' And evaluates every operand, so each CDbl runs even when listDoplneno differs,
+                itm.Text = CDate(listDatum).ToShortDateString
+                itm.SubItems.Add(listStartky)
+                itm.SubItems.Add(listEkoureni)
+                itm.SubItems.Add(listKrabicky)
+                itm.SubItems.Add(listPopisek)
+                ' And evaluates every operand, so each CDbl runs even when listPopisek differs,
                 ' and non-numeric text throws. Rows with that marker and zeros in columns 1 to 3
                 ' are shown red on white.
-                If listDoplneno = "Automaticky doplněno" And CDbl(listNazevCigaret) = 0 And CDbl(listVykouRano) = 0 And CDbl(listVykouOdp) = 0 Then
+                If listPopisek = "Automaticky doplněno" And CDbl(listStartky) = 0 And CDbl(listEkoureni) = 0 And CDbl(listKrabicky) = 0 Then
                     itm.BackColor = Color.Red
                     itm.ForeColor = Color.White
                 End If
@@ -190,57 +190,56 @@ Partial Public Class HlavniForm
 
 
     Sub cekni()
-        Dim conte As Integer = 0
-        Dim vykou As Integer
-        Dim kou As Integer
+        Dim vykoureno As Integer
+        Dim koupeno As Integer
         Dim i As Integer
         Dim vyJednotek As Integer
-        ' vykou sums column 1 and kou sums column 3 over every row. CInt throws on any row whose
-        ' text there is not a number.
-        For i = conte To Listview1.Items.Count - 1
-            vykou = vykou + CInt(Listview1.Items.Item(i).SubItems(1).Text)
-            kou = kou + CInt(Listview1.Items.Item(i).SubItems(3).Text)
+        ' vykoureno sums column 1 and koupeno sums column 3 over every row. CInt throws on any
+        ' row whose text there is not a number.
+        For i = 0 To Listview1.Items.Count - 1
+            vykoureno = vykoureno + CInt(Listview1.Items.Item(i).SubItems(1).Text)
+            koupeno = koupeno + CInt(Listview1.Items.Item(i).SubItems(3).Text)
         Next
         ' The two totals are compared as whole packs plus leftover cigarettes. With
-        ' intKusuVkrabicce = 20, a column-1 total of 47 gives vyJednotek = 7 and vykou = 2. With
-        ' kou = 5 the message reads 5 - 2 - 1 = 2 packs and 20 - 7 = 13 cigarettes left. Integer
+        ' intKusuVkrabicce = 20, a column-1 total of 47 gives vyJednotek = 7 and vykoureno = 2.
+        ' With koupeno = 5 the message reads 5 - 2 - 1 = 2 packs and 20 - 7 = 13 cigarettes left. Integer
         ' Mod and \ throw DivideByZeroException when intKusuVkrabicce is 0.
-        vyJednotek = vykou Mod intKusuVkrabicce
-        vykou = vykou \ intKusuVkrabicce
-        ' With no leftover cigarettes, vykou = kou falls into the first branch and reports 0 packs
-        ' remaining.
+        vyJednotek = vykoureno Mod intKusuVkrabicce
+        vykoureno = vykoureno \ intKusuVkrabicce
+        ' With no leftover cigarettes, vykoureno = koupeno falls into the first branch and reports
+        ' 0 packs remaining.
         If vyJednotek = 0 Then
-            If vykou <= kou Then
-                MsgBox("Podle vykouřených cigaret: " & vykou & " krabiček." & Environment.NewLine &
-                       "Počet koupených krabiček: " & kou & "." & Environment.NewLine &
-                       "Mělo by ti zbývat přesně " & kou - vykou & " krabiček.",
+            If vykoureno <= koupeno Then
+                MsgBox("Podle vykouřených cigaret: " & vykoureno & " krabiček." & Environment.NewLine &
+                       "Počet koupených krabiček: " & koupeno & "." & Environment.NewLine &
+                       "Mělo by ti zbývat přesně " & koupeno - vykoureno & " krabiček.",
                        MsgBoxStyle.Information, "Kontrola správnosti")
             End If
-            If vykou > kou Then
-                MsgBox("Podle vykouřených cigaret: " & vykou & " krabiček." & Environment.NewLine &
-                       "Počet koupených krabiček: " & kou & "." & Environment.NewLine &
-                       "Chybí ti přesně " & vykou - kou & " krabiček.",
+            If vykoureno > koupeno Then
+                MsgBox("Podle vykouřených cigaret: " & vykoureno & " krabiček." & Environment.NewLine &
+                       "Počet koupených krabiček: " & koupeno & "." & Environment.NewLine &
+                       "Chybí ti přesně " & vykoureno - koupeno & " krabiček.",
                        MsgBoxStyle.Information, "Kontrola správnosti")
             End If
         End If
         ' A leftover partly opens one more pack, so the remaining count drops by one pack and
         ' shows the unsmoked part of it.
         If vyJednotek > 0 Then
-            If vykou < kou Then
-                MsgBox("Podle vykouřených cigaret: " & vykou & " krabiček a " & vyJednotek & "cigaret." & Environment.NewLine &
-                       "Počet koupených krabiček: " & kou & "." & Environment.NewLine &
-                       "Mělo by ti zbývat " & kou - vykou - 1 & " krabiček a " & intKusuVkrabicce - vyJednotek & " cigaret.",
+            If vykoureno < koupeno Then
+                MsgBox("Podle vykouřených cigaret: " & vykoureno & " krabiček a " & vyJednotek & "cigaret." & Environment.NewLine &
+                       "Počet koupených krabiček: " & koupeno & "." & Environment.NewLine &
+                       "Mělo by ti zbývat " & koupeno - vykoureno - 1 & " krabiček a " & intKusuVkrabicce - vyJednotek & " cigaret.",
                        MsgBoxStyle.Information, "Kontrola správnosti")
             End If
-            If vykou > kou Then
-                MsgBox("Podle vykouřených cigaret: " & vykou & " krabiček a " & vyJednotek & "cigaret." & Environment.NewLine &
-                       "Počet koupených krabiček: " & kou & "." & Environment.NewLine &
-                       "Chybí ti " & vykou - kou & " krabiček a " & vyJednotek & " cigaret.",
+            If vykoureno > koupeno Then
+                MsgBox("Podle vykouřených cigaret: " & vykoureno & " krabiček a " & vyJednotek & "cigaret." & Environment.NewLine &
+                       "Počet koupených krabiček: " & koupeno & "." & Environment.NewLine &
+                       "Chybí ti " & vykoureno - koupeno & " krabiček a " & vyJednotek & " cigaret.",
                        MsgBoxStyle.Information, "Kontrola správnosti")
             End If
-            If vykou = kou Then
-                MsgBox("Podle vykouřených cigaret: " & vykou & " krabiček a " & vyJednotek & "cigaret." & Environment.NewLine &
-                       "Počet koupených krabiček: " & kou & "." & Environment.NewLine &
+            If vykoureno = koupeno Then
+                MsgBox("Podle vykouřených cigaret: " & vykoureno & " krabiček a " & vyJednotek & "cigaret." & Environment.NewLine &
+                       "Počet koupených krabiček: " & koupeno & "." & Environment.NewLine &
                        "Chybí ti " & vyJednotek & " cigaret.",
                        MsgBoxStyle.Information, "Kontrola správnosti")
             End If

@@ -33,14 +33,14 @@ Partial Public Class HlavniForm
         vykresliGraf()
     End Sub
 
-    Private Sub PodrobnáStatistikaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Stat2.Click
+    Private Sub Stat2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Stat2.Click
         ' The log is saved before the statistics window is created.
         uloz()
         Dim statistikaOkno = New Statistika()
         statistikaOkno.Show()
     End Sub
 
-    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stat1.Click
+    Private Sub stat1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stat1.Click
         uloz()
         Dim statistikaOkno = New Statistika()
         statistikaOkno.Show()
@@ -95,7 +95,7 @@ Partial Public Class HlavniForm
 
     End Sub
 
-    Private Sub ToolStripButton9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
+    Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
         tiskni()
     End Sub
 
@@ -121,7 +121,7 @@ Partial Public Class HlavniForm
         GrafFullScreen.Chart1.Legends(0).BackColor = Color.White
         Dim bm = New Bitmap(GrafFullScreen.Chart1.Width, GrafFullScreen.Chart1.Height)
         GrafFullScreen.Chart1.DrawToBitmap(bm, New Rectangle(GrafFullScreen.Chart1.Location, GrafFullScreen.Chart1.Size))
-        e.Graphics.DrawImage(CType(bm, Image), 0, 0)
+        e.Graphics.DrawImage(bm, 0, 0)
         GrafFullScreen.Close()
         bm.Dispose()
 
@@ -219,27 +219,27 @@ Partial Public Class HlavniForm
     End Sub
 
     Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click 'Doplnení chybějících datumů
-        Dim chyb3Datum As Boolean = False 'Po dobu 3 dnů není soubor aktualizován, proto vzniklo nutnost dodělat tato tlačítka
+        Dim hotovo As Boolean = False 'Po dobu 3 dnů není soubor aktualizován, proto vzniklo nutnost dodělat tato tlačítka
         Dim doplneno As Integer = 0 'Kde uložím kolik chyběj
         ' With 0 or 1 rows there is no pair of dates to compare, so the While loop is skipped and
         ' the message reports nothing missing.
         If Listview1.Items.Count < 2 Then
-            chyb3Datum = True
+            hotovo = True
         End If
-        While chyb3Datum = False
+        While hotovo = False
             ' VB reads the upper bound of For only once. Rows inserted during a pass push the tail
             ' past that bound, so the While loop runs more passes until a pass inserts nothing or
             ' the span check at the end succeeds.
-            chyb3Datum = True
-            For i As Int16 = 0 To Listview1.Items.Count - 2 'Cyklím přes celou tabulku
+            hotovo = True
+            For i As Integer = 0 To Listview1.Items.Count - 2 'Cyklím přes celou tabulku
                 ' A new day is inserted right after row i only when the next row lies more than
                 ' one day later. The inserted row then becomes row i + 1, so the same pass can go
                 ' on filling that gap day by day.
-                If DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(CInt(i)).SubItems(0).Text)) < CDate(Listview1.Items(CInt(i) + 1).SubItems(0).Text) Then 'A pokud by datum v tabulce bylo menší o 2 dny tak se tam vetře datum o 1 den větší a její data nastaví na 0
+                If DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(i).SubItems(0).Text)) < CDate(Listview1.Items(i + 1).SubItems(0).Text) Then 'A pokud by datum v tabulce bylo menší o 2 dny tak se tam vetře datum o 1 den větší a její data nastaví na 0
                     Dim vlozDatum = New ListViewItem()
                     ' The new date is one day after row i, stored as a short date string so CDate
                     ' can parse it on the next comparison.
-                    vlozDatum.Text = DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(CInt(i)).SubItems(0).Text)).ToShortDateString
+                    vlozDatum.Text = DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(i).SubItems(0).Text)).ToShortDateString
                     vlozDatum.SubItems.Add("0")
                     vlozDatum.SubItems.Add("0")
                     vlozDatum.SubItems.Add("0")
@@ -248,15 +248,15 @@ Partial Public Class HlavniForm
                     ' White on red marks filled days apart from real entries. Their three counts
                     ' are "0" and the note says they were added automatically.
                     vlozDatum.BackColor = Color.Red
-                    Listview1.Items.Insert(CInt(i) + 1, vlozDatum)
+                    Listview1.Items.Insert(i + 1, vlozDatum)
                     doplneno = doplneno + 1
-                    chyb3Datum = False
+                    hotovo = False
                 End If
                 ' The loop also stops once the span from the first to the last date equals the row
                 ' count minus one. For example, 1.3. to 5.3. with 5 rows gives 4 = 5 - 1. This
                 ' assumes the rows are sorted by date ascending and hold one row per day.
-                If DateDiff(DateInterval.Day, CDate(Listview1.Items(0).SubItems(0).Text), CDate(Listview1.Items((CInt(Listview1.Items.Count - 1))).SubItems(0).Text)) = (Listview1.Items.Count - 1) Then
-                    chyb3Datum = True
+                If DateDiff(DateInterval.Day, CDate(Listview1.Items(0).SubItems(0).Text), CDate(Listview1.Items(Listview1.Items.Count - 1).SubItems(0).Text)) = (Listview1.Items.Count - 1) Then
+                    hotovo = True
                 End If
             Next
         End While
@@ -272,33 +272,33 @@ Partial Public Class HlavniForm
     End Sub
 
     Private Sub DoplnitAutomatickyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoplnitAutomatickyToolStripMenuItem.Click
-        Dim chyb3Datum As Boolean = False 'Po dobu 3 dnů není soubor aktualizován, proto vzniklo nutnost dodělat tato tlačítka
+        Dim hotovo As Boolean = False 'Po dobu 3 dnů není soubor aktualizován, proto vzniklo nutnost dodělat tato tlačítka
         Dim doplneno As Integer = 0 'Kde uložím kolik chyběj
         If Listview1.Items.Count < 2 Then
-            chyb3Datum = True
+            hotovo = True
         End If
-        While chyb3Datum = False
-            chyb3Datum = True
-            For i As Int16 = 0 To Listview1.Items.Count - 2 'Cyklím přes celou tabulku
+        While hotovo = False
+            hotovo = True
+            For i As Integer = 0 To Listview1.Items.Count - 2 'Cyklím přes celou tabulku
                 ' Same gap-filling rule as the toolbar button above: insert the day after row i
                 ' when the next row is later than that.
-                If DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(CInt(i)).SubItems(0).Text)) < CDate(Listview1.Items(CInt(i) + 1).SubItems(0).Text) Then 'A pokud by datum v tabulce bylo menší o 2 dny tak se tam vetře datum o 1 den větší a její data nastaví na 0
+                If DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(i).SubItems(0).Text)) < CDate(Listview1.Items(i + 1).SubItems(0).Text) Then 'A pokud by datum v tabulce bylo menší o 2 dny tak se tam vetře datum o 1 den větší a její data nastaví na 0
                     Dim vlozDatum = New ListViewItem()
-                    vlozDatum.Text = DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(CInt(i)).SubItems(0).Text)).ToShortDateString
+                    vlozDatum.Text = DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(i).SubItems(0).Text)).ToShortDateString
                     vlozDatum.SubItems.Add("0")
                     vlozDatum.SubItems.Add("0")
                     vlozDatum.SubItems.Add("0")
                     vlozDatum.SubItems.Add("Automaticky doplněno")
                     vlozDatum.ForeColor = Color.White
                     vlozDatum.BackColor = Color.Red
-                    Listview1.Items.Insert(CInt(i) + 1, vlozDatum)
+                    Listview1.Items.Insert(i + 1, vlozDatum)
                     doplneno = doplneno + 1
-                    chyb3Datum = False
+                    hotovo = False
                 End If
                 ' Also stops once first-to-last span in days equals row count minus one, which
                 ' needs dates ascending with one row per day.
-                If DateDiff(DateInterval.Day, CDate(Listview1.Items(0).SubItems(0).Text), CDate(Listview1.Items((CInt(Listview1.Items.Count - 1))).SubItems(0).Text)) = (Listview1.Items.Count - 1) Then
-                    chyb3Datum = True
+                If DateDiff(DateInterval.Day, CDate(Listview1.Items(0).SubItems(0).Text), CDate(Listview1.Items(Listview1.Items.Count - 1).SubItems(0).Text)) = (Listview1.Items.Count - 1) Then
+                    hotovo = True
                 End If
             Next
         End While
@@ -317,13 +317,13 @@ Partial Public Class HlavniForm
     End Sub
 
     Private Sub RychlýPřehledToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RychlýPřehledToolStripMenuItem1.Click
-        Dim RychlyPrehle = New rychlyPrehled
-        RychlyPrehle.ShowDialog()
+        Dim prehled = New rychlyPrehled
+        prehled.ShowDialog()
     End Sub
 
     Private Sub RychlýPřehledToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RychlýPřehledToolStripMenuItem.Click
-        Dim RychlyPrehle2 = New rychlyPrehled
-        RychlyPrehle2.ShowDialog()
+        Dim prehled = New rychlyPrehled
+        prehled.ShowDialog()
     End Sub
 
     Private Sub KalkulačkaWindowsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KalkulačkaWindowsToolStripMenuItem1.Click
@@ -448,7 +448,7 @@ Partial Public Class HlavniForm
         statLiqOkno.ShowDialog()
     End Sub
 
-    Private Sub SplitContainer2_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles SplitContainer1.Paint
+    Private Sub SplitContainer1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles SplitContainer1.Paint
         ' The 500 x 7 pixel region at the top left of mImage is stretched over the splitter bar.
         e.Graphics.DrawImage(Me.mImage, Me.SplitContainer1.SplitterRectangle, 0, 0, 500, 7, GraphicsUnit.Pixel)
     End Sub
@@ -646,12 +646,12 @@ Partial Public Class HlavniForm
     End Sub
 
     Private Sub UPKalkulačkaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UPKalkulačkaToolStripMenuItem.Click
-        Dim UPCalck = New UPcalc
-        UPCalck.ShowDialog()
+        Dim kalkulacka = New UPcalc
+        kalkulacka.ShowDialog()
     End Sub
 
     Private Sub UPKalkulačkaToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UPKalkulačkaToolStripMenuItem1.Click
-        Dim UPCalck2 = New UPcalc
-        UPCalck2.ShowDialog()
+        Dim kalkulacka = New UPcalc
+        kalkulacka.ShowDialog()
     End Sub
 End Class

@@ -21,7 +21,7 @@ Partial Class HlavniForm
         Me.dneskaDoKasicky = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.nevykoureno = New System.Windows.Forms.TextBox()
-        Me.x = New System.Windows.Forms.TextBox()
+        Me.celkemVykoureno = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ZáznamToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -284,18 +284,18 @@ Partial Class HlavniForm
         Me.nevykoureno.TabStop = False
         Me.nevykoureno.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
-        'x
+        'celkemVykoureno
         '
-        Me.x.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.x.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.x.ForeColor = System.Drawing.Color.Black
-        Me.x.Location = New System.Drawing.Point(369, 413)
-        Me.x.Name = "x"
-        Me.x.ReadOnly = True
-        Me.x.Size = New System.Drawing.Size(67, 20)
-        Me.x.TabIndex = 19
-        Me.x.TabStop = False
-        Me.x.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.celkemVykoureno.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.celkemVykoureno.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.celkemVykoureno.ForeColor = System.Drawing.Color.Black
+        Me.celkemVykoureno.Location = New System.Drawing.Point(369, 413)
+        Me.celkemVykoureno.Name = "celkemVykoureno"
+        Me.celkemVykoureno.ReadOnly = True
+        Me.celkemVykoureno.Size = New System.Drawing.Size(67, 20)
+        Me.celkemVykoureno.TabIndex = 19
+        Me.celkemVykoureno.TabStop = False
+        Me.celkemVykoureno.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label6
         '
@@ -1226,7 +1226,7 @@ Partial Class HlavniForm
         Me.SplitContainer1.Panel1.Controls.Add(Me.Label8)
         Me.SplitContainer1.Panel1.Controls.Add(Me.Label5)
         Me.SplitContainer1.Panel1.Controls.Add(Me.dneskaDoKasicky)
-        Me.SplitContainer1.Panel1.Controls.Add(Me.x)
+        Me.SplitContainer1.Panel1.Controls.Add(Me.celkemVykoureno)
         Me.SplitContainer1.Panel1.Cursor = System.Windows.Forms.Cursors.Default
         Me.SplitContainer1.Panel1MinSize = 477
         '
