@@ -36,8 +36,7 @@ Partial Public Class michani
         inputD.TextBox1.Text = txbJmeno.Text
         If inputD.ShowDialog = Windows.Forms.DialogResult.OK Then    'po odeslání formulář
 
-            Dim blbostDataset As DataSet  'blbostDataset je bezvýznamna proměnná, do které
-            'ukládám dataset, aby nebyla v programu výpisová proměnná
+            Dim receptDataset As DataSet  'tabulka receptu patří do datasetu, jako při uložení do souboru
             Dim jmenoReceptu As String = inputD.TextBox1.Text
             Dim jmenoAutora As String = inputD.TextBox2.Text
             ' The upload name uses "--" to separate recipe and author, so a name containing "--"
@@ -57,10 +56,8 @@ Partial Public Class michani
             End If
 
 
-            Dim aktualAdresar As String = Directory.GetCurrentDirectory().ToString
-
             Dim dt As New System.Data.DataTable
-            blbostDataset = New DataSet()
+            receptDataset = New DataSet()
 
             'vytvoření jednotlivých sloupců tabulky
             dt.Columns.Add("bazePG")
@@ -136,7 +133,7 @@ Partial Public Class michani
             dt.Rows(0).Item("A5VG") = A5VG.Value
 
 
-            blbostDataset.Tables.Add(dt)
+            receptDataset.Tables.Add(dt)
 
             ' The temp file is named by the recipe alone. A second recipe with the same name
             ' overwrites it before the upload reads it back.
@@ -233,18 +230,18 @@ Partial Public Class michani
             ' The string separator becomes its first character, vbCr, so each piece keeps a
             ' leading line feed. The Trim below removes it.
             Dim seznam() As String = ftpDirSeznamV.Split(Environment.NewLine)
-            Dim x As Integer
-            For x = 0 To seznam.Length - 1
-                seznam(x) = seznam(x).Trim
+            Dim i As Integer
+            For i = 0 To seznam.Length - 1
+                seznam(i) = seznam(i).Trim
                 ' Empty entries, the "." and ".." directory entries and names without the "--"
                 ' between recipe and author are skipped, so only recipe files reach the list.
-                If seznam(x) <> "." And seznam(x) <> ".." And seznam(x).Contains("--") Then
+                If seznam(i) <> "." And seznam(i) <> ".." And seznam(i).Contains("--") Then
                     ' A server name "Jahoda-Mint--Autor.mix" splits on "--" into {"Jahoda-Mint",
                     ' "Autor.mix"}; upload refuses "--" inside either name.
-                    Dim R() As String = seznam(x).Split(New String() {"--"}, StringSplitOptions.None)
+                    Dim casti() As String = seznam(i).Split(New String() {"--"}, StringSplitOptions.None)
                     Dim polozka As New ListViewItem
-                    polozka.Text = R(0)
-                    polozka.SubItems.Add(R(1).Replace(".mix", ""))
+                    polozka.Text = casti(0)
+                    polozka.SubItems.Add(casti(1).Replace(".mix", ""))
                     listReceptu.ListView1.Items.Add(polozka)
                 End If
             Next

@@ -8,7 +8,7 @@ Partial Public Class michani
     ''' rest. Values in the disabled rows are left unchanged. A value outside 0 to 5 matches no
     ''' case, so the rows stay as they were, but the recalculation still runs.
     ''' </summary>
-    Private Sub NumericUpDown5_ValueChanged(sender As Object, e As EventArgs) Handles nudPocetAromat.ValueChanged
+    Private Sub nudPocetAromat_ValueChanged(sender As Object, e As EventArgs) Handles nudPocetAromat.ValueChanged
         Select Case nudPocetAromat.Value
             Case 0
                 GBaroma.Enabled = False
@@ -560,30 +560,30 @@ Partial Public Class michani
         pozadovanyVGprocent = Convert.ToDouble(nudVGprocentPozadovano.Value)
         pozadovanaVoda = Convert.ToDouble(nudVodaPozadovano.Value)
 
-        Dim A1, A2, A3, A4, A5 As Double
+        Dim A1PGml, A2PGml, A3PGml, A4PGml, A5PGml As Double
         ' This is the PG that flavour 1 brings: total times its share times its PG share. 100 ml
         ' at 5 % with 80 % PG gives 4 ml. The other rows and the VG lines follow the same pattern.
-        A1 = pozadovaneMnozstvi * (A1Procent / 100) * (A1PGSila / 100)
-        A2 = pozadovaneMnozstvi * (A2Procent / 100) * (A2PGSila / 100)
-        A3 = pozadovaneMnozstvi * (A3Procent / 100) * (A3PGSila / 100)
-        A4 = pozadovaneMnozstvi * (A4Procent / 100) * (A4PGSila / 100)
-        A5 = pozadovaneMnozstvi * (A5Procent / 100) * (A5PGSila / 100)
+        A1PGml = pozadovaneMnozstvi * (A1Procent / 100) * (A1PGSila / 100)
+        A2PGml = pozadovaneMnozstvi * (A2Procent / 100) * (A2PGSila / 100)
+        A3PGml = pozadovaneMnozstvi * (A3Procent / 100) * (A3PGSila / 100)
+        A4PGml = pozadovaneMnozstvi * (A4Procent / 100) * (A4PGSila / 100)
+        A5PGml = pozadovaneMnozstvi * (A5Procent / 100) * (A5PGSila / 100)
 
 
-        Dim A6, A7, A8, A9, A10 As Double
-        A6 = pozadovaneMnozstvi * (A1Procent / 100) * (A1VGSila / 100)    'Aplikace vzorce: C(j) = x(j) * l * (p / 100) * (A1sila / 100)   *
-        A7 = pozadovaneMnozstvi * (A2Procent / 100) * (A2VGSila / 100)
-        A8 = pozadovaneMnozstvi * (A3Procent / 100) * (A3VGSila / 100)    ' C(j) je obsah látky j v receptu                                *
-        A9 = pozadovaneMnozstvi * (A4Procent / 100) * (A4VGSila / 100)    ' x(j) je podíl látky j v ml na jednom litru výsledné šťávy     *
-        A10 = pozadovaneMnozstvi * (A5Procent / 100) * (A5VGSila / 100)   ' l je praktická aromatizace - potřebný objem v ml na 1 litr    *
+        Dim A1VGml, A2VGml, A3VGml, A4VGml, A5VGml As Double
+        A1VGml = pozadovaneMnozstvi * (A1Procent / 100) * (A1VGSila / 100)    'Aplikace vzorce: C(j) = x(j) * l * (p / 100) * (A1sila / 100)   *
+        A2VGml = pozadovaneMnozstvi * (A2Procent / 100) * (A2VGSila / 100)
+        A3VGml = pozadovaneMnozstvi * (A3Procent / 100) * (A3VGSila / 100)    ' C(j) je obsah látky j v receptu                                *
+        A4VGml = pozadovaneMnozstvi * (A4Procent / 100) * (A4VGSila / 100)    ' x(j) je podíl látky j v ml na jednom litru výsledné šťávy     *
+        A5VGml = pozadovaneMnozstvi * (A5Procent / 100) * (A5VGSila / 100)    ' l je praktická aromatizace - potřebný objem v ml na 1 litr    *
         '                                                                 ' p je procentuální zastoupení v %                              *
         '                                                                 ' A1sila je aromatizace v % PG nebo VG                           *
-        Dim A11, A12, A13, A14, A15 As Double
-        A11 = pozadovaneMnozstvi * (A1Procent / 100) * (A1VodaSila / 100)
-        A12 = pozadovaneMnozstvi * (A2Procent / 100) * (A2VodaSila / 100)
-        A13 = pozadovaneMnozstvi * (A3Procent / 100) * (A3VodaSila / 100)
-        A14 = pozadovaneMnozstvi * (A4Procent / 100) * (A4VodaSila / 100)
-        A15 = pozadovaneMnozstvi * (A5Procent / 100) * (A5VodaSila / 100)
+        Dim A1Vodaml, A2Vodaml, A3Vodaml, A4Vodaml, A5Vodaml As Double
+        A1Vodaml = pozadovaneMnozstvi * (A1Procent / 100) * (A1VodaSila / 100)
+        A2Vodaml = pozadovaneMnozstvi * (A2Procent / 100) * (A2VodaSila / 100)
+        A3Vodaml = pozadovaneMnozstvi * (A3Procent / 100) * (A3VodaSila / 100)
+        A4Vodaml = pozadovaneMnozstvi * (A4Procent / 100) * (A4VodaSila / 100)
+        A5Vodaml = pozadovaneMnozstvi * (A5Procent / 100) * (A5VodaSila / 100)
 
         'Výpočet PG a VG z technické stránky
         Dim pozadovanyZaklad As Double 'Pozadovany zaklad v ml nikotinem, vyskladnime si dle pozadovaneho obsahu nikotinu
@@ -616,21 +616,21 @@ Partial Public Class michani
         rozdilVG = technVG - VGvZaklade
         rozdilVoda = technVoda - VodvZaklade
 
-        Dim cPG, aVG, aVodaAL As Double
+        Dim aromaPG, aromaVG, aromaVoda As Double
 
         ' Contributions are summed over all five flavours, whether their rows are enabled or not.
-        cPG = A1 + A2 + A3 + A4 + A5
-        aVG = A6 + A7 + A8 + A9 + A10
-        aVodaAL = A11 + A12 + A13 + A14 + A15
+        aromaPG = A1PGml + A2PGml + A3PGml + A4PGml + A5PGml
+        aromaVG = A1VGml + A2VGml + A3VGml + A4VGml + A5VGml
+        aromaVoda = A1Vodaml + A2Vodaml + A3Vodaml + A4Vodaml + A5Vodaml
 
         Dim zbylaPG, zbylaVG, zbylaVodaAL As Double
         ' A remainder is what still has to be poured in after the base and flavours. It is
         ' negative when they already carry more of that component than the target allows, and that
         ' is what the checks below flag. For example, 100 ml at 50 % PG needs 50 ml PG. A 33.3 ml
         ' base at 50 % PG gives 16.7 ml and a 5 % flavour at 80 % PG gives 4 ml, leaving 29.3 ml.
-        zbylaPG = rozdilPG - cPG
-        zbylaVG = rozdilVG - aVG
-        zbylaVodaAL = rozdilVoda - aVodaAL
+        zbylaPG = rozdilPG - aromaPG
+        zbylaVG = rozdilVG - aromaVG
+        zbylaVodaAL = rozdilVoda - aromaVoda
 
         ' Millilitres are shown to one decimal, also rounded half to even. ToString uses the
         ' current culture, so the decimal separator follows the system locale.
@@ -678,9 +678,9 @@ Partial Public Class michani
         ' Base, flavour and remainder add back to technPG, so this always equals
         ' pozadovanyPGprocent rounded to one decimal. The same holds for VG and water below, so
         ' these figures restate the target rather than check the mix.
-        PGProcentFin = Math.Round((PGvZaklade + cPG + zbylaPG) / pozadovaneMnozstvi * 100, 1)
-        VGProcentFin = Math.Round((VGvZaklade + aVG + zbylaVG) / pozadovaneMnozstvi * 100, 1)
-        VodaProcent = Math.Round((VodvZaklade + aVodaAL + zbylaVodaAL) / pozadovaneMnozstvi * 100, 1)
+        PGProcentFin = Math.Round((PGvZaklade + aromaPG + zbylaPG) / pozadovaneMnozstvi * 100, 1)
+        VGProcentFin = Math.Round((VGvZaklade + aromaVG + zbylaVG) / pozadovaneMnozstvi * 100, 1)
+        VodaProcent = Math.Round((VodvZaklade + aromaVoda + zbylaVodaAL) / pozadovaneMnozstvi * 100, 1)
         ' Base volume over total, times base strength, cancels back to pozadovanyNikotin. For
         ' example, 33.33 / 100 * 18 = 6, the strength that was asked for.
         ObsahNikotinu = Math.Round(pozadovanyZaklad / pozadovaneMnozstvi * Nikotin, 1)

@@ -10,27 +10,22 @@ Partial Public Class michani
             End If
 
             'proměnné
-            Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
+            Dim Voda As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
-            Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
-            Dim A2 As Integer = Convert.ToInt32(nudAroma2Procent.Value)
-            Dim A3 As Integer = Convert.ToInt32(nudAroma3Procent.Value)
-            Dim A4 As Integer = Convert.ToInt32(nudAroma4Procent.Value)
-            Dim A5 As Integer = Convert.ToInt32(nudAroma5Procent.Value)
 
             'Pokud se VG nerovná nule
             If VG > 0 Then
                 ' PG has just changed, so VG takes up the difference to keep PG + VG + water at
                 ' 100 %. For example, PG 70 and water 10 give VG 20. Both branches do the same.
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 ' This assignment raises nudVGprocentPozadovano_ValueChanged. That handler works
                 ' PG back from the new VG and gets the same PG. NumericUpDown raises ValueChanged
                 ' only when the value really differs, so the chain stops there.
                 nudVGprocentPozadovano.Value = VG
 
             Else
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 ' A result outside the control's Minimum..Maximum makes the Value setter throw
                 ' ArgumentOutOfRangeException, which lands in the catch below.
                 nudVGprocentPozadovano.Value = VG
@@ -40,24 +35,19 @@ Partial Public Class michani
         Catch ex As Exception
 
             'proměnné
-            Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
+            Dim Voda As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
             ' The catch path reads the controls again and applies the same rules as the try block,
             ' holding each result inside its control's range; keep both in step.
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
-            Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
-            Dim A2 As Integer = Convert.ToInt32(nudAroma2Procent.Value)
-            Dim A3 As Integer = Convert.ToInt32(nudAroma3Procent.Value)
-            Dim A4 As Integer = Convert.ToInt32(nudAroma4Procent.Value)
-            Dim A5 As Integer = Convert.ToInt32(nudAroma5Procent.Value)
 
             'Pokud se VG nerovná nule
             If VG > 0 Then
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
             Else
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
             End If
@@ -76,61 +66,51 @@ Partial Public Class michani
             End If
 
             'Proměnné
-            Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
+            Dim Voda As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
-            Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
-            Dim A2 As Integer = Convert.ToInt32(nudAroma2Procent.Value)
-            Dim A3 As Integer = Convert.ToInt32(nudAroma3Procent.Value)
-            Dim A4 As Integer = Convert.ToInt32(nudAroma4Procent.Value)
-            Dim A5 As Integer = Convert.ToInt32(nudAroma5Procent.Value)
 
             'Pokud se PG nerovná nule
             If PG > 0 Then
                 ' VG changed. PG takes up the rest while it is non-zero, e.g. VG 60 and water 10
                 ' give PG 30. When PG is 0, water takes it instead, and only with both at 0 does
                 ' PG get it.
-                PG = 100 - VG - ZAROVEN
+                PG = 100 - VG - Voda
                 nudPGprocentPozadovano.Value = PG
 
                 'Pokud se voda nerovná nule
-            ElseIf ZAROVEN > 0 Then
+            ElseIf Voda > 0 Then
                 ' PG is 0 here, so water becomes 100 - VG; VG 80 leaves water 20.
-                ZAROVEN = 100 - PG - VG
-                nudVodaPozadovano.Value = ZAROVEN
+                Voda = 100 - PG - VG
+                nudVodaPozadovano.Value = Voda
 
             Else
                 ' Both PG and water are 0 here, so PG becomes 100 - VG.
-                PG = 100 - ZAROVEN - VG
+                PG = 100 - Voda - VG
                 nudPGprocentPozadovano.Value = PG
 
             End If
 
         Catch ex As Exception
             'Proměnné
-            Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
+            Dim Voda As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
             ' Catch path with the same rules as the try block, each result held inside its
             ' control's range; keep both in step.
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
-            Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
-            Dim A2 As Integer = Convert.ToInt32(nudAroma2Procent.Value)
-            Dim A3 As Integer = Convert.ToInt32(nudAroma3Procent.Value)
-            Dim A4 As Integer = Convert.ToInt32(nudAroma4Procent.Value)
-            Dim A5 As Integer = Convert.ToInt32(nudAroma5Procent.Value)
 
             'Pokud se PG nerovná nule
             If PG > 0 Then
-                PG = 100 - VG - ZAROVEN
+                PG = 100 - VG - Voda
                 nudPGprocentPozadovano.Value = vRozsahu(nudPGprocentPozadovano, PG)
 
                 'Pokud se voda nerovná nule
-            ElseIf ZAROVEN > 0 Then
-                ZAROVEN = 100 - PG - VG
-                nudVodaPozadovano.Value = vRozsahu(nudVodaPozadovano, ZAROVEN)
+            ElseIf Voda > 0 Then
+                Voda = 100 - PG - VG
+                nudVodaPozadovano.Value = vRozsahu(nudVodaPozadovano, Voda)
 
             Else
-                PG = 100 - ZAROVEN - VG
+                PG = 100 - Voda - VG
                 nudPGprocentPozadovano.Value = vRozsahu(nudPGprocentPozadovano, PG)
 
             End If
@@ -147,29 +127,24 @@ Partial Public Class michani
                 Return
             End If
             'Proměnné
-            Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
+            Dim Voda As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
-            Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
-            Dim A2 As Integer = Convert.ToInt32(nudAroma2Procent.Value)
-            Dim A3 As Integer = Convert.ToInt32(nudAroma3Procent.Value)
-            Dim A4 As Integer = Convert.ToInt32(nudAroma4Procent.Value)
-            Dim A5 As Integer = Convert.ToInt32(nudAroma5Procent.Value)
 
             'Pokud se VG nerovná nule
             If VG > 0 Then
                 ' Water changed. VG takes up the difference first, and PG only when VG is 0. With
                 ' both at 0, VG is set to 100 - water.
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 nudVGprocentPozadovano.Value = VG
 
                 'Pokud se PG nerovná nule
             ElseIf PG > 0 Then
-                PG = 100 - VG - ZAROVEN
+                PG = 100 - VG - Voda
                 nudPGprocentPozadovano.Value = PG
 
             Else
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 nudVGprocentPozadovano.Value = VG
 
             End If
@@ -177,29 +152,24 @@ Partial Public Class michani
 
         Catch ex As Exception
             'Proměnné
-            Dim ZAROVEN As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
+            Dim Voda As Integer = Convert.ToInt32(nudVodaPozadovano.Value)
             ' Catch path with the same rules as the try block, each result held inside its
             ' control's range; keep both in step.
             Dim VG As Integer = Convert.ToInt32(nudVGprocentPozadovano.Value)
             Dim PG As Integer = Convert.ToInt32(nudPGprocentPozadovano.Value)
-            Dim A1 As Integer = Convert.ToInt32(nudAroma1Procent.Value)
-            Dim A2 As Integer = Convert.ToInt32(nudAroma2Procent.Value)
-            Dim A3 As Integer = Convert.ToInt32(nudAroma3Procent.Value)
-            Dim A4 As Integer = Convert.ToInt32(nudAroma4Procent.Value)
-            Dim A5 As Integer = Convert.ToInt32(nudAroma5Procent.Value)
 
             'Pokud se VG nerovná nule
             If VG > 0 Then
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
                 'Pokud se PG nerovná nule
             ElseIf PG > 0 Then
-                PG = 100 - VG - ZAROVEN
+                PG = 100 - VG - Voda
                 nudPGprocentPozadovano.Value = vRozsahu(nudPGprocentPozadovano, PG)
 
             Else
-                VG = 100 - PG - ZAROVEN
+                VG = 100 - PG - Voda
                 nudVGprocentPozadovano.Value = vRozsahu(nudVGprocentPozadovano, VG)
 
             End If
@@ -246,10 +216,7 @@ Partial Public Class michani
         spocitej()
     End Sub
 
-    ''' <summary>
-    ''' Bound to nudKapek despite its name.
-    ''' </summary>
-    Private Sub NumericUpDown1_ValueChanged(sender As System.Object, e As System.EventArgs) Handles nudKapek.ValueChanged
+    Private Sub nudKapek_ValueChanged(sender As System.Object, e As System.EventArgs) Handles nudKapek.ValueChanged
         ' Zabrání přetečení 
         If prepinac = True Then
             Return
@@ -536,7 +503,7 @@ Partial Public Class michani
     Private Sub save_Click(sender As System.Object, e As System.EventArgs) Handles save.Click
         '' Funkce pro uložení receptu do souboru
 
-        Dim Dir As String = System.IO.Directory.GetCurrentDirectory().ToString()
+        Dim Dir As String = System.IO.Directory.GetCurrentDirectory()
 
         Dim myTable As New DataTable()
         Dim myData As New DataSet()

@@ -236,25 +236,25 @@ Partial Public Class michani
         ' The results box title follows the mix name, so the saved image shows it.
         gbVysledek.Text = txbJmeno.Text & ":"
     End Sub
-    Private Sub txbAroma5_TextChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma5.TextChanged
+    Private Sub txbAroma5_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma5.TextChanged
         ' While prepinac is True the label does not follow the textbox. michani_Shown sets it to
         ' False, so changes made before the form is first shown are not mirrored.
         If prepinac = True Then Exit Sub
         lblAroma5.Text = txbAroma5.Text
     End Sub
-    Private Sub txbAroma4_TextChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma4.TextChanged
+    Private Sub txbAroma4_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma4.TextChanged
         If prepinac = True Then Exit Sub
         lblAroma4.Text = txbAroma4.Text
     End Sub
-    Private Sub txbAroma3_TextChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma3.TextChanged
+    Private Sub txbAroma3_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma3.TextChanged
         If prepinac = True Then Exit Sub
         lblAroma3.Text = txbAroma3.Text
     End Sub
-    Private Sub txbAroma2_TextChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma2.TextChanged
+    Private Sub txbAroma2_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma2.TextChanged
         If prepinac = True Then Exit Sub
         lblAroma2.Text = txbAroma2.Text
     End Sub
-    Private Sub txbAroma1_TextChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma1.TextChanged
+    Private Sub txbAroma1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txbAroma1.TextChanged
         If prepinac = True Then Exit Sub
         lblAroma1.Text = txbAroma1.Text
     End Sub
@@ -364,7 +364,7 @@ Partial Public Class michani
         'uložení receptu
         If prepUloz = False Then
             If MsgBox("Všechna neuložená data budou ztracena. Chceš uložit recept?", MsgBoxStyle.YesNo, "Uložit?") = MsgBoxResult.Yes Then 'když ano
-                Dim cesta As String = System.IO.Directory.GetCurrentDirectory.ToString
+                Dim cesta As String = System.IO.Directory.GetCurrentDirectory
                 Dim tab As New DataTable(), ds As New DataSet()
 
                 ' Columns are added without a type, so they are String columns. Their names become
