@@ -13,7 +13,7 @@ Public Class Liquidy
     ''' This is the working directory when the form is created, not the program folder. A different
     ''' start directory reads and writes a different Liquids.dat.
     ''' </summary>
-    Dim cesta As String = IO.Directory.GetCurrentDirectory.ToString
+    Dim cesta As String = IO.Directory.GetCurrentDirectory
 
     Private vybranaRadka As Integer
 
@@ -84,41 +84,41 @@ Public Class Liquidy
             Dim nazev As String
             Dim vyrobce As String
 
-            Dim neni1 As Boolean
-            Dim neni2 As Boolean
+            Dim existujeNazev As Boolean
+            Dim existujeVyrobce As Boolean
 
 
             For i As Integer = 0 To tabulka.Rows.Count - 1
 
                 vyrobce = tabulka.Rows(i).Item("Vyrobce").ToString
                 nazev = tabulka.Rows(i).Item("Nazev").ToString
-                neni2 = False
+                existujeVyrobce = False
 
                 For j As Integer = 0 To nl.ComboBoxVyrobce.Items.Count - 1
 
 
                     If vyrobce = nl.ComboBoxVyrobce.Items.Item(j).ToString Then
-                        neni2 = True
+                        existujeVyrobce = True
                         Exit For
                     End If
                 Next
 
 
-                If neni2 = False Then nl.ComboBoxVyrobce.Items.Add(vyrobce)
-                neni2 = False
-                neni1 = False
+                If existujeVyrobce = False Then nl.ComboBoxVyrobce.Items.Add(vyrobce)
+                existujeVyrobce = False
+                existujeNazev = False
 
                 For j As Integer = 0 To nl.ComboBoxNazev.Items.Count - 1
 
                     If nazev = nl.ComboBoxNazev.Items.Item(j).ToString Then
-                        neni1 = True
+                        existujeNazev = True
                         Exit For
 
                     End If
                 Next
 
-                If neni1 = False Then nl.ComboBoxNazev.Items.Add(nazev)
-                neni1 = False
+                If existujeNazev = False Then nl.ComboBoxNazev.Items.Add(nazev)
+                existujeNazev = False
 
 
                 If nl.ComboBoxNazev.Items.Count = 0 Then nl.ComboBoxNazev.Items.Add(nazev)
@@ -141,14 +141,10 @@ Public Class Liquidy
                 liquidExistuje = False
 
                 If nl.ComboBoxVyrobce.Text = tabulka.Rows(i).Item("Vyrobce").ToString And nl.ComboBoxNazev.Text = tabulka.Rows(i).Item("Nazev").ToString Then liquidExistuje = True
-                Dim nl_on As Decimal
-
-                nl_on = nl.NumericUpDownObsahnikotinu.Value
-
                 ' Nicotine is compared as the Decimal's ToString against the stored text. Both
                 ' must format the same way, including the current culture's decimal separator.
-                If liquidExistuje = True And nl_on.ToString = tabulka.Rows(i).Item("Obsah nikotinu").ToString Then
-                    MsgBox("Tento liquid je již v databázi!", 16, Nothing)
+                If liquidExistuje = True And nl.NumericUpDownObsahnikotinu.Value.ToString = tabulka.Rows(i).Item("Obsah nikotinu").ToString Then
+                    MsgBox("Tento liquid je již v databázi!", MsgBoxStyle.Critical, Nothing)
                     Exit Sub
                 End If
 
@@ -156,11 +152,9 @@ Public Class Liquidy
             Next
 
 
-            Dim nl_obs As Decimal = nl.NumericUpDownObsahnikotinu.Value
-
             ' The description starts with a placeholder and the rating stays empty. In the
             ' overview this row appears in ListView4 until a rating is saved.
-            tabulka.Rows.Add(nl.ComboBoxVyrobce.Text, nl.ComboBoxNazev.Text, nl_obs.ToString, "Zatím nevyplněno...")
+            tabulka.Rows.Add(nl.ComboBoxVyrobce.Text, nl.ComboBoxNazev.Text, nl.NumericUpDownObsahnikotinu.Value.ToString, "Zatím nevyplněno...")
 
             VyberFirmy.Enabled = True
             VyberFirmy.Text = "Vyber výrobce liquidu..."
@@ -176,7 +170,7 @@ Public Class Liquidy
             VyberLiquidu.Text = ""
             VyberObsahuNikotinu.Text = ""
 
-            MsgBox("Liquid " & nl.ComboBoxVyrobce.Text & " " & nl.ComboBoxNazev.Text & " " & nl.NumericUpDownObsahnikotinu.Value.ToString & "mg/ml byl přidán do seznamu.", 64, Nothing)
+            MsgBox("Liquid " & nl.ComboBoxVyrobce.Text & " " & nl.ComboBoxNazev.Text & " " & nl.NumericUpDownObsahnikotinu.Value.ToString & "mg/ml byl přidán do seznamu.", MsgBoxStyle.Information, Nothing)
 
 
             RadioButtonGold.Checked = False
@@ -272,7 +266,7 @@ Public Class Liquidy
     End Sub
 
     Private Sub VyberObsahuNikotinu_SelectedIndexChanged(sender As Object, e As EventArgs) Handles VyberObsahuNikotinu.SelectedIndexChanged
-        Dim hodn As String
+        Dim hodnoceni As String
 
 
         ' Every row is scanned. If several rows match, the last one wins. If none matches,
@@ -284,13 +278,13 @@ Public Class Liquidy
                 ' Delete and save act on this index into tabulka.Rows, not on the combo contents.
                 vybranaRadka = i
                 TextBox1.Text = tabulka.Rows(i).Item("Text").ToString
-                hodn = tabulka.Rows(i).Item("Hodnoceni").ToString
+                hodnoceni = tabulka.Rows(i).Item("Hodnoceni").ToString
 
                 ' Any value other than "1", "2" or "3", including empty, leaves all three rating
                 ' buttons unchecked. The earlier handlers already cleared them.
-                If hodn = "1" Then RadioButtonGold.Checked = True
-                If hodn = "2" Then RadioButtonSilver.Checked = True
-                If hodn = "3" Then RadioButtonBronze.Checked = True
+                If hodnoceni = "1" Then RadioButtonGold.Checked = True
+                If hodnoceni = "2" Then RadioButtonSilver.Checked = True
+                If hodnoceni = "3" Then RadioButtonBronze.Checked = True
 
 
             End If
@@ -320,7 +314,7 @@ Public Class Liquidy
 
         If tabulka.Rows.Count > 0 Then
 
-            Dim vyr As String
+            Dim vyrobce As String
             Dim existuje As Boolean
 
             VyberFirmy.Items.Clear()
@@ -328,17 +322,17 @@ Public Class Liquidy
             For i As Integer = 0 To tabulka.Rows.Count - 1
 
                 existuje = False
-                vyr = tabulka.Rows(i).Item("Vyrobce").ToString
+                vyrobce = tabulka.Rows(i).Item("Vyrobce").ToString
 
                 For j As Integer = 0 To VyberFirmy.Items.Count - 1
-                    If vyr = VyberFirmy.Items.Item(j).ToString Then
+                    If vyrobce = VyberFirmy.Items.Item(j).ToString Then
                         existuje = True
                         Exit For
                     End If
 
                 Next
 
-                If existuje = False Then VyberFirmy.Items.Add(vyr)
+                If existuje = False Then VyberFirmy.Items.Add(vyrobce)
                 existuje = False
 
             Next
@@ -352,7 +346,7 @@ Public Class Liquidy
 
         If tabulka.Rows.Count > 0 AndAlso VyberFirmy.Text <> "" Then
 
-            Dim fi As String = VyberFirmy.Text
+            Dim firma As String = VyberFirmy.Text
 
 
             Dim nazev As String
@@ -362,7 +356,7 @@ Public Class Liquidy
 
             For i As Integer = 0 To tabulka.Rows.Count - 1
 
-                If fi = tabulka.Rows(i).Item("Vyrobce").ToString Then
+                If firma = tabulka.Rows(i).Item("Vyrobce").ToString Then
 
                     existuje = False
                     nazev = tabulka.Rows(i).Item("Nazev").ToString
@@ -393,8 +387,8 @@ Public Class Liquidy
 
         If tabulka.Rows.Count > 0 AndAlso VyberFirmy.Text <> "" And VyberLiquidu.Text <> "" Then
 
-            Dim fi As String = VyberFirmy.Text
-            Dim liq As String = VyberLiquidu.Text
+            Dim firma As String = VyberFirmy.Text
+            Dim liquid As String = VyberLiquidu.Text
 
 
             Dim obsah As String
@@ -405,7 +399,7 @@ Public Class Liquidy
             For i As Integer = 0 To tabulka.Rows.Count - 1
 
 
-                If fi = tabulka.Rows(i).Item("Vyrobce") And liq = tabulka.Rows(i).Item("Nazev").ToString Then
+                If firma = tabulka.Rows(i).Item("Vyrobce") And liquid = tabulka.Rows(i).Item("Nazev").ToString Then
 
                     existuje = False
                     obsah = tabulka.Rows(i).Item("Obsah nikotinu").ToString
@@ -475,11 +469,11 @@ Public Class Liquidy
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles ButtonUlozitText. It stores the text and rating into the row
+    ''' Stores the text and rating into the row
     ''' at vybranaRadka. If no rating button is checked, the old rating is kept. Afterwards the
     ''' whole selection is reset.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles ButtonUlozitText.Click
+    Private Sub ButtonUlozitText_Click(sender As Object, e As EventArgs) Handles ButtonUlozitText.Click
 
         tabulka.Rows(vybranaRadka).Item("Text") = TextBox1.Text
 
@@ -514,7 +508,7 @@ Public Class Liquidy
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         Close()
 

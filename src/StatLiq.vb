@@ -51,7 +51,7 @@ Public Class StatLiq
         Try
             ' The path is built from the process's current directory at the time of the call, not
             ' from the program's folder.
-            Dim dir = System.IO.Directory.GetCurrentDirectory().ToString & "\" & "StatLiq.dat"
+            Dim dir = System.IO.Directory.GetCurrentDirectory() & "\" & "StatLiq.dat"
 
             If Not IO.File.Exists(dir) Then
                 Dim writer = New IO.StreamWriter(dir)
@@ -90,9 +90,9 @@ Public Class StatLiq
 
         ' Set only when the header matches a known palette name. Only then is the header line
         ' skipped before the rows are read.
-        Dim font As Boolean = False
+        Dim hlavickaPalety As Boolean = False
 
-        Dim dir = System.IO.Directory.GetCurrentDirectory().ToString & "\" & "StatLiq.dat"
+        Dim dir = System.IO.Directory.GetCurrentDirectory() & "\" & "StatLiq.dat"
 
         'Projde soubor s databasí a zároveň zkontroluje, jestli soubor existuje (vytvoření je vždy před samotným zobrazením databáze)
         If Not IO.File.Exists(dir) Then
@@ -106,62 +106,62 @@ Public Class StatLiq
         ' including "GrayScale" with a capital S.
         If head = "Bright" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Bright
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "GrayScale" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Grayscale
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "Excel" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Excel
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "Light" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Light
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "Pastel" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Pastel
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "EarthTones" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.EarthTones
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "SemiTransparent" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.SemiTransparent
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "Berry" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Berry
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "Chocolate" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Chocolate
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "Fire" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.Fire
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "SeaGreen" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.SeaGreen
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
         If head = "BrightPastel" Then
             Me.Chart1.Series.Item(0).Palette = DataVisualization.Charting.ChartColorPalette.BrightPastel
-            font = True
+            hlavickaPalety = True
             barvy = head
         End If
 
@@ -171,8 +171,8 @@ Public Class StatLiq
 
         ' A first line that matches no palette name is not skipped, so it is read as the first
         ' row's name.
-        If font = True Then
-            Dim headder As String = sr.ReadLine
+        If hlavickaPalety = True Then
+            sr.ReadLine()
         End If
 
         ' Each row takes exactly five lines, in the same order ulozto writes them: name, total,
@@ -461,17 +461,17 @@ Public Class StatLiq
             Exit Sub
         End If
         Dim pocet As Integer = Listview1.Items.Count
-        Dim o As Integer
+        Dim i As Integer
         Dim celkem, zbyva, procenta As Double
 
         celkem = 0
         zbyva = 0
         procenta = 0
 
-        For o = 0 To Listview1.Items.Count - 1
-            celkem += CDbl(Listview1.Items.Item(o).SubItems(1).Text)
-            zbyva += CDbl(Listview1.Items.Item(o).SubItems(2).Text)
-            procenta += CDbl(Listview1.Items.Item(o).SubItems(4).Text)
+        For i = 0 To Listview1.Items.Count - 1
+            celkem += CDbl(Listview1.Items.Item(i).SubItems(1).Text)
+            zbyva += CDbl(Listview1.Items.Item(i).SubItems(2).Text)
+            procenta += CDbl(Listview1.Items.Item(i).SubItems(4).Text)
         Next
 
 
@@ -519,7 +519,7 @@ Public Class StatLiq
     ''' <summary>
     ''' Saves the empty list at once, so the cleared table also persists in StatLiq.dat.
     ''' </summary>
-    Private Sub ToolStripButton4_Click_1(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
         If MsgBox("Opravdu chceš vymazat celou tabulku?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Listview1.Items.Clear()
             Listview1.Refresh()
@@ -600,13 +600,12 @@ Public Class StatLiq
 
             'Zjištění nejvyšší hodnoty v tabulce
             Dim Vyska As Double = 1
-            Dim Iy As Integer
-            For Iy = 0 To Me.Listview1.Items.Count - 1
+            For i = 0 To Me.Listview1.Items.Count - 1
                 ' Each row first raises Vyska if its remaining ml is larger, then rounds Vyska up
                 ' to the next multiple of 5. A value already on a multiple stays as it is, because
                 ' x starts at 0. Example: a largest remaining of 12 ml gives an axis maximum of
                 ' 15, 10 stays 10, and the starting value 1 becomes 5.
-                If CDbl(Me.Listview1.Items.Item(Iy).SubItems(2).Text) > Vyska Then Vyska = CDbl(Me.Listview1.Items.Item(Iy).SubItems(2).Text)
+                If CDbl(Me.Listview1.Items.Item(i).SubItems(2).Text) > Vyska Then Vyska = CDbl(Me.Listview1.Items.Item(i).SubItems(2).Text)
                 Dim x As Integer = 0
                 Do While x <= 5
                     If (Vyska + x) Mod 5 = 0 Then
@@ -645,7 +644,7 @@ Public Class StatLiq
             'Vytvoření datasetu
             Dim ds As New DataSet()
             Dim dt As New DataTable()
-            Dim dir As String = System.IO.Directory.GetCurrentDirectory().ToString
+            Dim dir As String = System.IO.Directory.GetCurrentDirectory()
 
             dt.Columns.Add("Vyrobce")
             dt.Columns.Add("Nazev")
@@ -670,8 +669,8 @@ Public Class StatLiq
 
             For i As Integer = 0 To dt.Rows.Count - 1
                 Dim item As New ListViewItem
-                Dim toop As String = dt.Rows(i)("Vyrobce") & " - " & dt.Rows(i)("Nazev") & " " & "(" & dt.Rows(i)("Obsah nikotinu") & " mg/ml)"
-                item.Text = toop
+                Dim nazev As String = dt.Rows(i)("Vyrobce") & " - " & dt.Rows(i)("Nazev") & " " & "(" & dt.Rows(i)("Obsah nikotinu") & " mg/ml)"
+                item.Text = nazev
                 item.SubItems.Add(10)
                 item.SubItems.Add(10)
                 item.SubItems.Add(0)
@@ -719,7 +718,7 @@ Public Class StatLiq
             'Vytvoření datasetu
             Dim ds As New DataSet()
             Dim dt As New DataTable()
-            Dim dir As String = System.IO.Directory.GetCurrentDirectory().ToString
+            Dim dir As String = System.IO.Directory.GetCurrentDirectory()
 
             dt.Columns.Add("Vyrobce")
             dt.Columns.Add("Nazev")
@@ -743,8 +742,8 @@ Public Class StatLiq
 
             For i As Integer = 0 To dt.Rows.Count - 1
                 Dim item As New ListViewItem
-                Dim toop As String = dt.Rows(i)("Vyrobce") & " - " & dt.Rows(i)("Nazev") & " " & "(" & dt.Rows(i)("Obsah nikotinu") & " mg/ml)"
-                item.Text = toop
+                Dim nazev As String = dt.Rows(i)("Vyrobce") & " - " & dt.Rows(i)("Nazev") & " " & "(" & dt.Rows(i)("Obsah nikotinu") & " mg/ml)"
+                item.Text = nazev
                 item.SubItems.Add(10)
                 item.SubItems.Add(10)
                 item.SubItems.Add(0)

@@ -3,7 +3,7 @@ Public Class pridatNektereLiquidy
     Private Sub pridatNektereLiquidy_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim ds As DataSet = New DataSet()
         Dim lqdt = New DataTable() ' liquids data table
-        Dim curDir As String = IO.Directory.GetCurrentDirectory.ToString
+        Dim curDir As String = IO.Directory.GetCurrentDirectory
 
         ' Column names must match the fields in Liquids.dat; the label below reads Vyrobce, Nazev
         ' and Obsah nikotinu.
@@ -23,11 +23,11 @@ Public Class pridatNektereLiquidy
         lqdt.ReadXml(curDir & "/Liquids.dat")
 
         For i = 0 To lqdt.Rows.Count - 1 Step 1
-            Dim vyrobce As String
+            Dim popisek As String
             Dim lvi As New ListViewItem
             ' Label format, e.g. maker "A", name "B", strength 12 gives "A - B (12 mg/ml)".
-            vyrobce = lqdt.Rows(i).Item("Vyrobce") & " - " & lqdt.Rows(i).Item("Nazev") & " (" & lqdt.Rows(i).Item("Obsah nikotinu") & " mg/ml)"
-            lvi.Text = vyrobce
+            popisek = lqdt.Rows(i).Item("Vyrobce") & " - " & lqdt.Rows(i).Item("Nazev") & " (" & lqdt.Rows(i).Item("Obsah nikotinu") & " mg/ml)"
+            lvi.Text = popisek
             ' The view is List, so these subitems are never displayed.
             lvi.SubItems.Add(10)
             lvi.SubItems.Add(10)
@@ -49,11 +49,9 @@ Public Class pridatNektereLiquidy
         ReDim vybrane(0 To ListView1.CheckedItems.Count - 1)
 
         For i = 0 To ListView1.Items.Count - 1 Step 1
-            Dim str As String
             If ListView1.Items(i).Checked = True Then
                 ' vybrane keeps the displayed label, in list order.
-                str = ListView1.Items(i).Text
-                vybrane(pocet) = str
+                vybrane(pocet) = ListView1.Items(i).Text
                 pocet = pocet + 1
             End If
         Next
