@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class GrafFullScreen
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub GrafFullScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Chart1.Series(0).Points.Clear()
         Chart1.Series(2).Points.Clear()
         Chart1.Series(3).Points.Clear()
@@ -21,15 +21,6 @@ Public Class GrafFullScreen
         Dim startky As Integer
         Dim startkyProkourene As Integer
 
-
-        For i = 0 To (HlavniForm.Listview1.Items.Count - 1)
-
-        Next
-
-
-        If HlavniForm.Listview1.Items.Count Then
-
-        End If
 
         Dim celkova_ztrata As Double
         celkova_ztrata = 0

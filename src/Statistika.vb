@@ -7,7 +7,6 @@ Public Class Statistika
     Dim puvodneVykourenoDenneCigaret As Integer
     Dim cigaVybrane As String
     Dim cigaVlastni As String
-    Dim barvyKnicemu As String
     Dim cenaCigaret As Integer
     Dim datumPrvni As Date
     Dim datumPosledni As Date
@@ -77,36 +76,36 @@ Public Class Statistika
         Me.Location = bod
 
         ' The ReadLine calls must follow the layout of database.dat: cigarettes per pack, original
-        ' daily cigarettes, two cigarette lines, seven lines read and discarded into barvyKnicemu,
-        ' then the pack price. Records start only after these twelve header lines.
+        ' daily cigarettes, two cigarette lines, seven colour lines skipped, then the pack price.
+        ' Records start only after these twelve header lines.
         Dim stream As New System.IO.StreamReader("database.dat")
         intKusuVkrabce = stream.ReadLine
 
         puvodneVykourenoDenneCigaret = stream.ReadLine
         cigaVybrane = stream.ReadLine
         cigaVlastni = stream.ReadLine
-        barvyKnicemu = stream.ReadLine
-        barvyKnicemu = stream.ReadLine
-        barvyKnicemu = stream.ReadLine
-        barvyKnicemu = stream.ReadLine
-        barvyKnicemu = stream.ReadLine
-        barvyKnicemu = stream.ReadLine
-        barvyKnicemu = stream.ReadLine
+        stream.ReadLine()
+        stream.ReadLine()
+        stream.ReadLine()
+        stream.ReadLine()
+        stream.ReadLine()
+        stream.ReadLine()
+        stream.ReadLine()
 
         cenaCigaret = stream.ReadLine
 
         Dim Datum As String
-        Dim kolikVykourenoS As String
-        Dim kolikVykourenoE As String
-        Dim kolikVykourenoO As String
+        Dim vykourenoStartek As String
+        Dim utracenoEkoureni As String
+        Dim koupenoKrabicek As String
         Dim poznamka As String
         Dim listItem As ListViewItem
         Dim srovnani As Double = 0
         Dim startekIntCelkem As Integer
-        Dim elektroIntCelkem As Integer
+        Dim ekoureniZaDesetDni As Integer
         Dim celkemKrabicek As Integer
-        Dim puvodneVykourenoCigaretCelkem As Integer
-        Dim EcigaPokryla As Integer
+        Dim vykourenoZaDesetDni As Integer
+        Dim utracenoZaKrabicky As Integer
 
 
         ' Each record is five lines: date, cigarettes smoked, e-smoking spend, packs bought,
@@ -114,28 +113,28 @@ Public Class Statistika
         ' earliest and latest dates.
         While Not stream.EndOfStream
             Datum = stream.ReadLine()
-            kolikVykourenoS = stream.ReadLine
-            kolikVykourenoE = stream.ReadLine()
-            kolikVykourenoO = stream.ReadLine()
+            vykourenoStartek = stream.ReadLine
+            utracenoEkoureni = stream.ReadLine()
+            koupenoKrabicek = stream.ReadLine()
             poznamka = stream.ReadLine
 
             listItem = New ListViewItem()
 
             listItem.Text = CDate(Datum).ToShortDateString
-            listItem.SubItems.Add(kolikVykourenoS)
-            listItem.SubItems.Add(kolikVykourenoE)
-            listItem.SubItems.Add(kolikVykourenoO)
+            listItem.SubItems.Add(vykourenoStartek)
+            listItem.SubItems.Add(utracenoEkoureni)
+            listItem.SubItems.Add(koupenoKrabicek)
             listItem.SubItems.Add(poznamka)
             ' With a String on the left, + adds numerically here. For example, "50" plus 2 packs
             ' at 100 gives 250.
-            listItem.SubItems.Add(kolikVykourenoE + kolikVykourenoO * cenaCigaret)
+            listItem.SubItems.Add(utracenoEkoureni + koupenoKrabicek * cenaCigaret)
 
-            listItem.SubItems.Add(Math.Round(kolikVykourenoS * (cenaCigaret / intKusuVkrabce)))
+            listItem.SubItems.Add(Math.Round(vykourenoStartek * (cenaCigaret / intKusuVkrabce)))
             ' Running balance: each row subtracts that day's spending and adds what the original
             ' habit would have cost, read from the main form's text boxes. At 100 Kč per
             ' 20-cigarette pack and 20 a day, that is +100; a day spending 250 moves the balance
             ' by -150.
-            srovnani = srovnani - (kolikVykourenoE + kolikVykourenoO * cenaCigaret) + (HlavniForm.cenaStartek.Text / HlavniForm.pocetCigaretVkrabce.Text * HlavniForm.txbPuvodneVykoureno.Text)
+            srovnani = srovnani - (utracenoEkoureni + koupenoKrabicek * cenaCigaret) + (HlavniForm.cenaStartek.Text / HlavniForm.pocetCigaretVkrabce.Text * HlavniForm.txbPuvodneVykoureno.Text)
 
 
             ' Positive balances get an explicit plus sign; zero and negative values keep their own
@@ -143,8 +142,8 @@ Public Class Statistika
             If srovnani > 0 Then listItem.SubItems.Add("+" & Math.Round(srovnani).ToString)
             If srovnani <= 0 Then listItem.SubItems.Add(Math.Round(srovnani))
             ' Green marks a day without a cigarette; salmon marks a day with any.
-            If kolikVykourenoS = 0 Then listItem.BackColor = Color.LightGreen
-            If kolikVykourenoS > 0 Then listItem.BackColor = Color.LightSalmon
+            If vykourenoStartek = 0 Then listItem.BackColor = Color.LightGreen
+            If vykourenoStartek > 0 Then listItem.BackColor = Color.LightSalmon
             Listview2.Items.Add(listItem)
         End While
         stream.Close()
@@ -217,7 +216,7 @@ Public Class Statistika
 
         Dim vyp As New StringBuilder ' vyp = vypis statistiky
         ' Money spent on bought packs: packs times pack price.
-        EcigaPokryla = krabicekCelkem * cenaCigaret
+        utracenoZaKrabicky = krabicekCelkem * cenaCigaret
 
         ' Cost if the original daily count had been kept for every row.
         Dim vykourenoOriginálCela As Double = Listview2.Items.Count * puvodneVykourenoDenneCigaret * (cenaCigaret / intKusuVkrabce)
@@ -233,21 +232,20 @@ Public Class Statistika
         ' Count-1 select them.
         If Listview2.Items.Count > 10 Then
             For i = -10 To -1
-                ' This variable holds the cigarettes smoked in the last ten rows.
-                puvodneVykourenoCigaretCelkem += CInt(Listview2.Items(Listview2.Items.Count + i).SubItems(1).Text)
-                elektroIntCelkem += CInt(Listview2.Items(Listview2.Items.Count + i).SubItems(2).Text)
+                vykourenoZaDesetDni += CInt(Listview2.Items(Listview2.Items.Count + i).SubItems(1).Text)
+                ekoureniZaDesetDni += CInt(Listview2.Items(Listview2.Items.Count + i).SubItems(2).Text)
             Next
-            vyp.AppendLine("Za posledních deset dní jsi vykouřil(a) " + puvodneVykourenoCigaretCelkem.ToString + " cigaret z původních " + (puvodneVykourenoDenneCigaret * 10).ToString + ". To znamená snížení na " + (Math.Round(puvodneVykourenoCigaretCelkem / 10 / puvodneVykourenoDenneCigaret * 100).ToString + " % původních (o " + (100 - Math.Round(puvodneVykourenoCigaretCelkem / 10 / puvodneVykourenoDenneCigaret * 100)).ToString + " % méně)."))
+            vyp.AppendLine("Za posledních deset dní jsi vykouřil(a) " + vykourenoZaDesetDni.ToString + " cigaret z původních " + (puvodneVykourenoDenneCigaret * 10).ToString + ". To znamená snížení na " + (Math.Round(vykourenoZaDesetDni / 10 / puvodneVykourenoDenneCigaret * 100).ToString + " % původních (o " + (100 - Math.Round(vykourenoZaDesetDni / 10 / puvodneVykourenoDenneCigaret * 100)).ToString + " % méně)."))
         End If
 
         ' Append without a newline, so the ten-day sentence continues the same line. With ten rows
         ' or fewer, the next sentence joins it instead.
         vyp.Append("Průměrně denně prokouříš " + Math.Round(zaEcigaCelkem / Listview2.Items.Count + vykourenoSkutecne / Listview2.Items.Count).ToString + " Kč z původních " + Math.Round(puvodneVykourenoDenneCigaret * (cenaCigaret / intKusuVkrabce)).ToString + " Kč. ")
-        If Listview2.Items.Count > 10 Then vyp.AppendLine("Za posledních deset dní je denní průměr " + (Math.Round(elektroIntCelkem / 10) + Math.Round(puvodneVykourenoCigaretCelkem * (cenaCigaret / intKusuVkrabce) / 10)).ToString + " Kč.")
+        If Listview2.Items.Count > 10 Then vyp.AppendLine("Za posledních deset dní je denní průměr " + (Math.Round(ekoureniZaDesetDni / 10) + Math.Round(vykourenoZaDesetDni * (cenaCigaret / intKusuVkrabce) / 10)).ToString + " Kč.")
         vyp.AppendLine("Z " + (PocetDniOdDo + 1).ToString + " dní bylo " + celkemDniBezCiga.ToString + " dní bez jediné cigarety. V kuse nejdéle " + nekourenoVkuse.ToString + " dní.")
         vyp.Append("Průměrně denně vykouříš " + Math.Round(startekCelkem / Listview2.Items.Count).ToString + " cigaret z původních " + puvodneVykourenoDenneCigaret.ToString + " .")
-        If Listview2.Items.Count > 10 Then vyp.AppendLine("Průměr za posledních deset dní je " + Math.Round(puvodneVykourenoCigaretCelkem / 10).ToString + " cigaret denně.")
-        vyp.AppendLine("Za  cigarety celkem utraceno " + EcigaPokryla.ToString + " Kč (prokouřeno " + Math.Round(vykourenoSkutecne).ToString + " Kč) z předpokládaných " + vykourenoOriginálCela.ToString + " Kč. To znamená ušetřených " + (vykourenoOriginálCela - EcigaPokryla).ToString + " Kč ( " + Math.Round(vykourenoOriginálCela - vykourenoSkutecne).ToString + " Kč).")
+        If Listview2.Items.Count > 10 Then vyp.AppendLine("Průměr za posledních deset dní je " + Math.Round(vykourenoZaDesetDni / 10).ToString + " cigaret denně.")
+        vyp.AppendLine("Za  cigarety celkem utraceno " + utracenoZaKrabicky.ToString + " Kč (prokouřeno " + Math.Round(vykourenoSkutecne).ToString + " Kč) z předpokládaných " + vykourenoOriginálCela.ToString + " Kč. To znamená ušetřených " + (vykourenoOriginálCela - utracenoZaKrabicky).ToString + " Kč ( " + Math.Round(vykourenoOriginálCela - vykourenoSkutecne).ToString + " Kč).")
 
         ' This average divides by the date span plus one, while the averages above divide by the
         ' row count.
@@ -255,9 +253,9 @@ Public Class Statistika
 
         ' The e-smoking spend is compared with the saving on cigarettes, which is the expected
         ' cost minus the packs bought. The figure in parentheses uses the value actually smoked.
-        If zaEcigaCelkem = vykourenoOriginálCela - EcigaPokryla Then vyp.AppendLine("Z toho vyplývá že jsi přesne na svém")
-        If zaEcigaCelkem > vykourenoOriginálCela - EcigaPokryla Then vyp.AppendLine("Z toho vyplývá celková ztráta " + Math.Round(zaEcigaCelkem - (vykourenoOriginálCela - EcigaPokryla)).ToString + " Kč ( " + Math.Abs(Math.Round(zaEcigaCelkem - (vykourenoOriginálCela - vykourenoSkutecne))).ToString + " Kč).")
-        If zaEcigaCelkem < vykourenoOriginálCela - EcigaPokryla Then vyp.AppendLine("Z toho vyplývá, že celkový zisk je " + Math.Round((vykourenoOriginálCela - EcigaPokryla - zaEcigaCelkem)).ToString + " Kč ( " + Math.Round((vykourenoOriginálCela - vykourenoSkutecne - zaEcigaCelkem)).ToString + " Kč).")
+        If zaEcigaCelkem = vykourenoOriginálCela - utracenoZaKrabicky Then vyp.AppendLine("Z toho vyplývá že jsi přesne na svém")
+        If zaEcigaCelkem > vykourenoOriginálCela - utracenoZaKrabicky Then vyp.AppendLine("Z toho vyplývá celková ztráta " + Math.Round(zaEcigaCelkem - (vykourenoOriginálCela - utracenoZaKrabicky)).ToString + " Kč ( " + Math.Abs(Math.Round(zaEcigaCelkem - (vykourenoOriginálCela - vykourenoSkutecne))).ToString + " Kč).")
+        If zaEcigaCelkem < vykourenoOriginálCela - utracenoZaKrabicky Then vyp.AppendLine("Z toho vyplývá, že celkový zisk je " + Math.Round((vykourenoOriginálCela - utracenoZaKrabicky - zaEcigaCelkem)).ToString + " Kč ( " + Math.Round((vykourenoOriginálCela - vykourenoSkutecne - zaEcigaCelkem)).ToString + " Kč).")
 
 
         ' cenaCigaret / intKusuVkrabce * puvodneVykourenoDenneCigaret is the former habit's daily
@@ -273,7 +271,7 @@ Public Class Statistika
             vyp.AppendLine("Poslední nákup E-potřeb (kdyz nebudes kouřit pyro) se ti zaplatí za " + dobaDoNakupu.ToString + " dní")
         End If
 
-        Dim celoucena As Integer = EcigaPokryla + zaEcigaCelkem
+        Dim celoucena As Integer = utracenoZaKrabicky + zaEcigaCelkem
 
 
         Dim prumer As Integer = Math.Round(celoucena / (PocetDniOdDo + 1))
@@ -315,28 +313,28 @@ Public Class Statistika
 
 
     Private Sub Listview2_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Listview2.MouseMove
-        Dim i = Listview2.GetItemAt(e.X, e.Y)
+        Dim polozka = Listview2.GetItemAt(e.X, e.Y)
         ' The tooltip is rebuilt only when the pointer moves onto a different row, so moving
         ' within one row does not reset it.
-        If i Is m_hoveredItem Then Exit Sub
+        If polozka Is m_hoveredItem Then Exit Sub
 
 
-        m_hoveredItem = i
+        m_hoveredItem = polozka
         ' Over empty space the tooltip is removed, and the next row hovered builds a new one.
-        If i Is Nothing Then
+        If polozka Is Nothing Then
             ToolTip1.RemoveAll()
             Exit Sub
         End If
 
         Dim str As New StringBuilder
-        str.Append("Datum: " + i.SubItems(0).Text + Environment.NewLine +
-                "Vykouřeno startek: " + i.SubItems(1).Text + Environment.NewLine +
-                "Utraceno za E-kouření: " + i.SubItems(2).Text + Environment.NewLine +
-                "Koupeno krabiček: " + i.SubItems(3).Text + Environment.NewLine +
-                "Komentář: " + i.SubItems(4).Text + Environment.NewLine +
-                "Celkem utraceno: " + i.SubItems(5).Text + " Kč" + Environment.NewLine +
-                "Celkem prokouřeno: " + i.SubItems(6).Text + " Kč" + Environment.NewLine +
-                "Bilance: " + i.SubItems(7).Text + " Kč")
+        str.Append("Datum: " + polozka.SubItems(0).Text + Environment.NewLine +
+                "Vykouřeno startek: " + polozka.SubItems(1).Text + Environment.NewLine +
+                "Utraceno za E-kouření: " + polozka.SubItems(2).Text + Environment.NewLine +
+                "Koupeno krabiček: " + polozka.SubItems(3).Text + Environment.NewLine +
+                "Komentář: " + polozka.SubItems(4).Text + Environment.NewLine +
+                "Celkem utraceno: " + polozka.SubItems(5).Text + " Kč" + Environment.NewLine +
+                "Celkem prokouřeno: " + polozka.SubItems(6).Text + " Kč" + Environment.NewLine +
+                "Bilance: " + polozka.SubItems(7).Text + " Kč")
 
         ToolTip1.SetToolTip(Listview2, str.ToString())
     End Sub

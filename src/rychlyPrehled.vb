@@ -16,14 +16,14 @@ Public Class rychlyPrehled
         RadioButtonCelkoveNaklady.Checked = True
 
         ' vytvoreni dat souboru -Kontrola existence a jeji velikosti
-        Dim win As String
-        win = System.IO.Directory.GetCurrentDirectory() + "\dataqw.dat"
-        If Not System.IO.File.Exists(win) Then
+        Dim cesta As String
+        cesta = System.IO.Directory.GetCurrentDirectory() + "\dataqw.dat"
+        If Not System.IO.File.Exists(cesta) Then
             MsgBox("Neexistuje soubor s databazí. Vytvářím nový...", MsgBoxStyle.Critical)
-            Dim fileX As System.IO.FileStream = System.IO.File.Create(win)
+            Dim fileX As System.IO.FileStream = System.IO.File.Create(cesta)
             fileX.Close()
 
-            Dim objWriter As New System.IO.StreamWriter(win)
+            Dim objWriter As New System.IO.StreamWriter(cesta)
             ' The nine lines form the file layout and must stay in the same order as the reads
             ' below and the writes in uloz. The values match the designer defaults.
             objWriter.WriteLine(20)
@@ -39,13 +39,13 @@ Public Class rychlyPrehled
             objWriter.Close()
         End If
         ' A file that exists but is empty is rewritten with the same defaults.
-        Dim velkostSouboru As Integer = FileLen(win)
+        Dim velkostSouboru As Integer = FileLen(cesta)
         If velkostSouboru < 1 Then
             MsgBox("Soubor s databází má nulovou velikost. Vytvářím nový...", MsgBoxStyle.Critical)
-            Dim fileX As System.IO.FileStream = System.IO.File.Create(win)
+            Dim fileX As System.IO.FileStream = System.IO.File.Create(cesta)
             fileX.Close()
 
-            Dim objWriter As New System.IO.StreamWriter(win)
+            Dim objWriter As New System.IO.StreamWriter(cesta)
             objWriter.WriteLine(20)
             objWriter.WriteLine(vcera)
             objWriter.WriteLine(65)
@@ -59,26 +59,26 @@ Public Class rychlyPrehled
         End If
 
         ' načtení ze souboru
-        Dim objReaderXX As New System.IO.StreamReader("dataqw.dat")
+        Dim reader As New System.IO.StreamReader("dataqw.dat")
         ' Each line is converted implicitly from its string. A value outside a control's
         ' Minimum/Maximum throws, and this handler does not catch it.
-        numUpDownPuvodneDenneVykourenoCigaret.Value = objReaderXX.ReadLine()
-        DateTimePickerDatumPrechoduNaEkoureni.Value = objReaderXX.ReadLine()
-        NumUpDownCenaKrabickyCigaret.Value = objReaderXX.ReadLine()
-        NumUpDownPocetCigaretVkrabicce.Value = objReaderXX.ReadLine()
+        numUpDownPuvodneDenneVykourenoCigaret.Value = reader.ReadLine()
+        DateTimePickerDatumPrechoduNaEkoureni.Value = reader.ReadLine()
+        NumUpDownCenaKrabickyCigaret.Value = reader.ReadLine()
+        NumUpDownPocetCigaretVkrabicce.Value = reader.ReadLine()
 
         ' Setting each control raises its change handler, which recalculates with half-loaded
         ' inputs. The call after the reader closes gives the final result.
-        MaskedTextBox1.Text = objReaderXX.ReadLine()
+        MaskedTextBox1.Text = reader.ReadLine()
 
-        NumericUpDownCenaLiquidu.Value = objReaderXX.ReadLine()
-        NumericUpDownMnozstviLiquidu.Value = objReaderXX.ReadLine()
-        NumericUpDownDenniSpotrebaLiquidu.Value = objReaderXX.ReadLine()
+        NumericUpDownCenaLiquidu.Value = reader.ReadLine()
+        NumericUpDownMnozstviLiquidu.Value = reader.ReadLine()
+        NumericUpDownDenniSpotrebaLiquidu.Value = reader.ReadLine()
 
-        MaskedTextBoxCenaHW.Text = objReaderXX.ReadLine()
+        MaskedTextBoxCenaHW.Text = reader.ReadLine()
 
         ' uzavření souboru
-        objReaderXX.Close()
+        reader.Close()
 
         spocitej()
 
@@ -92,7 +92,6 @@ Public Class rychlyPrehled
     Sub spocitej()
         Dim celkoveNaklady As Integer
         Try
-            Dim puvodneNaklady As Integer
             Dim datumEK As Date
             Dim datumDnes As Date
             Dim cenaCigaret As Integer
@@ -105,7 +104,7 @@ Public Class rychlyPrehled
             ' The round trip through a short date string drops the time of day, so the day count
             ' depends only on calendar dates.
             datumEK = DateTimePickerDatumPrechoduNaEkoureni.Value.ToShortDateString() ' 12.3.2015 0:0.0
-            puvodneNaklady = Convert.ToInt32(NumUpDownCenaKrabickyCigaret.Value) ' XX,0
+            cenaCigaret = Convert.ToInt32(NumUpDownCenaKrabickyCigaret.Value) ' XX,0
             pocetKusuVBalicku = Convert.ToInt32(NumUpDownPocetCigaretVkrabicce.Value) ' XX,0
             datumDnes = Today
 
@@ -116,18 +115,18 @@ Public Class rychlyPrehled
             End If
             If RadioButton1.Checked = True Then
                 ' Daily liquid cost. Example: 100 Kč / 10 ml * 4 ml a day = 40 Kč a day.
-                Dim reg As Decimal = (NumericUpDownCenaLiquidu.Value / NumericUpDownMnozstviLiquidu.Value) * NumericUpDownDenniSpotrebaLiquidu.Value
+                Dim denneZaLiquid As Decimal = (NumericUpDownCenaLiquidu.Value / NumericUpDownMnozstviLiquidu.Value) * NumericUpDownDenniSpotrebaLiquidu.Value
 
                 ' Hardware price plus daily liquid cost for each day. Example: 1800 + 30 * 40 =
                 ' 3000.
-                celkoveNaklady = Convert.ToInt32(CInt(MaskedTextBoxCenaHW.Text) + (dny * reg))
+                celkoveNaklady = Convert.ToInt32(CInt(MaskedTextBoxCenaHW.Text) + (dny * denneZaLiquid))
             End If
 
             TextBox5.Text = Math.Round(dny) ' pocet dni
             TextBox1.Text = Math.Round(celkoveNaklady) ' Naklady celkem za E-kouření
             ' VB's "/" on integers yields a Double, so the per-cigarette price is not truncated.
             ' Example: 65 Kč / 20 per pack * 20 a day = 65 Kč a day; over 30 days that is 1950.
-            usetrene = Math.Round(dny * (puvodneNaklady / pocetKusuVBalicku * dennePuvodneCigaret)) ' ušetřené množství
+            usetrene = Math.Round(dny * (cenaCigaret / pocetKusuVBalicku * dennePuvodneCigaret)) ' ušetřené množství
             TextBox2.Text = usetrene.ToString ' Ušetřené náklady na Pyro kouření
             If CInt(TextBox2.Text) < 0 Then
                 TextBox2.ForeColor = Drawing.Color.Red
@@ -253,23 +252,23 @@ Public Class rychlyPrehled
         End If
 
         ' Uložení z formuláře do souboru
-        Dim objWriterXX As New System.IO.StreamWriter("dataqw.dat")
+        Dim writer As New System.IO.StreamWriter("dataqw.dat")
 
-        objWriterXX.WriteLine(numUpDownPuvodneDenneVykourenoCigaret.Value)
+        writer.WriteLine(numUpDownPuvodneDenneVykourenoCigaret.Value)
         ' The full date and time are written and parsed back in the current culture when the form
         ' loads.
-        objWriterXX.WriteLine(DateTimePickerDatumPrechoduNaEkoureni.Value)
-        objWriterXX.WriteLine(NumUpDownCenaKrabickyCigaret.Value)
-        objWriterXX.WriteLine(NumUpDownPocetCigaretVkrabicce.Value)
+        writer.WriteLine(DateTimePickerDatumPrechoduNaEkoureni.Value)
+        writer.WriteLine(NumUpDownCenaKrabickyCigaret.Value)
+        writer.WriteLine(NumUpDownPocetCigaretVkrabicce.Value)
 
-        objWriterXX.WriteLine(MaskedTextBox1.Text)
+        writer.WriteLine(MaskedTextBox1.Text)
 
-        objWriterXX.WriteLine(NumericUpDownCenaLiquidu.Value)
-        objWriterXX.WriteLine(NumericUpDownMnozstviLiquidu.Value)
-        objWriterXX.WriteLine(NumericUpDownDenniSpotrebaLiquidu.Value)
+        writer.WriteLine(NumericUpDownCenaLiquidu.Value)
+        writer.WriteLine(NumericUpDownMnozstviLiquidu.Value)
+        writer.WriteLine(NumericUpDownDenniSpotrebaLiquidu.Value)
 
-        objWriterXX.WriteLine(MaskedTextBoxCenaHW.Text)
-        objWriterXX.Close()
+        writer.WriteLine(MaskedTextBoxCenaHW.Text)
+        writer.Close()
     End Sub
 
     Private Sub MaskedTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaskedTextBox1.TextChanged
