@@ -6,18 +6,18 @@ Public Class UPcalc
 
 
     Private Sub spocitej()
-        Dim i, UU, p, R As Double
-        UU = nudU.Value
+        Dim i, U, p, R As Double
+        U = nudU.Value
         R = nudR.Value
         ' R is at least 0.1 Ω, so this never divides by zero. The defaults of 3 V and 2 Ω give 1.5
         ' A and 4.5 W.
-        i = UU / R
-        p = UU * i
+        i = U / R
+        p = U * i
         txbI.Text = Math.Round(i, 1)
         txbP.Text = Math.Round(p, 1)
         lblI.Text = "I = " & txbI.Text & " A"
         lblR.Text = "R = " & R & " Ω"
-        lblU.Text = "U = " & UU & " V"
+        lblU.Text = "U = " & U & " V"
     End Sub
     Private Sub nudU_ValueChanged(sender As Object, e As EventArgs) Handles nudU.ValueChanged
         spocitej()

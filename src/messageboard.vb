@@ -42,7 +42,7 @@ Public Class messageboard
                                 TextBox1.Text = ""
                                 TextBox2.Text = ""
                             Catch ex As Exception
-                                MsgBox("Není možné se spojit se serverem:-(" + Environment.NewLine + ex.Message.ToString, MsgBoxStyle.Critical)
+                                MsgBox("Není možné se spojit se serverem:-(" + Environment.NewLine + ex.Message, MsgBoxStyle.Critical)
                             End Try
 
                         End If
@@ -51,7 +51,7 @@ Public Class messageboard
             End If
 
         Catch ex As Exception
-            MsgBox("Není možné se spojit se serverem:-(" + Environment.NewLine + ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox("Není možné se spojit se serverem:-(" + Environment.NewLine + ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub nacti()
@@ -61,12 +61,12 @@ Public Class messageboard
             Dim tclient As New WebClient
             Dim tdata As Stream = tclient.OpenRead("http://www.msgb.example/msgboard.txt")
             Dim treader As New StreamReader(tdata)
-            Dim s As String
+            Dim radek As String
 
 
             While (treader.EndOfStream = False)
-                s = treader.ReadLine()
-                file.WriteLine(s)
+                radek = treader.ReadLine()
+                file.WriteLine(radek)
             End While
             file.Close()
             tdata.Close()
@@ -76,21 +76,21 @@ Public Class messageboard
             Dim data As Stream = client.OpenRead("http://www.msgb.example/msgboard.txt")
             Dim reader As New StreamReader(data)
 
-            Dim pom1 As String
-            Dim pom2 As String
+            Dim zahlavi As String
+            Dim zprava As String
             txb3.Clear()
             While (reader.EndOfStream = False)
-                pom1 = reader.ReadLine()
+                zahlavi = reader.ReadLine()
                 ' A last message without its end marker ends with the board.
-                pom2 = reader.ReadLine() & ""
-                While (pom2.Contains("***E*N*D***") = False And reader.EndOfStream = False)
-                    pom2 = pom2 + Environment.NewLine + reader.ReadLine()
+                zprava = reader.ReadLine() & ""
+                While (zprava.Contains("***E*N*D***") = False And reader.EndOfStream = False)
+                    zprava = zprava + Environment.NewLine + reader.ReadLine()
 
                 End While
 
-                pom2 = pom2.Replace(Environment.NewLine + "***E*N*D***", "")
-                txb3.Text = txb3.Text + pom1 + ":" + Environment.NewLine + Environment.NewLine
-                txb3.Text = txb3.Text + pom2 + Environment.NewLine
+                zprava = zprava.Replace(Environment.NewLine + "***E*N*D***", "")
+                txb3.Text = txb3.Text + zahlavi + ":" + Environment.NewLine + Environment.NewLine
+                txb3.Text = txb3.Text + zprava + Environment.NewLine
                 txb3.Text = txb3.Text + "_________________________________________________________" + Environment.NewLine + Environment.NewLine
             End While
             data.Close()
@@ -99,7 +99,7 @@ Public Class messageboard
 
         Catch ex As Exception
             If file IsNot Nothing Then file.Close()
-            MsgBox("Není možné se spojit se serverem:-(" + Environment.NewLine + ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox("Není možné se spojit se serverem:-(" + Environment.NewLine + ex.Message, MsgBoxStyle.Critical)
             Me.Close()
         End Try
     End Sub

@@ -7,7 +7,7 @@ Public Class porovnani
     Private Sub spocitej()
 
         Dim spotrebaPyro As Double
-        Dim KoureniPyro As Double
+        Dim vysledekPE As Double
         Try
             ' Cigarettes matching the liquid's nicotine: ml/day × mg/ml ÷ mg per cigarette.
             ' Defaults give 2 × 12 ÷ 0.7 = 34.28…, shown as 34.3. The divisor's minimum is 0.1, so
@@ -26,7 +26,7 @@ Public Class porovnani
                 LabelVysledek2.Text = "ml/den"
                 ' Liquid per day needed: cigarettes × mg/cig ÷ mg/ml, e.g. 20 × 0.7 ÷ 12 = 1.17,
                 ' shown as 1.2.
-                KoureniPyro = Math.Round(((kourenoPyrodennePE.Value * obsahPyroPE.Value) / (obsahNikotinu.Value)), 1)
+                vysledekPE = Math.Round(((kourenoPyrodennePE.Value * obsahPyroPE.Value) / (obsahNikotinu.Value)), 1)
             End If
 
             If RadioButtonMnozstviLiquidu.Checked = True Then
@@ -41,7 +41,7 @@ Public Class porovnani
                 LabelVysledek.Text = "Odpovídající obsah nikotinu:"
                 LabelVysledek2.Text = "mg/ml"
                 ' Strength needed for the given volume: 20 × 0.7 ÷ 2 ml = 7.0 mg/ml.
-                KoureniPyro = Math.Round(((kourenoPyrodennePE.Value * obsahPyroPE.Value) / (mnozstviLiquiduPE.Value)), 1)
+                vysledekPE = Math.Round(((kourenoPyrodennePE.Value * obsahPyroPE.Value) / (mnozstviLiquiduPE.Value)), 1)
             End If
 
 
@@ -50,7 +50,7 @@ Public Class porovnani
             Exit Sub
         End Try
         txbVysledek.Text = spotrebaPyro.ToString
-        txbVysledekPE.Text = KoureniPyro.ToString
+        txbVysledekPE.Text = vysledekPE.ToString
 
 
     End Sub

@@ -8,9 +8,7 @@ Public Class slevani
     ''' </summary>
     Private Sub spocitej()
         Dim celkove As Double
-        ' This local hides the TextBox of the same name, so the box is reached as Me.vysledek at
-        ' the end.
-        Dim vysledek As Double
+        Dim prumernyObsah As Double
         ' PocetLiquidu is limited to 2–6, so one case always runs; any other value would leave
         ' both results at 0.
         Select Case PocetLiquidu.Value
@@ -27,10 +25,10 @@ Public Class slevani
                 Try
                     ' Math.Round on a Double sends an exact midpoint to the even digit, so 2.25
                     ' shows as 2.2.
-                    vysledek = Math.Round(((L1mnozstvi.Value * L1obsah.Value) + (L2mnozstvi.Value * L2obsah.Value)) / celkove, 1)
+                    prumernyObsah = Math.Round(((L1mnozstvi.Value * L1obsah.Value) + (L2mnozstvi.Value * L2obsah.Value)) / celkove, 1)
                 Catch ex As Exception
                     ' A failed calculation shows 0 rather than an error.
-                    vysledek = 0
+                    prumernyObsah = 0
                 End Try
             Case 3
                 gL1.Visible = True
@@ -43,11 +41,11 @@ Public Class slevani
                 + L3mnozstvi.Value
 
                 Try
-                    vysledek = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
+                    prumernyObsah = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
                 + (L2mnozstvi.Value * L2obsah.Value) + _
                 (L3mnozstvi.Value * L3obsah.Value)) / celkove, 1)
                 Catch ex As Exception
-                    vysledek = 0
+                    prumernyObsah = 0
                 End Try
 
             Case 4
@@ -61,12 +59,12 @@ Public Class slevani
                 + L3mnozstvi.Value + L4mnozstvi.Value
 
                 Try
-                    vysledek = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
+                    prumernyObsah = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
                 + (L2mnozstvi.Value * L2obsah.Value) + _
                 (L3mnozstvi.Value * L3obsah.Value) _
                 + (L4mnozstvi.Value * L4obsah.Value)) / celkove, 1)
                 Catch ex As Exception
-                    vysledek = 0
+                    prumernyObsah = 0
                 End Try
             Case 5
                 gL1.Visible = True
@@ -79,13 +77,13 @@ Public Class slevani
                 + L3mnozstvi.Value + L4mnozstvi.Value + L5mnozstvi.Value
 
                 Try
-                    vysledek = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
+                    prumernyObsah = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
                 + (L2mnozstvi.Value * L2obsah.Value) + _
                 (L3mnozstvi.Value * L3obsah.Value) _
                 + (L4mnozstvi.Value * L4obsah.Value) _
                 + (L5mnozstvi.Value * L5obsah.Value)) / celkove, 1)
                 Catch ex As Exception
-                    vysledek = 0
+                    prumernyObsah = 0
                 End Try
             Case 6
                 gL1.Visible = True
@@ -99,20 +97,20 @@ Public Class slevani
                 + L6mnozstvi.Value
 
                 Try
-                    vysledek = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
+                    prumernyObsah = Math.Round(((L1mnozstvi.Value * L1obsah.Value) _
                     + (L2mnozstvi.Value * L2obsah.Value) + _
                     (L3mnozstvi.Value * L3obsah.Value) _
                     + (L4mnozstvi.Value * L4obsah.Value) _
                     + (L5mnozstvi.Value * L5obsah.Value) _
                     + (L6mnozstvi.Value * L6obsah.Value)) / celkove, 1)
                 Catch ex As Exception
-                    vysledek = 0
+                    prumernyObsah = 0
                 End Try
         End Select
         ' The Double is turned into text with the current culture, so a Czech system shows a
         ' decimal comma.
         CelkemLiquiduTxb.Text = celkove
-        Me.vysledek.Text = vysledek
+        Me.vysledek.Text = prumernyObsah
     End Sub
 
     ''' <summary>
@@ -175,10 +173,9 @@ Public Class slevani
     ''' still opens.
     ''' </summary>
     Private Sub slevani_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ex As Exception
         Try
             spocitej()
-        Catch ex
+        Catch ex As Exception
         End Try
     End Sub
 
