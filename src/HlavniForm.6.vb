@@ -218,7 +218,7 @@ Partial Public Class HlavniForm
 
     End Sub
 
-    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click 'Doplnení chybějících datumů
+    Private Sub ToolStripButton11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton11.Click, DoplnitAutomatickyToolStripMenuItem.Click 'Doplnení chybějících datumů
         Dim hotovo As Boolean = False 'Po dobu 3 dnů není soubor aktualizován, proto vzniklo nutnost dodělat tato tlačítka
         Dim doplneno As Integer = 0 'Kde uložím kolik chyběj
         ' With 0 or 1 rows there is no pair of dates to compare, so the While loop is skipped and
@@ -269,47 +269,6 @@ Partial Public Class HlavniForm
             MsgBox("Bylo doplněno " & doplneno & " záznamů.", MsgBoxStyle.Information)
         End If
 
-    End Sub
-
-    Private Sub DoplnitAutomatickyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoplnitAutomatickyToolStripMenuItem.Click
-        Dim hotovo As Boolean = False 'Po dobu 3 dnů není soubor aktualizován, proto vzniklo nutnost dodělat tato tlačítka
-        Dim doplneno As Integer = 0 'Kde uložím kolik chyběj
-        If Listview1.Items.Count < 2 Then
-            hotovo = True
-        End If
-        While hotovo = False
-            hotovo = True
-            For i As Integer = 0 To Listview1.Items.Count - 2 'Cyklím přes celou tabulku
-                ' Same gap-filling rule as the toolbar button above: insert the day after row i
-                ' when the next row is later than that.
-                If DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(i).SubItems(0).Text)) < CDate(Listview1.Items(i + 1).SubItems(0).Text) Then 'A pokud by datum v tabulce bylo menší o 2 dny tak se tam vetře datum o 1 den větší a její data nastaví na 0
-                    Dim vlozDatum = New ListViewItem()
-                    vlozDatum.Text = DateAdd(DateInterval.Day, 1, CDate(Listview1.Items(i).SubItems(0).Text)).ToShortDateString
-                    vlozDatum.SubItems.Add("0")
-                    vlozDatum.SubItems.Add("0")
-                    vlozDatum.SubItems.Add("0")
-                    vlozDatum.SubItems.Add("Automaticky doplněno")
-                    vlozDatum.ForeColor = Color.White
-                    vlozDatum.BackColor = Color.Red
-                    Listview1.Items.Insert(i + 1, vlozDatum)
-                    doplneno = doplneno + 1
-                    hotovo = False
-                End If
-                ' Also stops once first-to-last span in days equals row count minus one, which
-                ' needs dates ascending with one row per day.
-                If DateDiff(DateInterval.Day, CDate(Listview1.Items(0).SubItems(0).Text), CDate(Listview1.Items(Listview1.Items.Count - 1).SubItems(0).Text)) = (Listview1.Items.Count - 1) Then
-                    hotovo = True
-                End If
-            Next
-        End While
-
-        If doplneno = 0 Then
-            MsgBox("Nechybí žádný záznam", MsgBoxStyle.Information)
-        End If
-
-        If doplneno > 0 Then
-            MsgBox("Bylo doplněno " & doplneno & " záznamů.", MsgBoxStyle.Information)
-        End If
     End Sub
 
     Private Sub KalkulačkaWindowsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KalkulačkaWindowsToolStripMenuItem.Click
